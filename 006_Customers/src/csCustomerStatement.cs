@@ -1,0 +1,114 @@
+using System;
+using System.Data;
+using System.Windows.Forms;
+using PCData;
+using GarnoNex;
+
+namespace Customers
+{
+    public class csCustomerStatement
+    {
+        private long lngCustomer_ID;
+        private string sErrorReturn = "";
+        private DataTable dtReportOut;
+        private DataSet dsReportOut;
+
+        public long Customer_ID
+        {
+            get { return lngCustomer_ID; }
+            set { lngCustomer_ID = value; }
+        }
+
+        public DataTable ReportOut
+        {
+            get { return dtReportOut; }
+            set { dtReportOut = value; }
+        }
+
+        public string ErrorReturn
+        {
+             get { return sErrorReturn; }
+            set { sErrorReturn = value; }
+        }
+
+        public void SelectCustomerStatement()
+        {
+            string msBackUpFileName = "";
+            string msSQL = "";
+            msSQL = "sp_Customers_Statement " + Customer_ID;
+
+            csGlobal oGlobal = new csGlobal();
+            csData oData = new csData();
+            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            
+            oData.SQL = msSQL;
+            oData.FillDataTableVistaDB();
+            if (oData.ErrorReturn == "")
+            {
+                dtReportOut = oData.DataOut;
+
+                msBackUpFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                msBackUpFileName = msBackUpFileName + "\\EvraTix\\Data\\CustomerStatement.xml";
+                dtReportOut.WriteXml(msBackUpFileName, System.Data.XmlWriteMode.WriteSchema);
+            }
+            else
+            {
+                ErrorReturn = oData.ErrorReturn;
+            }
+            oData = null;
+        }
+
+        public void SelectCustomerStatementItems()
+        {
+            string msBackUpFileName = "";
+            string msSQL = "";
+            msSQL = "sp_Customers_Statement_With_Items " + Customer_ID;
+
+            csGlobal oGlobal = new csGlobal();
+            csData oData = new csData();
+            oData.ConnVistaDB = oGlobal.Conn.ToString();
+
+            oData.SQL = msSQL;
+            oData.FillDataSetVistaDB();
+            if (oData.ErrorReturn == "")
+            {
+                dsReportOut = oData.DataSetOut;
+
+                msBackUpFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                msBackUpFileName = msBackUpFileName + "\\EvraTix\\Data\\CustomerStatement.xml";
+                dsReportOut.WriteXml(msBackUpFileName, System.Data.XmlWriteMode.WriteSchema);
+            }
+            else
+            {
+                ErrorReturn = oData.ErrorReturn;
+            }
+            oData = null;
+        }
+        public void SelectCustomerStatementAll()
+        {
+            string msBackUpFileName = "";
+            string msSQL = "";
+            msSQL = "sp_Customers_Statement_All " + Customer_ID;
+
+            csGlobal oGlobal = new csGlobal();
+            csData oData = new csData();
+            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            
+            oData.SQL = msSQL;
+            oData.FillDataTableVistaDB();
+            if (oData.ErrorReturn == "")
+            {
+                dtReportOut = oData.DataOut;
+
+                msBackUpFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                msBackUpFileName = msBackUpFileName + "\\EvraTix\\Data\\CustomerStatementAll.xml";
+                dtReportOut.WriteXml(msBackUpFileName, System.Data.XmlWriteMode.WriteSchema);
+            }
+            else
+            {
+                ErrorReturn = oData.ErrorReturn;
+            }
+            oData = null;
+        }
+    }
+}

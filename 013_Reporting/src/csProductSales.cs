@@ -1,0 +1,123 @@
+using System;
+using System.Globalization;
+using System.Data;
+using System.Windows.Forms;
+using GarnoNex;
+using PCData;
+
+namespace Reporting
+{
+    /// <summary>
+    /// Product sales for a date range. Set both dates before calling ProductSales.
+    /// </summary>
+    public class csProductSales
+    {
+        private DataTable dtReportOut;
+        private string sFromDate = "";
+        private string sToDate = "";
+        private string sErrorReturn = "";
+
+        /// <summary>
+        /// Sets From date
+        /// </summary>
+        public string FromDate
+        {
+            // Write-only. Input is read in the current culture and stored in en-US MM/dd/yyyy
+            // HH:mm form, so seconds are dropped.
+            set
+            {
+                string sValue;
+                CultureInfo oProvider = new CultureInfo("en-US");
+
+                //Format the date for SQLServer calls
+                sValue = value;
+                // Throws FormatException for unreadable text.
+                DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
+                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
+
+                sFromDate = result;
+            }
+        }
+
+        /// <summary>
+        /// Sets To date
+        /// </summary>
+        public string ToDate
+        {
+            // Same conversion as FromDate.
+            set
+            {
+                string sValue;
+                CultureInfo oProvider = new CultureInfo("en-US");
+
+                //Format the date for SQLServer calls
+                sValue = value;
+                DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
+                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
+
+                sToDate = result;
+            }
+        }
+
+        /// <summary>
+        /// Gets and sets Product Sales report
+        /// </summary>
+        public DataTable ReportOut
+        {
+            get { return dtReportOut; }
+            set { dtReportOut = value; }
+        }
+
+        /// <summary>
+        /// Gets and sets Error Return
+        /// </summary>
+        public string ErrorReturn
+        {
+            get { return sErrorReturn; }
+            set { sErrorReturn = value; }
+        }
+
+        /// <summary>
+        /// Fill product sales report
+        /// </summary>
+        public void ProductSales()
+        {
+            string Path = "";
+            string sSQL = "sp_Reports_Product_Sales '" + sFromDate + "', '" + sToDate + "'";
+            csGlobal gbl = new csGlobal();
+            csData cDs = new csData();
+            DataRow dr;
+            
+            cDs.ConnVistaDB = gbl.Conn.ToString();
+            cDs.SQL = sSQL;
+            cDs.FillDataTableVistaDB();
+
+            dr = null;
+
+            if (cDs.ErrorReturn == "")
+            {
+                //Fill data table and write out to XML format
+                //Clean off summary row from the query
+                dtReportOut = cDs.DataOut;
+                // Assumes the summary row comes back first. An empty result throws
+                // IndexOutOfRangeException here.
+                dr = dtReportOut.Rows[0];
+                // Delete only marks the row. It stays in Rows and counts toward Rows.Count, but
+                // reading its fields throws. WriteXml leaves it out of the file.
+                dr.Delete();
+
+                Path = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                Path += @"\EvraTix\Data\Product_Sales.xml";
+
+                // Written after the delete so the file holds detail rows only.
+                dtReportOut.WriteXml(Path);
+            }
+            else
+            {
+                ErrorReturn = cDs.ErrorReturn;
+            }
+
+            cDs = null;
+        }
+    }
+}

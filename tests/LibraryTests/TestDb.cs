@@ -1,0 +1,48 @@
+using System;
+using System.IO;
+using GarnoNex;
+using PCData;
+using Xunit;
+
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
+namespace LibraryTests
+{
+    /// <summary>
+    /// Databases for the tests, each in a folder of its own. The data location of csGlobal is one
+    /// file for the whole machine, so the tests run one at a time.
+    /// </summary>
+    public static class TestDb
+    {
+        public static readonly string EvraTix = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "EvraTix");
+
+        static TestDb()
+        {
+            Directory.CreateDirectory(EvraTix);
+        }
+
+        public static string NewFolder()
+        {
+            string folder = Path.Combine(Path.GetTempPath(), "evratix-tests", Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(folder);
+            return folder;
+        }
+
+        /// <summary>An empty database file, the location of csGlobal pointed at it.</summary>
+        public static string Empty()
+        {
+            string file = Path.Combine(NewFolder(), "PCInvXE.vdb4");
+            File.WriteAllBytes(file, new byte[0]);
+            new csGlobal().SetLocation(file);
+            return file;
+        }
+
+        /// <summary>Runs SQL on the current location through csData, failing on an error.</summary>
+        public static void Run(string sql)
+        {
+            var data = new csData { ConnVistaDB = new csGlobal().Conn, SQL = sql };
+            data.UpdateDataVistaDB();
+            Assert.Equal("", data.ErrorReturn);
+        }
+    }
+}

@@ -37,6 +37,19 @@ namespace LibraryTests
             return file;
         }
 
+        /// <summary>
+        /// A new database made from the shipped data files (the seed PCInvXE.vdb3, with the tables,
+        /// their rows and the procedures of Create_Procs.vsql3), copied as .vdb4 into a folder of its
+        /// own; the location of csGlobal points at it.
+        /// </summary>
+        public static string Fresh()
+        {
+            string file = Path.Combine(NewFolder(), "PCInvXE.vdb4");
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PCInvXE.vdb3"), file);
+            new csGlobal().SetLocation(file);
+            return file;
+        }
+
         /// <summary>Runs SQL on the current location through csData, failing on an error.</summary>
         public static void Run(string sql)
         {

@@ -35,7 +35,7 @@ Public Class frmUpdateDatabase
 
         ' All template rows are read into memory before the table is emptied; the delete below
         ' relies on this copy to restore them.
-        cDataTempClean.ConnVistaDB = cGlobals.Conn.ToString
+        cDataTempClean.ConnVistaDB = cGlobals.ConnLocal.ToString
         cDataTempClean.SQL = "Select * from tblTemplates"
         cDataTempClean.FillDataTableVistaDBClean()
         dtTemplates = cDataTempClean.DataOut
@@ -77,7 +77,7 @@ Public Class frmUpdateDatabase
         Refresh()
 
         cDataTempClean = New csData
-        cDataTempClean.ConnVistaDB = cGlobals.Conn.ToString
+        cDataTempClean.ConnVistaDB = cGlobals.ConnLocal.ToString
         cDataTempClean.SQL = "Select * from tblSearchSettings"
         cDataTempClean.FillDataTableVistaDBClean()
         ' dtTemplates is reused here to hold the search-setting rows.
@@ -148,7 +148,7 @@ Public Class frmUpdateDatabase
             File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXE.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXE.vdb3")
         End If
         ' The clean copy is overwritten on every run, since the overwrite flag is True.
-        File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXEClean.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXEClean.vdb3", True)
+        File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXEClean.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXEClean.vdb4", True)
     End Sub
 
     Private Function VerifyVersion() As Boolean
@@ -198,7 +198,7 @@ Public Class frmUpdateDatabase
     Private Sub FillProcs()
         Dim cGlobals As New csGlobal
 
-        cDataProcs.ConnVistaDB = cGlobals.Conn.ToString
+        cDataProcs.ConnVistaDB = cGlobals.ConnLocal.ToString
         ' Only rows with TypeID 14 are read; their names feed DropProcs.
         cDataProcs.SQL = "Select Name from [database schema] Where TypeID = 14"
         cDataProcs.FillDataTableVistaDBClean()
@@ -258,6 +258,10 @@ Public Class frmUpdateDatabase
     Private Sub frmUpdateDatabase_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Folders and database files are set up before any query runs in VerifyVersion.
         CheckFolders()
+        ' The copied database is still a version 3 file; it is turned into the .vdb4 file that
+        ' every query below opens.
+        Dim cData As New csData With {.ConnVistaDB = New csGlobal().Conn}
+        cData.VerifyFileName3to4()
         VerifyVersion()
     End Sub
 End Class

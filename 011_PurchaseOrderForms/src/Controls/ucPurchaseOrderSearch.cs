@@ -62,7 +62,7 @@ namespace PurchaseOrderForms.Controls
         public void LoadDropDowns()
         {
             //Select Searchable Fields
-            cSearchField.SearchTable = "'tblPO'";
+            cSearchField.SearchTable = "tblPO";
             cSearchField.SelectSearchSettingsAll();
             if ((cSearchField.SearchFields != null))
             {
@@ -118,10 +118,9 @@ namespace PurchaseOrderForms.Controls
         {
             // Fresh instances per call, so no field or result from an earlier search carries over.
             cSearchField = new Settings.csSearchFields();
-            cSearchField.SearchTable = "'tblPO'";
-            // The chosen field's display name is wrapped in single quotes with inner quotes
-            // doubled, so "Vendor's Ref" becomes 'Vendor''s Ref'.
-            cSearchField.DisplayAs = "'" + this.cboPOSearchField.Text.Replace("'", "''") + "'";
+            cSearchField.SearchTable = "tblPO";
+            // csSearchFields quotes the table and display name itself.
+            cSearchField.DisplayAs = this.cboPOSearchField.Text;
             cSearchField.SelectSearchSettingsField();
 
             //Search Purchase Orders

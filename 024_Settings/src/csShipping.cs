@@ -1,0 +1,62 @@
+using System;
+using System.Data;
+
+namespace Settings
+{
+	/// <summary>
+	/// Reads the ship options (Ship_ID, Option_Name) for the drop-down lists; database failures
+	/// land in ErrorReturn instead of throwing.
+	/// </summary>
+	public class csShipping
+	{
+		private string sErrorReturn="";
+
+		private DataTable dtDataOut;
+
+		public DataTable DataOut
+		{
+			get
+			{
+				return dtDataOut;
+			}
+			set
+			{
+				dtDataOut = value;
+			}
+		}
+
+		public string ErrorReturn
+		{
+			get
+			{
+				return sErrorReturn;
+			}
+			set
+			{
+				sErrorReturn = value;
+			}
+		}
+
+		public void SelectShipOptionsAll()
+		{
+			string sSQL = "sp_ShipOptions_Select_All";
+			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
+			PCData.csData oData=new PCData.csData();
+			
+			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.SQL=sSQL;
+			oData.FillDataTableVistaDB();
+			
+			if(oData.ErrorReturn=="")
+			{
+				dtDataOut = oData.DataOut;
+			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
+			}
+
+			oData=null;
+		}
+	}
+}

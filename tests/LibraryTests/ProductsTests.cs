@@ -144,7 +144,7 @@ INSERT INTO tblPOItemsReceived (PO_ID, Product_ID, Quantity) VALUES (1, " + othe
             Assert.Equal(8m, Convert.ToDecimal(po["Received"]));
         }
 
-        [Fact(Skip = "Needs the Settings part (tblSettings, sp_Settings_Select_All, sp_Settings_Update): remove Skip once merged.")]
+        [Fact]
         public void RetailPricesAreCalculatedFromTheSavedMarkUps()
         {
             TestDb.Fresh();

@@ -181,7 +181,7 @@ namespace VistaDB
                 case UpdateStatement _:
                 case DeleteStatement _:
                     var r = new Renderer(f);
-                    string sql = r.Render(st);
+                    string sql = (st is InsertStatement ? InsertSkippingIdentity((InsertStatement)st, r) : null) ?? r.Render(st);
                     if (st is InsertStatement) sql = Regex.Replace(sql, @"^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RegexOptions.IgnoreCase);
                     f.RowCount = NonQuery(sql, r);
                     f.Outcome.RowsAffected += f.RowCount;
@@ -237,6 +237,29 @@ namespace VistaDB
             f.Outcome.RowsAffected += outcome.RowsAffected;
             if (exec.ExecuteSpecification.Variable != null)
                 Assign(f, exec.ExecuteSpecification.Variable.Name, outcome.ReturnValue ?? 0);
+        }
+
+        /// <summary>
+        /// An identity column takes its next number even where an INSERT names it (the procedures
+        /// pass the id of the record being made, 0): the value given for it is left out.
+        /// </summary>
+        private string InsertSkippingIdentity(InsertStatement insert, Renderer r)
+        {
+            var spec = insert.InsertSpecification;
+            var values = spec.InsertSource as ValuesInsertSource;
+            var target = spec.Target as NamedTableReference;
+            if (values == null || target == null || spec.Columns.Count == 0) return null;
+            string identity;
+            using (var cmd = Command("SELECT sql FROM sqlite_master WHERE type = 'table' AND name = @n COLLATE NOCASE", null))
+            {
+                cmd.Parameters.Add(new SqliteParameter("@n", target.SchemaObject.BaseIdentifier.Value));
+                identity = Regex.Match(cmd.ExecuteScalar() as string ?? "", @"\[([^\]]+)\] INTEGER PRIMARY KEY AUTOINCREMENT").Groups[1].Value;
+            }
+            int skip = spec.Columns.ToList().FindIndex(c => c.MultiPartIdentifier.Identifiers.Last().Value.Equals(identity, StringComparison.OrdinalIgnoreCase));
+            if (skip < 0) return null;
+            Func<IEnumerable<TSqlFragment>, string> list = items => "(" + string.Join(", ", items.Where((x, i) => i != skip).Select(x => r.Render(x))) + ")";
+            return "INSERT INTO " + r.Render(target) + " " + list(spec.Columns) + " VALUES "
+                + string.Join(", ", values.RowValues.Select(row => list(row.ColumnValues)));
         }
 
         private static void Assign(Frame f, string name, object value)
@@ -735,7 +758,7 @@ namespace VistaDB
                         return "substr(" + Render(l.Parameters[0]) + ", 1, " + Render(l.Parameters[1]) + ")";
                     case RightFunctionCall r:
                         return "substr(" + Render(r.Parameters[0]) + ", -(" + Render(r.Parameters[1]) + "))";
-                    case FunctionCall fc:
+                    case FunctionCall fc when Functions.Contains(fc.FunctionName.Value.ToUpperInvariant()):
                         var a = fc.Parameters;
                         switch (fc.FunctionName.Value.ToUpperInvariant())
                         {

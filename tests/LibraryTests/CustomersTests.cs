@@ -131,14 +131,6 @@ namespace LibraryTests
         public void TaxSettingsGiveEveryCustomerTheDefaultRates()
         {
             TestDb.Fresh();
-            var probe = new csData { ConnVistaDB = new csGlobal().Conn, SQL = "Select Tax_Rate, Tax_Rate2 From tblSettings" };
-            probe.FillDataTableVistaDB();
-            if (probe.ErrorReturn != "")
-            {
-                // tblSettings belongs to the settings part; until it is in the data files, the two columns read here.
-                TestDb.Run("CREATE TABLE [tblSettings] ([Settings_ID] [int] IDENTITY(1,1) NOT NULL, [Tax_Rate] [float] NULL, [Tax_Rate2] [float] NULL, " +
-                           "CONSTRAINT [PK_tblSettings] PRIMARY KEY CLUSTERED ([Settings_ID] ASC)) INSERT INTO tblSettings (Tax_Rate) VALUES (0)");
-            }
             TestDb.Run("Update tblSettings Set Tax_Rate = 8.25, Tax_Rate2 = 1.5");
             Add("C1", "Acme", "Active");
             var customer = Add("C2", "Zeta", "Active");

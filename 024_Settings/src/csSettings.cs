@@ -143,6 +143,8 @@ namespace Settings
         private string strProduct_Combo_Sort = "";
         private bool blSMTP_SSL = false;
         private string strSMTP_Preset = "";
+        private bool blEmail_Custom_Server = false;
+        private bool blEmail_CC_Myself = false;
         private bool blDefault_Tax_Exempt = false;
         private bool blUse_CRAM = false;
         private string strAccount_Num_Header = "";
@@ -834,6 +836,16 @@ namespace Settings
             set { strSMTP_Preset = value; }
             get { return strSMTP_Preset; }
         }
+        public bool Email_Custom_Server
+        {
+            set { blEmail_Custom_Server = value; }
+            get { return blEmail_Custom_Server; }
+        }
+        public bool Email_CC_Myself
+        {
+            set { blEmail_CC_Myself = value; }
+            get { return blEmail_CC_Myself; }
+        }
         public string Account_Num_Header
         {
             set { strAccount_Num_Header = value; }
@@ -1482,6 +1494,8 @@ namespace Settings
                     if (dr["Product_Combo_Sort"].ToString() != "") { Product_Combo_Sort = dr["Product_Combo_Sort"].ToString(); }
                     if (dr["SMTP_SSL"].ToString() != "") { SMTP_SSL = Convert.ToBoolean(dr["SMTP_SSL"].ToString()); }
                     if (dr["SMTP_Preset"].ToString() != "") { SMTP_Preset = dr["SMTP_Preset"].ToString(); }
+                    if (dr["Email_Custom_Server"].ToString() != "") { Email_Custom_Server = Convert.ToBoolean(dr["Email_Custom_Server"].ToString()); }
+                    if (dr["Email_CC_Myself"].ToString() != "") { Email_CC_Myself = Convert.ToBoolean(dr["Email_CC_Myself"].ToString()); }
                     if (dr["Account_Num_Header"].ToString() != "") { Account_Num_Header = dr["Account_Num_Header"].ToString(); }
                     if (dr["Date_Header"].ToString() != "") { Date_Header = dr["Date_Header"].ToString(); }
                     if (dr["Due_Date_Header"].ToString() != "") { Due_Date_Header = dr["Due_Date_Header"].ToString(); }
@@ -1727,6 +1741,8 @@ namespace Settings
             csD.SetParameterVarChar("@Product_Combo_Sort", strProduct_Combo_Sort);
             csD.SetParameterBit("@SMTP_SSL", Convert.ToBoolean(blSMTP_SSL));
             csD.SetParameterVarChar("@SMTP_Preset", strSMTP_Preset);
+            csD.SetParameterBit("@Email_Custom_Server", blEmail_Custom_Server);
+            csD.SetParameterBit("@Email_CC_Myself", blEmail_CC_Myself);
             csD.SetParameterVarChar("@Account_Num_Header", strAccount_Num_Header);
             csD.SetParameterVarChar("@Date_Header", strDate_Header);
             csD.SetParameterVarChar("@Due_Date_Header", strDue_Date_Header);

@@ -34,6 +34,8 @@ namespace LibraryTests
             settings.Next_PO_Number = 2001;
             settings.Tax_shipping = true;
             settings.ProductMarkUp2Percent = 140.5m;
+            settings.Email_Custom_Server = true;
+            settings.Email_CC_Myself = true;
             settings.UpdateSettings();
             Assert.Equal("", settings.ErrorReturn);
 
@@ -45,6 +47,7 @@ namespace LibraryTests
             Assert.Equal(2001, again.Next_PO_Number);
             Assert.True(again.Tax_shipping);
             Assert.Equal(140.5m, again.ProductMarkUp2Percent);
+            Assert.True(again.Email_Custom_Server && again.Email_CC_Myself);
             Assert.Equal("Professional 1", again.Default_Quote_Template);
         }
 

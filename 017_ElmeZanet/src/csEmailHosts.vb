@@ -1,0 +1,5 @@
+''' <summary>
+''' The known e-mail hosts for the settings screen; frmSettings declares one.
+''' </summary>
+Public Class csEmailHosts
+End Class

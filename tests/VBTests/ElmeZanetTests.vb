@@ -73,6 +73,39 @@ Public Class ElmeZanetTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' frmMain's upgrade steps run twice on a fresh database: the probe creates the missing table once,
+    ''' a create or drop that fails because it is done already (or not yet) is passed over, and any
+    ''' other failing statement is thrown.
+    ''' </summary>
+    <Fact>
+    Public Sub UpgradeStepsRunOnceAndAgain()
+        TestDb.Fresh()
+        Using f As New ElmeZa.net.frmMain()
+            For i As Integer = 1 To 2
+                CallPrivate(f, "Create_table_CustomFieldType")
+                CallPrivate(f, "Create_table_CustomField")
+                CallPrivate(f, "Create_sp_CustomField_Select_By_Type")
+            Next
+
+            Dim cData As New PCData.csData
+            cData.ConnVistaDB = New GarnoNex.csGlobal().Conn
+            cData.SQL = "sp_CustomField_Select_By_Type 0"
+            cData.FillDataTableVistaDB()
+            Assert.Equal("", cData.ErrorReturn)
+            cData.SQL = "SELECT * FROM [CustomFieldType]"
+            cData.FillDataTableVistaDB()
+            Assert.Equal(3, cData.DataOut.Rows.Count)
+
+            Dim thrown As Exception = Assert.ThrowsAny(Of Exception)(Sub() CallPrivate(f, "runSQLUpdate", "DROP PROCEDURE [sp_Not_There]"))
+            Assert.IsType(Of ApplicationException)(thrown.InnerException)
+        End Using
+    End Sub
+
+    Private Shared Sub CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object)
+        target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
     Private Shared Function Hosted(ByVal control As Control) As Form
         Dim host As New Form()
         control.Dock = DockStyle.Fill

@@ -135,7 +135,7 @@ namespace DevExpress.XtraBars.Ribbon
                 };
                 button.FlatAppearance.BorderSize = 0;
                 int imageWidth = button.Image == null ? 0 : button.Image.Width + 4;
-                button.Size = new Size(TextRenderer.MeasureText(button.Text, button.Font).Width + imageWidth + 16, ButtonHeight);
+                button.Size = new Size(TextRenderer.MeasureText(button.Text, button.Font).Width + imageWidth + 8, ButtonHeight);
                 button.Location = new Point(x, y);
                 button.Click += (s, e) => item.OnItemClick(this);
                 if (item.SuperTip != null) toolTip.SetToolTip(button, item.SuperTip.ToString());

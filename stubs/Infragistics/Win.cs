@@ -1,5 +1,5 @@
 // Stand-in for Infragistics.Win and Infragistics.Win.Misc: appearances (styling only, kept as
-// plain values), the shared enums, and the button, group box and tiles on their
+// plain values), the shared enums, the value-list interface, and the button, group box and tiles on their
 // System.Windows.Forms counterparts.
 using System.ComponentModel;
 using System.Drawing;
@@ -24,6 +24,11 @@ namespace Infragistics.Win
     public enum UIElementBorderStyle { Default, Dotted, None, Solid }
 
     public enum UIElementButtonStyle { Default, Borderless, Button, Button3D, Flat }
+
+    /// <summary>A list of values with display texts that a grid column picks from (the combo).</summary>
+    public interface IValueList
+    {
+    }
 
     /// <summary>Colours, font and picture of an element; the stand-ins draw with the system look.</summary>
     public class Appearance

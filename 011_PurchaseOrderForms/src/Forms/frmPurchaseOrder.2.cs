@@ -438,7 +438,7 @@ namespace PurchaseOrderForms.Forms
             // POCalcTotals.
             e.Layout.Bands[0].Columns[0].Hidden = true;
             e.Layout.Bands[0].Columns[1].Hidden = true;
-            e.Layout.Bands[0].Columns[4].Style = ColumnStyle.Currency;
+            e.Layout.Bands[0].Columns[4].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.Currency;
         }
 
         private void ugReceiveItems_ClickCell(object sender, ClickCellEventArgs e)

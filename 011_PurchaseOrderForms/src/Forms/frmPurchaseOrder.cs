@@ -607,23 +607,23 @@ namespace PurchaseOrderForms.Forms
             e.Layout.Bands[0].Columns[1].Hidden = true; // PO_ID
             e.Layout.Bands[0].Columns[2].Hidden = true; // Index
             e.Layout.Bands[0].Columns[3].Header.Caption = "Product Number";
-            e.Layout.Bands[0].Columns[3].Style = ColumnStyle.DropDownList;
+            e.Layout.Bands[0].Columns[3].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.DropDownList;
             e.Layout.Bands[0].Columns[3].ValueList = this.ucItemsListNew;
             e.Layout.Bands[0].Columns[4].Header.Caption = "Vendor Code";
 
-            e.Layout.Bands[0].Columns[5].Style = ColumnStyle.MaskedInput;
+            e.Layout.Bands[0].Columns[5].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.MaskedInput;
             // {LOC} takes the separators from the current culture. The mask allows an optional
             // minus sign, up to 10 integer digits and 3 decimals.
             e.Layout.Bands[0].Columns[5].MaskInput = "{LOC}-nnnnnnnnnn.nnn";// 10.3
 
-            e.Layout.Bands[0].Columns[6].Style = ColumnStyle.MaskedInput;
+            e.Layout.Bands[0].Columns[6].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.MaskedInput;
             e.Layout.Bands[0].Columns[6].MaskInput = "{LOC}-nnnnnnnnnn.nnn";// 10.3
             e.Layout.Bands[0].Columns[7].Header.Caption = "Cost";
-            e.Layout.Bands[0].Columns[7].Style = ColumnStyle.Currency;
+            e.Layout.Bands[0].Columns[7].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.Currency;
             e.Layout.Bands[0].Columns[8].Header.Caption = "Line Total";
 
             e.Layout.Bands[0].Columns[8].CellActivation = Activation.NoEdit;
-            e.Layout.Bands[0].Columns[8].Style = ColumnStyle.Currency;
+            e.Layout.Bands[0].Columns[8].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.Currency;
             e.Layout.Bands[0].Columns[9].Header.Caption = "Disc %";
         }
 
@@ -632,13 +632,13 @@ namespace PurchaseOrderForms.Forms
             e.Layout.Bands[0].Columns[0].Hidden = true;// itemID_ID
             e.Layout.Bands[0].Columns[1].Hidden = true;// PO_ID
             e.Layout.Bands[0].Columns[2].Hidden = true;// Index
-            e.Layout.Bands[0].Columns[3].Style = ColumnStyle.DropDownList;
+            e.Layout.Bands[0].Columns[3].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.DropDownList;
             // Received items are picked from the lines ordered on this PO, which
             // LoadProductReceiveDropDown loads for the current PO_ID.
             e.Layout.Bands[0].Columns[3].ValueList = this.ucItemReceive;
             e.Layout.Bands[0].Columns[3].Header.Caption = "Product Number";
             e.Layout.Bands[0].Columns[4].Header.Caption = "Vendor Code";
-            e.Layout.Bands[0].Columns[5].Style = ColumnStyle.MaskedInput;
+            e.Layout.Bands[0].Columns[5].Style = Infragistics.Win.UltraWinGrid.ColumnStyle.MaskedInput;
             e.Layout.Bands[0].Columns[5].MaskInput = "{LOC}-nnnnnnnnnn.nnn";// 10.3
             e.Layout.Bands[0].Columns[6].Header.Caption = "Date Received";
             e.Layout.Bands[0].Columns[7].Hidden = true;

@@ -132,7 +132,7 @@ namespace DashBoard
                 this.dtReportOut = DashTotals.DataOut;
                 // The file is overwritten on each successful run, with its schema so it can be
                 // read back into a DataTable.
-                dtReportOut.WriteXml(@"C:\Users\ReportUser\Dropbox\LineGraph.xml", System.Data.XmlWriteMode.WriteSchema);
+                dtReportOut.WriteXml(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + @"\EvraTix\Data\LineGraph.xml", System.Data.XmlWriteMode.WriteSchema);
             }
             else
             {

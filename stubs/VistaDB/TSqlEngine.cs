@@ -609,7 +609,10 @@ namespace VistaDB
             }
         }
 
-        /// <summary>Copies a result into the caller's table, adding the columns it lacks.</summary>
+        /// <summary>
+        /// Copies a result into the caller's table, adding the columns it lacks; as a data adapter's
+        /// Fill, the rows come in unchanged (a Delete then marks a row, it does not remove it).
+        /// </summary>
         internal static int CopyInto(DataTable source, DataTable target)
         {
             foreach (DataColumn c in source.Columns)
@@ -619,6 +622,7 @@ namespace VistaDB
                 var copy = target.NewRow();
                 foreach (DataColumn c in source.Columns) copy[c.ColumnName] = row[c];
                 target.Rows.Add(copy);
+                copy.AcceptChanges();
             }
             return source.Rows.Count;
         }

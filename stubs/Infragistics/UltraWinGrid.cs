@@ -106,40 +106,55 @@ namespace Infragistics.Win.UltraWinGrid
         public bool DisplayPromptMsg { get; set; }
     }
 
-    /// <summary>
-    /// A DataGridView. Setting DataSource binds it and raises InitializeLayout, then applies the
-    /// override's add, delete, update and row-select settings. Rows leaves out the add-row.
-    /// </summary>
+    /// <summary>A DataGridView; an add-row prompt below the rows adds a row when AllowAddNew asks for one.</summary>
     public class UltraGrid : DataGridView
     {
         private readonly ComboBox valueListEditor = new ComboBox { DropDownStyle = ComboBoxStyle.DropDownList, Visible = false };
         private int editedRow, editedColumn;
+        private DataRow addRow;
+        private readonly Button addRowPrompt = new Button { Text = "Click here to add a new row", TextAlign = ContentAlignment.MiddleLeft, Visible = false };
 
         public UltraGrid()
         {
+            AllowUserToAddRows = false;
             Controls.Add(valueListEditor);
             valueListEditor.SelectionChangeCommitted += (s, e) => CommitValueList();
             valueListEditor.Leave += (s, e) => valueListEditor.Visible = false;
+            Controls.Add(addRowPrompt);
+            addRowPrompt.Click += (s, e) => AddRow();
         }
 
         public UltraGridLayout DisplayLayout { get; } = new UltraGridLayout();
 
-        public new object DataSource
+        /// <summary>The add-row prompt lies along the bottom of the grid, above its scroll bar.</summary>
+        protected override void OnLayout(LayoutEventArgs e)
         {
-            get { return base.DataSource; }
-            set
+            base.OnLayout(e);
+            int bottom = ClientSize.Height - (HorizontalScrollBar.Visible ? HorizontalScrollBar.Height : 0);
+            addRowPrompt.SetBounds(0, bottom - 24, ClientSize.Width - (VerticalScrollBar.Visible ? VerticalScrollBar.Width : 0), 24);
+        }
+
+        /// <summary>
+        /// Raises InitializeLayout whenever the grid has made its columns anew for its DataSource
+        /// (on binding, and again when the handle is made), then applies the override's add-row,
+        /// delete, update and row-select settings and the fitting of the columns.
+        /// </summary>
+        protected override void OnDataBindingComplete(DataGridViewBindingCompleteEventArgs e)
+        {
+            if (Columns.Count > 0 && !(Columns[0].Tag is UltraGridColumn))
             {
                 valueListEditor.Visible = false;
-                base.DataSource = value;
                 DisplayLayout.Bands.Reset(new UltraGridBand(this));
                 InitializeLayout?.Invoke(this, new InitializeLayoutEventArgs(DisplayLayout));
                 UltraGridOverride o = DisplayLayout.Override;
-                AllowUserToAddRows = o.AllowAddNew == AllowAddNew.TemplateOnBottom || o.AllowAddNew == AllowAddNew.FixedAddRowOnTop;
                 AllowUserToDeleteRows = o.AllowDelete != DefaultableBoolean.False;
                 ReadOnly = o.AllowUpdate == DefaultableBoolean.False || o.CellClickAction == CellClickAction.RowSelect;
+                addRowPrompt.Visible = !ReadOnly && (o.AllowAddNew == AllowAddNew.TemplateOnBottom || o.AllowAddNew == AllowAddNew.FixedAddRowOnTop);
                 if (o.CellClickAction == CellClickAction.RowSelect) SelectionMode = DataGridViewSelectionMode.FullRowSelect;
                 MultiSelect = o.SelectTypeRow != SelectType.Single;
+                if (DisplayLayout.AutoFitStyle == AutoFitStyle.ResizeAllColumns) AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill;
             }
+            base.OnDataBindingComplete(e);
         }
 
         public new RowsCollection Rows
@@ -168,18 +183,40 @@ namespace Infragistics.Win.UltraWinGrid
             return UltraGridColumn.Of(Columns[index]);
         }
 
-        internal void OnAfterCellUpdate(UltraGridCell cell)
+        /// <summary>
+        /// The add-row: a blank row added to the bound table, its first shown cell clicked. (The
+        /// DataGridView's own new-row is not used: under Mono it adds stray rows to a bound table.)
+        /// </summary>
+        private void AddRow()
         {
-            AfterCellUpdate?.Invoke(this, new CellEventArgs(cell));
+            DataTable table = base.DataSource as DataTable ?? (base.DataSource as DataView)?.Table;
+            DataGridViewColumn column = Columns.Cast<DataGridViewColumn>().Where(c => c.Visible).OrderBy(c => c.DisplayIndex).FirstOrDefault();
+            if (table == null || column == null) return;
+            addRow = table.NewRow();
+            table.Rows.Add(addRow);
+            DataGridViewRow row = base.Rows.Cast<DataGridViewRow>().FirstOrDefault(r => (r.DataBoundItem as DataRowView)?.Row == addRow);
+            if (row == null) return;
+            CurrentCell = row.Cells[column.Index];
+            OnCellClick(new DataGridViewCellEventArgs(column.Index, row.Index));
+        }
+
+        protected override void OnCellValueChanged(DataGridViewCellEventArgs e)
+        {
+            if (e.RowIndex >= 0 && (base.Rows[e.RowIndex].DataBoundItem as DataRowView)?.Row == addRow) addRow = null;
+            base.OnCellValueChanged(e);
+            if (e.RowIndex >= 0 && e.ColumnIndex >= 0)
+                AfterCellUpdate?.Invoke(this, new CellEventArgs(new UltraGridRow(this, base.Rows[e.RowIndex]).Cells[e.ColumnIndex]));
         }
 
         protected override void OnCellClick(DataGridViewCellEventArgs e)
         {
             base.OnCellClick(e);
             if (e.RowIndex < 0 || e.ColumnIndex < 0 || e.RowIndex >= base.Rows.Count) return;
-            ClickCell?.Invoke(this, new ClickCellEventArgs(new UltraGridRow(this, base.Rows[e.RowIndex]).Cells[e.ColumnIndex]));
-            if (e.RowIndex < base.Rows.Count && !ReadOnly && !Columns[e.ColumnIndex].ReadOnly && Column(e.ColumnIndex).ValueList is UltraCombo)
-                ShowValueList(e.RowIndex, e.ColumnIndex);
+            DataGridViewRow row = base.Rows[e.RowIndex];
+            ClickCell?.Invoke(this, new ClickCellEventArgs(new UltraGridRow(this, row).Cells[e.ColumnIndex]));
+            // The handler may have deleted the row.
+            if (base.Rows.Contains(row) && !ReadOnly && !Columns[e.ColumnIndex].ReadOnly && Column(e.ColumnIndex).ValueList is UltraCombo)
+                ShowValueList(row.Index, e.ColumnIndex);
         }
 
         protected override void OnCellBeginEdit(DataGridViewCellCancelEventArgs e)
@@ -222,12 +259,16 @@ namespace Infragistics.Win.UltraWinGrid
         /// <summary>Raises BeforeRowsDeleted, asks when DisplayPromptMsg stays set, deletes the bound rows and raises AfterRowsDeleted.</summary>
         internal bool DeleteRows(UltraGridRow[] rows, bool displayPrompt)
         {
-            rows = rows.Where(r => r.GridRow.Index >= 0 && !r.GridRow.IsNewRow).ToArray();
-            if (rows.Length == 0)
+            rows = rows.Where(r => r.GridRow.Index >= 0).ToArray();
+            if (rows.Length == 1 && addRow != null && (rows[0].GridRow.DataBoundItem as DataRowView)?.Row == addRow)
             {
-                CancelEdit();
-                return false;
+                // An add-row nothing was entered in yet is dropped without the delete events.
+                valueListEditor.Visible = false;
+                addRow.Delete();
+                addRow = null;
+                return true;
             }
+            if (rows.Length == 0) return false;
             BeforeRowsDeletedEventArgs e = new BeforeRowsDeletedEventArgs(rows, displayPrompt);
             BeforeRowsDeleted?.Invoke(this, e);
             if (e.Cancel) return false;
@@ -261,23 +302,13 @@ namespace Infragistics.Win.UltraWinGrid
             valueListEditor.DroppedDown = true;
         }
 
-        /// <summary>Writes the picked value into the cell; picked on the add-row, it first adds a row to the bound table.</summary>
+        /// <summary>Writes the picked value into the cell.</summary>
         private void CommitValueList()
         {
             UltraCombo.ListItem item = valueListEditor.SelectedItem as UltraCombo.ListItem;
             valueListEditor.Visible = false;
             if (item == null || editedRow >= base.Rows.Count) return;
-            DataGridViewRow row = base.Rows[editedRow];
-            if (row.IsNewRow)
-            {
-                DataTable table = base.DataSource as DataTable ?? (base.DataSource as DataView)?.Table;
-                if (table == null) return;
-                DataRow added = table.NewRow();
-                table.Rows.Add(added);
-                row = base.Rows.Cast<DataGridViewRow>().FirstOrDefault(r => (r.DataBoundItem as DataRowView)?.Row == added);
-                if (row == null) return;
-            }
-            new UltraGridRow(this, row).Cells[editedColumn].Value = item.Value;
+            new UltraGridRow(this, base.Rows[editedRow]).Cells[editedColumn].Value = item.Value;
         }
     }
 
@@ -292,7 +323,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         public int Count
         {
-            get { return grid.GridRows.Cast<DataGridViewRow>().Count(r => !r.IsNewRow); }
+            get { return grid.GridRows.Count; }
         }
 
         public UltraGridRow this[int index]
@@ -302,7 +333,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         public IEnumerator<UltraGridRow> GetEnumerator()
         {
-            return grid.GridRows.Cast<DataGridViewRow>().Where(r => !r.IsNewRow).Select(r => new UltraGridRow(grid, r)).ToList().GetEnumerator();
+            return grid.GridRows.Cast<DataGridViewRow>().Select(r => new UltraGridRow(grid, r)).ToList().GetEnumerator();
         }
 
         IEnumerator IEnumerable.GetEnumerator()
@@ -315,7 +346,7 @@ namespace Infragistics.Win.UltraWinGrid
     {
         internal Selected(UltraGrid grid)
         {
-            Rows = new SelectedRowsCollection(grid.SelectedRows.Cast<DataGridViewRow>().Where(r => !r.IsNewRow).OrderBy(r => r.Index).Select(r => new UltraGridRow(grid, r)));
+            Rows = new SelectedRowsCollection(grid.SelectedRows.Cast<DataGridViewRow>().OrderBy(r => r.Index).Select(r => new UltraGridRow(grid, r)));
         }
 
         public SelectedRowsCollection Rows { get; }
@@ -557,8 +588,8 @@ namespace Infragistics.Win.UltraWinGrid
 
     /// <summary>
     /// A drop-down list bound to its DataSource; Value is the selected row's ValueMember (the
-    /// typed text when it has no DataSource). Binding raises InitializeLayout; picking a row
-    /// raises RowSelected. As a column's ValueList it gives the display text of a value.
+    /// typed text when it has no DataSource). Binding raises InitializeLayout and picks no row;
+    /// picking a row raises RowSelected. As a column's ValueList it gives the display text of a value.
     /// </summary>
     public class UltraCombo : ComboBox, ISupportInitialize, IValueList
     {
@@ -566,6 +597,8 @@ namespace Infragistics.Win.UltraWinGrid
         {
             base.DropDownStyle = ComboBoxStyle.DropDown;
         }
+
+        private bool binding;
 
         public UIElementBorderStyle BorderStyle { get; set; }
         public CheckedListSettings CheckedListSettings { get; } = new CheckedListSettings();
@@ -587,7 +620,13 @@ namespace Infragistics.Win.UltraWinGrid
                 if (value == null && DataSource == null && Text.Length > 0) return Text;
                 return value;
             }
-            set { SelectedValue = value; }
+            set
+            {
+                SelectedValue = value;
+                // A value of another type (a long or a double for an int column) picks the row that reads the same.
+                if (SelectedIndex < 0 && value != null && DataSource != null)
+                    SelectedIndex = ListItems().Select(i => Convert.ToString(i.Value)).ToList().IndexOf(Convert.ToString(value));
+            }
         }
 
         public UltraGridRow SelectedRow
@@ -596,6 +635,19 @@ namespace Infragistics.Win.UltraWinGrid
             {
                 DataRowView row = SelectedItem as DataRowView;
                 return row == null ? null : new UltraGridRow(row);
+            }
+        }
+
+        /// <summary>Binds the list; as with the real combo, no row is picked until one is chosen or Value is set.</summary>
+        public new object DataSource
+        {
+            get { return base.DataSource; }
+            set
+            {
+                binding = true;
+                base.DataSource = value;
+                SelectedIndex = -1;
+                binding = false;
             }
         }
 
@@ -613,7 +665,7 @@ namespace Infragistics.Win.UltraWinGrid
         {
             base.OnSelectedIndexChanged(e);
             UltraGridRow row = SelectedRow;
-            if (row != null) RowSelected?.Invoke(this, new RowSelectedEventArgs(row));
+            if (row != null && !binding) RowSelected?.Invoke(this, new RowSelectedEventArgs(row));
         }
 
         private DataTable Table

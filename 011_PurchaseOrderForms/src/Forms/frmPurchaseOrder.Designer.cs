@@ -593,7 +593,7 @@ namespace PurchaseOrderForms.Forms
             this.ugbShipToInformation.Controls.Add(this.txtCustShipToPostal);
             this.ugbShipToInformation.Location = new System.Drawing.Point(8, 6);
             this.ugbShipToInformation.Name = "ugbShipToInformation";
-            this.ugbShipToInformation.Size = new System.Drawing.Size(400, 150);
+            this.ugbShipToInformation.Size = new System.Drawing.Size(400, 140);
             this.ugbShipToInformation.TabIndex = 0;
             this.ugbShipToInformation.Text = "Ship To";
             // 
@@ -676,7 +676,7 @@ namespace PurchaseOrderForms.Forms
             // 
             // Label4
             // 
-            this.Label4.Location = new System.Drawing.Point(420, 16);
+            this.Label4.Location = new System.Drawing.Point(16, 153);
             this.Label4.Name = "Label4";
             this.Label4.Size = new System.Drawing.Size(90, 20);
             this.Label4.Text = "Ship By";
@@ -685,7 +685,7 @@ namespace PurchaseOrderForms.Forms
             // 
             this.cboShipBy.DisplayMember = "Option_Name";
             this.cboShipBy.DropDownStyle = Infragistics.Win.UltraWinGrid.UltraComboStyle.DropDownList;
-            this.cboShipBy.Location = new System.Drawing.Point(512, 13);
+            this.cboShipBy.Location = new System.Drawing.Point(108, 150);
             this.cboShipBy.Name = "cboShipBy";
             this.cboShipBy.Size = new System.Drawing.Size(150, 23);
             this.cboShipBy.TabIndex = 1;
@@ -694,14 +694,14 @@ namespace PurchaseOrderForms.Forms
             // 
             // Label5
             // 
-            this.Label5.Location = new System.Drawing.Point(420, 45);
+            this.Label5.Location = new System.Drawing.Point(16, 182);
             this.Label5.Name = "Label5";
             this.Label5.Size = new System.Drawing.Size(90, 20);
             this.Label5.Text = "Shipping Cost";
             // 
             // txtShipCosts
             // 
-            this.txtShipCosts.Location = new System.Drawing.Point(512, 42);
+            this.txtShipCosts.Location = new System.Drawing.Point(108, 179);
             this.txtShipCosts.Name = "txtShipCosts";
             this.txtShipCosts.Size = new System.Drawing.Size(150, 23);
             this.txtShipCosts.TabIndex = 2;
@@ -709,14 +709,14 @@ namespace PurchaseOrderForms.Forms
             // 
             // Label3
             // 
-            this.Label3.Location = new System.Drawing.Point(420, 74);
+            this.Label3.Location = new System.Drawing.Point(16, 211);
             this.Label3.Name = "Label3";
             this.Label3.Size = new System.Drawing.Size(90, 20);
             this.Label3.Text = "Ship Other";
             // 
             // txtShipOther
             // 
-            this.txtShipOther.Location = new System.Drawing.Point(512, 71);
+            this.txtShipOther.Location = new System.Drawing.Point(108, 208);
             this.txtShipOther.Name = "txtShipOther";
             this.txtShipOther.Size = new System.Drawing.Size(150, 23);
             this.txtShipOther.TabIndex = 3;

@@ -3,7 +3,9 @@
 // InitializeLayout; the band's columns hide, caption, size and lock the grid's columns, and a
 // column with a ValueList (a combo) shows the combo's display text and is picked from a drop-down.
 // Rows and cells read and write the bound rows; cell changes, clicks and row deletes raise the
-// grid's events. The remaining layout and override settings style only and are plain values.
+// grid's events, and an add-row prompt adds a row where AllowAddNew asks for one. The exporter
+// writes a grid as tab-separated text. The remaining layout and override settings style only and
+// are plain values.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -424,15 +426,7 @@ namespace Infragistics.Win.UltraWinGrid
         public object Value
         {
             get { return Row.ListRow != null ? Row.ListRow[index] : Row.GridRow.Cells[index].Value; }
-            set
-            {
-                if (Row.ListRow != null)
-                {
-                    Row.ListRow[index] = value;
-                    return;
-                }
-                Row.GridRow.Cells[index].Value = value;
-            }
+            set { Row.GridRow.Cells[index].Value = value; }
         }
 
         public string Text
@@ -450,11 +444,6 @@ namespace Infragistics.Win.UltraWinGrid
     public class BandsCollection
     {
         private readonly List<UltraGridBand> bands = new List<UltraGridBand>();
-
-        public int Count
-        {
-            get { return bands.Count; }
-        }
 
         public UltraGridBand this[int index]
         {

@@ -1,6 +1,6 @@
 // Stand-in for Infragistics.Win and Infragistics.Win.Misc: appearances (styling only, kept as
-// plain values), the shared enums, the value-list interface, and the button, group box and tiles on their
-// System.Windows.Forms counterparts.
+// plain values), the shared enums, the value-list interface, and the button, group box and tiles
+// on their System.Windows.Forms counterparts.
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;

@@ -147,6 +147,8 @@ Public Class frmUpdateDatabase
             ' database with user data is never overwritten here.
             File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXE.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXE.vdb3")
         End If
+        ' The print and report parts write their data files into EvraTix\Data.
+        Directory.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\Data")
         ' The clean copy is overwritten on every run, since the overwrite flag is True.
         File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXEClean.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXEClean.vdb4", True)
     End Sub

@@ -31,6 +31,7 @@ Public Class UpdateDatabaseTests
         cData.UpdateDataVistaDB()
         Assert.Equal("", cData.ErrorReturn)
 
+        If Directory.Exists(Path.Combine(EvraTix, "Data")) Then Directory.Delete(Path.Combine(EvraTix, "Data"), True)
         Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "InvExpDatabaseUpgrade.exe") & """") With {.UseShellExecute = False})
         ' "Update Complete" waits for its OK; Return answers it once it shows.
         For i As Integer = 1 To 120
@@ -38,6 +39,7 @@ Public Class UpdateDatabaseTests
             Process.Start(New ProcessStartInfo("xdotool", "key Return") With {.UseShellExecute = False}).WaitForExit()
         Next
         Assert.True(p.HasExited)
+        Assert.True(Directory.Exists(Path.Combine(EvraTix, "Data")))
 
         Assert.Equal(Column(Query(sClean, "Select Name from [database schema] Where TypeID = 14"), "Name"), Column(Query(sConn, "Select Name from [database schema] Where TypeID = 14"), "Name"))
         Assert.Equal(Column(Query(sClean, "Select * from tblTemplates"), "Template_Name"), Column(Query(sConn, "Select * from tblTemplates"), "Template_Name"))

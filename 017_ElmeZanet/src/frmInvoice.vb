@@ -292,4 +292,11 @@ Partial Public Class frmInvoice
     ''' <remarks></remarks>
     Private _reportingService As Library.Services.ReportingService
 #End Region
+
+    Private Sub btnEmailInvoice_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEmailInvoice.ItemClick
+        Dim fEmail As New frmEmailInvoice
+        fEmail.EMailTo = txtCustomer_Email.Text
+        fEmail.SetProperties(txtCustConName.Text, dtDateDue.Text, lblBalance.Text, txtInvoiceNumber.Text)
+        fEmail.Show()
+    End Sub
 End Class

@@ -186,4 +186,11 @@ Partial Public Class frmQuote
     Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents bwPricingLevel As System.ComponentModel.BackgroundWorker
+
+    Private Sub btnEmailQuote_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnEmailQuote.ItemClick
+        Dim fEmail As New frmEmailQuote
+        fEmail.EMailTo = txtCustomer_Email.Text
+        fEmail.SetProperties(txtCustConName.Text, dtValidUntil.Text, lblBalance.Text, txtQuoteNumber.Text)
+        fEmail.Show()
+    End Sub
 End Class

@@ -188,22 +188,6 @@ Public Class ElmeZanetTests
         Return cData.DataOut
     End Function
 
-    ''' <summary>
-    ''' Clicks the first button the ribbon shows for the item with this caption.
-    ''' </summary>
-    Private Shared Sub ClickRibbon(ByVal f As Form, ByVal sCaption As String)
-        Dim buttons As New List(Of Button)
-        Dim find As Action(Of Control) = Sub(c)
-                                             If TypeOf c Is Button AndAlso c.Text = sCaption Then buttons.Add(CType(c, Button))
-                                             For Each child As Control In c.Controls
-                                                 find(child)
-                                             Next
-                                         End Sub
-        find(f)
-        buttons.First().PerformClick()
-        Application.DoEvents()
-    End Sub
-
     Private Shared Sub CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object)
         target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
     End Sub

@@ -38,18 +38,6 @@ Public Class PurchaseOrderRibbonTests
         Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
     End Sub
 
-    ''' <summary>Clicks the ribbon button with this caption, its page brought up first.</summary>
-    Private Shared Sub ClickRibbon(ByVal f As Form, ByVal caption As String)
-        Dim button As Button = All(f).OfType(Of Button)().First(Function(b) b.Text = caption)
-        Dim page As TabPage = CType(button.Parent.Parent, TabPage)
-        CType(page.Parent, TabControl).SelectedTab = page
-        button.PerformClick()
-    End Sub
-
-    Private Shared Function All(ByVal root As Control) As IEnumerable(Of Control)
-        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
-    End Function
-
     Private Shared Function Field(ByVal owner As Object, ByVal name As String) As Object
         Return owner.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(owner)
     End Function

@@ -1,3 +1,5 @@
+Imports System.Windows.Forms
+
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -23,5 +25,18 @@ Public Module TestDb
         IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PCInvXE.vdb3"), file)
         Call New GarnoNex.csGlobal().SetLocation(file)
         Return file
+    End Function
+
+    ''' <summary>Clicks the ribbon button with this caption, its page brought up first.</summary>
+    Public Sub ClickRibbon(ByVal f As Form, ByVal caption As String)
+        Dim button As Button = All(f).OfType(Of Button)().First(Function(b) b.Text = caption)
+        Dim page As TabPage = CType(button.Parent.Parent, TabPage)
+        CType(page.Parent, TabControl).SelectedTab = page
+        button.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Public Function All(ByVal root As Control) As IEnumerable(Of Control)
+        Return root.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
     End Function
 End Module

@@ -158,6 +158,8 @@ namespace LibraryTests
         public void CustomersInvoicesTheDropDownAndAnInvoicesItemsAreListed()
         {
             TestDb.Fresh();
+            TestDb.Run("INSERT INTO tblCustomers (Customer_Number, Customer_Name, Customer_Status) VALUES ('C1', 'Zeta', 'Active') " +
+                       "INSERT INTO tblCustomers (Customer_Number, Customer_Name, Customer_Status) VALUES ('C2', 'Old', 'InActive')");
             AddInvoice("1001", 1, "Paid");
             AddInvoice("1002", 2, "Pending");
             AddInvoice("1003", 1, "Pending");
@@ -170,7 +172,8 @@ namespace LibraryTests
             customer.SelectAllCustomerInvoicesDrop();
             Assert.Equal("", customer.ErrorReturn);
             Assert.Equal(new object[] { 3, 1 }, customer.CustInvOut.Rows.Cast<DataRow>().Select(r => r["Invoice_ID"]).ToArray());
-            Assert.Equal(3, customer.CustInvDropOut.Rows.Count);
+            // The customer drop-down binds Customer and Customer_ID: the active customers.
+            Assert.Equal(new object[] { 1, "Zeta" }, customer.CustInvDropOut.Select().SelectMany(r => new[] { r["Customer_ID"], r["Customer"] }).ToArray());
 
             var lists = new csInvLists { Invoice_ID = 3 };
             lists.SelectInvItems();

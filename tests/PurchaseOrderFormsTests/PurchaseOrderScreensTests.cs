@@ -322,6 +322,8 @@ INSERT INTO tblProducts (Status, Product_Number, Product_Name, Cost) VALUES ('Ac
         public void PurchaseOrderIsDeletedFromTheList()
         {
             SavedPO();
+            TestDb.Run("INSERT INTO tblPOItemsReceived (PO_ID) VALUES (1) INSERT INTO tblPOItemsReturned (PO_ID) VALUES (1) " +
+                       "INSERT INTO tblPOItemsUnstock (PO_ID) VALUES (1) INSERT INTO tblPOPayments (PO_ID) VALUES (1)");
             AddPO("1001", 2, "Bolt Works");
             UltraGrid list = List();
             Select(list, list.Rows.ToList().FindIndex(r => r.Cells[1].Text == "1000"));
@@ -329,6 +331,13 @@ INSERT INTO tblProducts (Status, Product_Number, Product_Name, Cost) VALUES ('Ac
             Click(search, "Delete PO");
             Assert.Equal("1001", Assert.Single(list.Rows).Cells[1].Text);
             Assert.Equal("", Read(1).PO_Number);
+            // Its lines and payments go with it.
+            foreach (string table in new[] { "tblPOItemsOrdered", "tblPOItemsReceived", "tblPOItemsReturned", "tblPOItemsUnstock", "tblPOPayments" })
+            {
+                var rows = new PCData.csData { ConnVistaDB = new GarnoNex.csGlobal().Conn, SQL = "Select * From " + table + " Where PO_ID = 1" };
+                rows.FillDataTableVistaDB();
+                Assert.Empty(rows.DataOut.Rows);
+            }
         }
 
         [Fact]

@@ -36,10 +36,10 @@ Public Class EmailTests
             End Using
 
             Dim sMail As String = server.Mails().Single()
-            Assert.Contains("From: ""My Company"" <billing@company.test>", sMail)
+            Assert.Contains("From: ""My Company"" <sender@example.com>", sMail)
             Assert.Contains("Reply-To: me@company.test", sMail)
             Assert.Contains("To: ann@customer.test", sMail)
-            Assert.Contains("Cc: billing@company.test", sMail)
+            Assert.Contains("Cc: sender@example.com", sMail)
             Assert.Contains("Subject: Invoice 1001", sMail)
             Assert.Contains("text/html", sMail)
             Assert.Contains("Dear Ann Lee, invoice 1001", sMail)
@@ -76,8 +76,8 @@ Public Class EmailTests
 
             Assert.Single(shown)
             Dim sMail As String = server.Mails().Single()
-            Assert.Contains("From: ""My Company"" <billing@company.test>", sMail)
-            Assert.Contains("Reply-To: billing@company.test", sMail)
+            Assert.Contains("From: ""My Company"" <sender@example.com>", sMail)
+            Assert.Contains("Reply-To: sender@example.com", sMail)
             Assert.Contains("X-RcptTo: bob@customer.test" & vbLf, sMail)
             Assert.Contains("Subject: Quote", sMail)
             Assert.Contains("Dear Bob Ray, quote 7", sMail)
@@ -110,7 +110,6 @@ Public Class EmailTests
         cSettings.Email_CC_Myself = bCustomServer
         cSettings.Invoice_Email_Server = "127.0.0.1"
         cSettings.Invoice_Email_Port = iPort
-        cSettings.Invoice_Email_From = "billing@company.test"
         cSettings.Invoice_Email_Body = sInvoiceBody
         cSettings.Quote_Email_Body = "Dear {Customer_Name}, quote {Quote_Number}."
         cSettings.UpdateSettings()

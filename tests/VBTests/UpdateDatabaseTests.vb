@@ -31,7 +31,8 @@ Public Class UpdateDatabaseTests
         cData.UpdateDataVistaDB()
         Assert.Equal("", cData.ErrorReturn)
 
-        If Directory.Exists(Path.Combine(EvraTix, "Data")) Then Directory.Delete(Path.Combine(EvraTix, "Data"), True)
+        ' The setup program makes EvraTix\Data; one the tests made goes first.
+        If Directory.Exists(Path.Combine(EvraTix, "Data")) AndAlso Not Before.Contains(Path.Combine(EvraTix, "Data")) Then Directory.Delete(Path.Combine(EvraTix, "Data"), True)
         Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "InvExpDatabaseUpgrade.exe") & """") With {.UseShellExecute = False})
         ' "Update Complete" waits for its OK; Return answers it once it shows.
         For i As Integer = 1 To 120

@@ -262,7 +262,9 @@ Public Class frmUpdateDatabase
         CheckFolders()
         ' The copied database is still a version 3 file; it is turned into the .vdb4 file that
         ' every query below opens.
-        Dim cData As New csData With {.ConnVistaDB = New csGlobal().Conn}
+        Dim cGlobals As New csGlobal
+        Dim cData As New csData
+        cData.ConnVistaDB = cGlobals.Conn.ToString
         cData.VerifyFileName3to4()
         VerifyVersion()
     End Sub

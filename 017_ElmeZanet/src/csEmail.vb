@@ -19,9 +19,6 @@ Public Class csEmail
 
     Private oMessage As New System.Net.Mail.MailMessage
 
-    Public Sub New()
-    End Sub
-
     ''' <summary>
     ''' The server the settings hold by default (a new database: 127.0.0.1, port 25), without a
     ''' login or SSL, and the settings' sender.

@@ -7,12 +7,7 @@ Partial Public Class frmMain
     ''' control is made on the first click: the payment terms handed on and its lists loaded.
     ''' </summary>
     Private Sub btnPOList_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPOList.ItemClick
-        If fmComp Is Nothing OrElse fmComp.IsDisposed Then
-            fmComp = New frmCompany
-            fmComp.fMain = Me
-            fmComp.MdiParent = Me
-            fmComp.WindowState = FormWindowState.Maximized
-        End If
+        OpenCompany()
         If fmComp.ucPurchaseOrder Is Nothing Then
             Dim cPayTerms As New csPaymentTerms
             cPayTerms.SelectPaymentTermsAllDrop()
@@ -24,6 +19,19 @@ Partial Public Class frmMain
         End If
         fmComp.ucPurchaseOrder.BringToFront()
         fmComp.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Makes frmCompany inside this window, the one the purchase-order list and the dash board are
+    ''' shown in, unless it is open already.
+    ''' </summary>
+    Private Sub OpenCompany()
+        If fmComp Is Nothing OrElse fmComp.IsDisposed Then
+            fmComp = New frmCompany
+            fmComp.fMain = Me
+            fmComp.MdiParent = Me
+            fmComp.WindowState = FormWindowState.Maximized
+        End If
     End Sub
 
     ''' <summary>

@@ -36,19 +36,26 @@ Partial Public Class frmMain
 #End Region
 
 #Region " Ribbon Methods "
+    ''' <summary>
+    ''' Shows the dash board in frmCompany's dashboard panel, made on the first click.
+    ''' </summary>
     Private Sub btnDashBoard_ItemClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles btnDashBoard.ItemClick
-        Dim fmDashBoard As New Form
-        Dim ucCalendar As New ucInvoiceCalendar
-        Dim ucTotals As New ucCategoryTotals
+        OpenCompany()
+        If fmComp.pnDashFill Is Nothing Then
+            Dim ucCalendar As New ucInvoiceCalendar
+            Dim ucTotals As New ucCategoryTotals
 
-        ' The calendar fills what the category totals leave free on the left.
-        ucCalendar.Dock = DockStyle.Fill
-        ucTotals.Dock = DockStyle.Left
-        fmDashBoard.Text = btnDashBoard.Caption
-        fmDashBoard.Controls.Add(ucCalendar)
-        fmDashBoard.Controls.Add(ucTotals)
-        ShowChild(fmDashBoard)
-        fmDashBoard.WindowState = FormWindowState.Maximized
+            ' The calendar fills what the category totals leave free on the left.
+            ucCalendar.Dock = DockStyle.Fill
+            ucTotals.Dock = DockStyle.Left
+            fmComp.pnDashFill = New Panel
+            fmComp.pnDashFill.Dock = DockStyle.Fill
+            fmComp.pnDashFill.Controls.Add(ucCalendar)
+            fmComp.pnDashFill.Controls.Add(ucTotals)
+            fmComp.Controls.Add(fmComp.pnDashFill)
+        End If
+        fmComp.pnDashFill.BringToFront()
+        fmComp.Show()
     End Sub
 
     Private Sub btnInvoiceAdd_ItemClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles btnInvoiceAdd.ItemClick
@@ -129,7 +136,8 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Each row of the tab-delimited file becomes a product, or updates the product with its
-    ''' ProductNumber; columns the import does not know are passed over.
+    ''' ProductNumber; columns the import does not know are passed over, and a value that fails
+    ''' its column's check gets the column's default.
     ''' </summary>
     Private Sub ImportProductsFile(ByVal sFile As String)
         Dim cImport As New ImportProducts.csImportProducts
@@ -138,7 +146,10 @@ Partial Public Class frmMain
             cImport.SetProduct()
             For Each dc As DataColumn In cImport.Products.Columns
                 If cImport.isValidColumn(dc.ColumnName) Then
-                    cImport.SetField(dc.ColumnName, dr(dc).ToString)
+                    Dim sValue As String = dr(dc).ToString
+                    ' A value that fails its column's check takes the column's default.
+                    If Not cImport.isValidValue(dc.ColumnName, sValue) Then sValue = cImport.getDefaultValue(dc.ColumnName)
+                    cImport.SetField(dc.ColumnName, sValue)
                 End If
             Next
             cImport.FinalizeProduct()

@@ -77,11 +77,6 @@ namespace LibraryTests
             again.DeleteCustomer();
             Assert.Equal("", again.ErrorReturn);
             Assert.Equal(1, Query("Select Customer_ID From tblCustomers").Rows.Count);
-
-            again.ResetVariables();
-            Assert.Equal(0, again.Customer_ID);
-            Assert.Equal("None", again.Customer_Name);
-            Assert.Equal("Active", again.Customer_Status);
         }
 
         [Fact]

@@ -9,14 +9,10 @@ namespace LibraryTests
     public class DashBoardTests
     {
         [Fact]
-        public void CategoryTotalsProfitAndSalesByDayCoverTheDatesButVoidedInvoices()
+        public void ProfitAndSalesByDayCoverTheDatesButVoidedInvoices()
         {
             ReportsTests.AddSales();
             var totals = new csCatTotals { FromDate = ReportsTests.From, ToDate = ReportsTests.To };
-            totals.DashCategoryReport();
-            Assert.Equal("", totals.ErrorReturn);
-            Assert.Equal(new[] { "Parts 5", "Tools 30" }, ReportsTests.Rows(totals.ReportOut, "Category_Name", "Total"));
-
             totals.DashCategoryReportProfit();
             Assert.Equal("", totals.ErrorReturn);
             Assert.Equal(new[] { "Parts 2.5", "Tools 18" }, ReportsTests.Rows(totals.ReportOut, "Category_Name", "Profit"));

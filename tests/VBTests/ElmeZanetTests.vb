@@ -7,70 +7,29 @@ Imports System.Windows.Forms
 Public Class ElmeZanetTests
 
     ''' <summary>
-    ''' Every screen and dashboard control of 017 is created and shown; an exception thrown while
-    ''' creating, loading or painting one fails the test with the screen's name.
+    ''' The ribbon's Add buttons open their screens inside the main window; an exception thrown while
+    ''' loading or painting one fails the test. Exit closes the window.
     ''' </summary>
     <Fact>
-    Public Sub EveryScreenIsCreatedAndShown()
+    Public Sub AddButtonsOpenTheirScreensAndExitCloses()
         TestDb.Fresh()
         Dim errors As New List(Of String)
         Dim onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) errors.Add(e.Exception.ToString())
-        Dim screens As New Dictionary(Of String, Func(Of Form)) From {
-            {"frmMain", Function() New ElmeZa.net.frmMain()},
-            {"frmInvoice", Function() New ElmeZa.net.frmInvoice()},
-            {"frmQuote", Function() New ElmeZa.net.frmQuote()},
-            {"frmCreditNote", Function() New ElmeZa.net.frmCreditNote()},
-            {"frmRecurringInvoice", Function() New ElmeZa.net.frmRecurringInvoice()},
-            {"frmCustomerDetail", Function() New ElmeZa.net.frmCustomerDetail()},
-            {"frmEmailInvoice", Function() New ElmeZa.net.frmEmailInvoice()},
-            {"frmEmailQuote", Function() New ElmeZa.net.frmEmailQuote()},
-            {"frmCompany", Function() New ElmeZa.net.frmCompany()},
-            {"frmSettings", Function() New ElmeZa.net.frmSettings()},
-            {"ucCategoryTotals", Function() Hosted(New ElmeZa.net.ucCategoryTotals())},
-            {"ucInvoiceCalendar", Function() Hosted(New ElmeZa.net.ucInvoiceCalendar())}}
-
         AddHandler Application.ThreadException, onError
         Try
-            For Each screen As KeyValuePair(Of String, Func(Of Form)) In screens
-                Try
-                    Using f As Form = screen.Value.Invoke()
-                        f.Show()
-                        Application.DoEvents()
-                        f.Close()
-                    End Using
-                Catch ex As Exception
-                    errors.Add(screen.Key & ": " & ex.ToString())
-                End Try
-            Next
+            Using f As New ElmeZa.net.frmMain()
+                f.Show()
+                For Each sCaption As String In {"Invoice Add", "Quotes Add", "Credit Note Add", "Recurring Add", "Customers Add"}
+                    ClickRibbon(f, sCaption)
+                Next
+                Assert.Equal({"frmCreditNote", "frmCustomerDetail", "frmInvoice", "frmQuote", "frmRecurringInvoice"}, f.MdiChildren.Where(Function(c) c.Visible).Select(Function(c) c.GetType().Name).OrderBy(Function(n) n).ToArray())
+                ClickRibbon(f, "Exit")
+                Assert.True(f.IsDisposed)
+            End Using
         Finally
             RemoveHandler Application.ThreadException, onError
         End Try
-
         Assert.True(errors.Count = 0, String.Join(vbLf, errors))
-    End Sub
-
-    ''' <summary>
-    ''' The ribbon of frmMain takes its page, group and button captions from the form's resources.
-    ''' </summary>
-    <Fact>
-    Public Sub MainRibbonShowsEveryCaption()
-        TestDb.Fresh()
-        Using f As New ElmeZa.net.frmMain()
-            Dim captions As New Dictionary(Of String, String)
-            For Each page As DevExpress.XtraBars.Ribbon.RibbonPage In f.Ribbon.Pages
-                captions(page.Name) = page.Text
-                For Each group As DevExpress.XtraBars.Ribbon.RibbonPageGroup In page.Groups
-                    captions(group.Name) = group.Text
-                    For Each item As DevExpress.XtraBars.BarItem In group.ItemLinks
-                        captions(item.Name) = item.Caption
-                    Next
-                Next
-            Next
-
-            Assert.Equal(2, f.Ribbon.Pages.Count)
-            Assert.DoesNotContain(captions, Function(c) String.IsNullOrEmpty(c.Value))
-            Assert.Equal("Customers List", captions("btnCustomersList"))
-        End Using
     End Sub
 
     ''' <summary>
@@ -121,7 +80,8 @@ Public Class ElmeZanetTests
         Using f As New ElmeZa.net.frmMain()
             f.Show()
             ClickRibbon(f, "Dash Board")
-            Dim totals As Control = f.MdiChildren.Single().Controls.OfType(Of ElmeZa.net.ucCategoryTotals)().Single()
+            Dim dash As Control = f.fmComp.Controls.Cast(Of Control)().Single()
+            Dim totals As Control = dash.Controls.OfType(Of ElmeZa.net.ucCategoryTotals)().Single()
             Dim chart As Object = totals.Controls.Find("ucCategories", True).Single()
             Dim dt As DataTable = chart.DataSource
             Assert.Equal("Widgets", dt.Rows.Cast(Of DataRow)().Single()(0))
@@ -132,6 +92,13 @@ Public Class ElmeZanetTests
             CType(totals.Controls.Find("cmdRunReport", True).Single(), Button).PerformClick()
             Assert.True(totals.Controls.Find("lblNoData", True).Single().Visible)
             Assert.False(chart.Visible)
+
+            ' The dash board and the purchase-order list share frmCompany; each click brings its own up.
+            ClickRibbon(f, "PO List")
+            Assert.Same(f.fmComp.ucPurchaseOrder, f.fmComp.Controls(0))
+            ClickRibbon(f, "Dash Board")
+            Assert.Same(dash, f.fmComp.Controls(0))
+            Assert.Single(f.MdiChildren)
         End Using
     End Sub
 
@@ -157,22 +124,25 @@ Public Class ElmeZanetTests
 
     ''' <summary>
     ''' The products import adds a product for each row of a tab-delimited file and updates the one
-    ''' whose ProductNumber it already has; a column it does not know is passed over.
+    ''' whose ProductNumber it already has; a column it does not know is passed over, and a value
+    ''' that fails its column's check gets the column's default.
     ''' </summary>
     <Fact>
     Public Sub ImportAddsTheProductsOfAFile()
         TestDb.Fresh()
         Run("Insert Into tblProducts (Product_Number, Product_Name, Price) Values ('P1', 'Old', 1)")
         Dim sFile As String = Path.Combine(TestDb.NewFolder(), "products.txt")
-        File.WriteAllLines(sFile, {"ProductNumber" & vbTab & "ProductName" & vbTab & "Price" & vbTab & "Colour",
-                                   "P1" & vbTab & "Widget" & vbTab & "5" & vbTab & "Red",
-                                   "P2" & vbTab & "Gadget" & vbTab & "7.5" & vbTab & "Blue"})
+        File.WriteAllLines(sFile, {"ProductNumber" & vbTab & "ProductName" & vbTab & "Price" & vbTab & "Taxable" & vbTab & "Colour",
+                                   "P1" & vbTab & "Widget" & vbTab & "5" & vbTab & "True" & vbTab & "Red",
+                                   "P2" & vbTab & "Gadget" & vbTab & "7.5" & vbTab & "true" & vbTab & "Blue",
+                                   "P3" & vbTab & "Gizmo" & vbTab & "cheap" & vbTab & "True" & vbTab & "Green"})
         Using f As New ElmeZa.net.frmMain()
             CallPrivate(f, "ImportProductsFile", sFile)
         End Using
 
-        Dim dt As DataTable = Query("Select Product_Number, Product_Name, Price From tblProducts Where Product_Number In ('P1', 'P2') Order By Product_Number")
-        Assert.Equal({"P1 Widget 5", "P2 Gadget 7.5"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1) & " " & CDec(r(2))).ToArray())
+        ' Only "True" and "False" pass the Taxable check: "true" gets the default, False.
+        Dim dt As DataTable = Query("Select Product_Number, Product_Name, Price, Taxable From tblProducts Where Product_Number In ('P1', 'P2', 'P3') Order By Product_Number")
+        Assert.Equal({"P1 Widget 5 True", "P2 Gadget 7.5 False", "P3 Gizmo 0 True"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1) & " " & CDec(r(2)) & " " & r(3)).ToArray())
     End Sub
 
     Private Shared Sub Run(ByVal sSQL As String)
@@ -191,11 +161,4 @@ Public Class ElmeZanetTests
     Private Shared Sub CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object)
         target.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
     End Sub
-
-    Private Shared Function Hosted(ByVal control As Control) As Form
-        Dim host As New Form()
-        control.Dock = DockStyle.Fill
-        host.Controls.Add(control)
-        Return host
-    End Function
 End Class

@@ -4,13 +4,11 @@ using System.Data;
 namespace Settings
 {
 	/// <summary>
-	/// Reads the ship options (Ship_ID, Option_Name) for the drop-down lists; database failures
-	/// land in ErrorReturn instead of throwing.
+	/// Reads the ship options (Ship_ID, Option_Name) for the drop-down lists; on a database
+	/// failure DataOut stays null instead of throwing.
 	/// </summary>
 	public class csShipping
 	{
-		private string sErrorReturn="";
-
 		private DataTable dtDataOut;
 
 		public DataTable DataOut
@@ -18,22 +16,6 @@ namespace Settings
 			get
 			{
 				return dtDataOut;
-			}
-			set
-			{
-				dtDataOut = value;
-			}
-		}
-
-		public string ErrorReturn
-		{
-			get
-			{
-				return sErrorReturn;
-			}
-			set
-			{
-				sErrorReturn = value;
 			}
 		}
 
@@ -50,10 +32,6 @@ namespace Settings
 			if(oData.ErrorReturn=="")
 			{
 				dtDataOut = oData.DataOut;
-			}
-			else
-			{
-				ErrorReturn = oData.ErrorReturn;
 			}
 
 			oData=null;

@@ -1,7 +1,7 @@
 // Stand-in for DevExpress.XtraBars.Ribbon: the ribbon window, the ribbon and its status bar, on
 // System.Windows.Forms. The ribbon is a tab control: one tab for each page, on it one group box
 // for each group, in each box one button for each item link, with the item's caption, small
-// picture and tool tip. A click raises the item's ItemClick and the ribbon's ItemClick.
+// picture and tool tip. A click raises the item's ItemClick.
 using System;
 using System.Collections.Generic;
 using System.Collections.ObjectModel;
@@ -53,20 +53,12 @@ namespace DevExpress.XtraBars.Ribbon
 
         public RibbonPage SelectedPage
         {
-            get { return selectedPage; }
             set
             {
                 selectedPage = value;
                 foreach (TabPage tab in tabs.TabPages)
                     if (tab.Tag == value) tabs.SelectedTab = tab;
             }
-        }
-
-        public event ItemClickEventHandler ItemClick;
-
-        internal void OnItemClick(ItemClickEventArgs e)
-        {
-            ItemClick?.Invoke(this, e);
         }
 
         public void BeginInit()
@@ -137,7 +129,7 @@ namespace DevExpress.XtraBars.Ribbon
                 int imageWidth = button.Image == null ? 0 : button.Image.Width + 4;
                 button.Size = new Size(TextRenderer.MeasureText(button.Text, button.Font).Width + imageWidth + 8, ButtonHeight);
                 button.Location = new Point(x, y);
-                button.Click += (s, e) => item.OnItemClick(this);
+                button.Click += (s, e) => item.OnItemClick();
                 if (item.SuperTip != null) toolTip.SetToolTip(button, item.SuperTip.ToString());
                 box.Controls.Add(button);
                 column = Math.Max(column, button.Width);

@@ -15,12 +15,6 @@ namespace DevExpress.XtraBars
 
     public class ItemClickEventArgs : EventArgs
     {
-        public ItemClickEventArgs(BarItem item)
-        {
-            Item = item;
-        }
-
-        public BarItem Item { get; }
     }
 
     public class BarItem : Component
@@ -51,11 +45,9 @@ namespace DevExpress.XtraBars
         /// <summary>Raised when the caption or visibility changes, so that shown links follow.</summary>
         internal event EventHandler Changed;
 
-        internal void OnItemClick(Ribbon.RibbonControl ribbon)
+        internal void OnItemClick()
         {
-            ItemClickEventArgs e = new ItemClickEventArgs(this);
-            ItemClick?.Invoke(this, e);
-            ribbon?.OnItemClick(e);
+            ItemClick?.Invoke(this, new ItemClickEventArgs());
         }
     }
 

@@ -139,19 +139,16 @@ namespace Infragistics.UltraChart.Resources.Appearance
 
         public Font Font
         {
-            get { return Label.Font; }
             set { Label.Font = value; }
         }
 
         public StringAlignment HorizontalAlign
         {
-            get { return Label.TextAlign == ContentAlignment.MiddleCenter ? StringAlignment.Center : Label.TextAlign == ContentAlignment.MiddleRight ? StringAlignment.Far : StringAlignment.Near; }
             set { Label.TextAlign = value == StringAlignment.Center ? ContentAlignment.MiddleCenter : value == StringAlignment.Far ? ContentAlignment.MiddleRight : ContentAlignment.MiddleLeft; }
         }
 
         public string Text
         {
-            get { return Label.Text; }
             set { Label.Text = value; }
         }
     }

@@ -28,7 +28,6 @@ namespace Infragistics.Win.UltraWinEditors
 
         public new UIElementBorderStyle BorderStyle
         {
-            get { return base.BorderStyle == System.Windows.Forms.BorderStyle.None ? UIElementBorderStyle.None : UIElementBorderStyle.Solid; }
             set { base.BorderStyle = value == UIElementBorderStyle.None ? System.Windows.Forms.BorderStyle.None : System.Windows.Forms.BorderStyle.FixedSingle; }
         }
 

@@ -461,7 +461,6 @@ namespace Infragistics.Win.UltraWinGrid
     public class UltraGridBand
     {
         private readonly UltraGrid grid;
-        private bool colHeadersVisible = true;
 
         internal UltraGridBand(UltraGrid grid)
         {
@@ -478,12 +477,7 @@ namespace Infragistics.Win.UltraWinGrid
 
         public bool ColHeadersVisible
         {
-            get { return grid != null ? grid.ColumnHeadersVisible : colHeadersVisible; }
-            set
-            {
-                colHeadersVisible = value;
-                if (grid != null) grid.ColumnHeadersVisible = value;
-            }
+            set { if (grid != null) grid.ColumnHeadersVisible = value; }
         }
     }
 
@@ -515,9 +509,6 @@ namespace Infragistics.Win.UltraWinGrid
     {
         internal readonly DataGridViewColumn GridColumn;
         internal readonly string Key;
-        private bool hidden;
-        private int width;
-        private ColumnStyle style;
 
         internal UltraGridColumn(DataGridViewColumn gridColumn, string key)
         {
@@ -539,39 +530,23 @@ namespace Infragistics.Win.UltraWinGrid
 
         public bool Hidden
         {
-            get { return GridColumn != null ? !GridColumn.Visible : hidden; }
-            set
-            {
-                hidden = value;
-                if (GridColumn != null) GridColumn.Visible = !value;
-            }
+            set { if (GridColumn != null) GridColumn.Visible = !value; }
         }
 
         public int Width
         {
-            get { return GridColumn != null ? GridColumn.Width : width; }
-            set
-            {
-                width = value;
-                if (GridColumn != null) GridColumn.Width = value;
-            }
+            set { if (GridColumn != null) GridColumn.Width = value; }
         }
 
         public Activation CellActivation
         {
-            get { return GridColumn != null && GridColumn.ReadOnly ? Activation.NoEdit : Activation.AllowEdit; }
             set { if (GridColumn != null) GridColumn.ReadOnly = value == Activation.NoEdit; }
         }
 
         /// <summary>Currency shows two decimals; the other styles edit as text or through the value list.</summary>
         public ColumnStyle Style
         {
-            get { return style; }
-            set
-            {
-                style = value;
-                if (GridColumn != null && value == ColumnStyle.Currency) GridColumn.DefaultCellStyle.Format = "N2";
-            }
+            set { if (GridColumn != null && value == ColumnStyle.Currency) GridColumn.DefaultCellStyle.Format = "N2"; }
         }
     }
 
@@ -597,7 +572,6 @@ namespace Infragistics.Win.UltraWinGrid
 
         public new UltraComboStyle DropDownStyle
         {
-            get { return base.DropDownStyle == ComboBoxStyle.DropDownList ? UltraComboStyle.DropDownList : UltraComboStyle.DropDown; }
             set { base.DropDownStyle = value == UltraComboStyle.DropDownList ? ComboBoxStyle.DropDownList : ComboBoxStyle.DropDown; }
         }
 
@@ -773,10 +747,6 @@ namespace Infragistics.Win.UltraWinGrid.ExcelExport
     /// <summary>Exports a grid as a tab-separated sheet: the visible columns' captions, then each row's cell text.</summary>
     public class UltraGridExcelExporter : Component
     {
-        public UltraGridExcelExporter()
-        {
-        }
-
         public UltraGridExcelExporter(IContainer container)
         {
             container.Add(this);

@@ -66,7 +66,6 @@ namespace VistaDB.Provider
     public class VistaDBParameter
     {
         public string ParameterName { get; set; }
-        public SqlDbType SqlDbType { get; set; }
         public object Value { get; set; }
         public ParameterDirection Direction { get; set; } = ParameterDirection.Input;
     }
@@ -77,7 +76,7 @@ namespace VistaDB.Provider
 
         public VistaDBParameter Add(string parameterName, SqlDbType type)
         {
-            var p = new VistaDBParameter { ParameterName = parameterName, SqlDbType = type };
+            var p = new VistaDBParameter { ParameterName = parameterName };
             items.Add(p);
             return p;
         }
@@ -104,8 +103,6 @@ namespace VistaDB.Provider
 
     public class VistaDBCommand
     {
-        public VistaDBCommand() { }
-
         public VistaDBCommand(string commandText, VistaDBConnection connection)
         {
             CommandText = commandText;
@@ -114,7 +111,7 @@ namespace VistaDB.Provider
 
         public string CommandText { get; set; }
         public CommandType CommandType { get; set; } = CommandType.Text;
-        public VistaDBConnection Connection { get; set; }
+        public VistaDBConnection Connection { get; }
         public VistaDBParameterCollection Parameters { get; } = new VistaDBParameterCollection();
 
         /// <summary>Runs the command on the open connection, or opens and closes it around the run.</summary>

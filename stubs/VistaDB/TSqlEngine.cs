@@ -1,8 +1,8 @@
 // Stand-in for VistaDB (the embedded T-SQL database engine): reads T-SQL with ScriptDom and runs
 // it on SQLite. Stored procedures are kept in the database file, in the table [database schema]
 // (Name, TypeID = 14, Script). It runs what the project's own SQL uses: batches, procedures with
-// named or positional arguments and RETURN, DECLARE / SET / IF / WHILE, table variables, CREATE
-// and ALTER TABLE, TOP n, string joining with +, and a few date and string functions.
+// named or positional arguments and RETURN, DECLARE / IF, table variables, CREATE and ALTER
+// TABLE, TOP n, string joining with +, GETDATE, ISNULL, and DATEDIFF / DATEADD in days.
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -32,11 +32,9 @@ namespace VistaDB
         private class Frame
         {
             public readonly Dictionary<string, object> Vars = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
-            public readonly Dictionary<string, string> Types = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
             public readonly Dictionary<string, string> Tables = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
             public readonly Outcome Outcome = new Outcome();
             public bool Returned;
-            public int RowCount;
         }
 
         private static readonly Dictionary<string, TSqlScript> parsed = new Dictionary<string, TSqlScript>();
@@ -122,43 +120,28 @@ namespace VistaDB
                     break;
                 case DropProcedureStatement drop:
                     foreach (var o in drop.Objects)
-                        DropProcedure(o.BaseIdentifier.Value, drop.IsIfExists);
+                        DropProcedure(o.BaseIdentifier.Value);
                     break;
                 case CreateTableStatement create:
-                    NonQuery(CreateTableSql(create.SchemaObjectName.BaseIdentifier.Value, create.Definition, false, f));
+                    NonQuery(CreateTableSql(create.SchemaObjectName.BaseIdentifier.Value, create.Definition, false));
                     break;
                 case AlterTableAddTableElementStatement alter:
                     // Columns are added; constraints are accepted, as SQLite cannot add one later.
                     foreach (var c in alter.Definition.ColumnDefinitions)
-                        NonQuery("ALTER TABLE [" + alter.SchemaObjectName.BaseIdentifier.Value + "] ADD COLUMN " + ColumnSql(c, f));
-                    break;
-                case DropTableStatement dropTable:
-                    foreach (var o in dropTable.Objects)
-                        NonQuery("DROP TABLE " + (dropTable.IsIfExists ? "IF EXISTS " : "") + "[" + o.BaseIdentifier.Value + "]");
+                        NonQuery("ALTER TABLE [" + alter.SchemaObjectName.BaseIdentifier.Value + "] ADD COLUMN " + ColumnSql(c));
                     break;
                 case DeclareVariableStatement declare:
                     foreach (var d in declare.Declarations)
-                    {
-                        string type = TypeName(d.DataType);
-                        f.Types[d.VariableName.Value] = type;
-                        f.Vars[d.VariableName.Value] = d.Value == null ? null : ConvertTo(Eval(d.Value, f), type);
-                    }
+                        f.Vars[d.VariableName.Value] = d.Value == null ? null : ConvertTo(Eval(d.Value, f), TypeName(d.DataType));
                     break;
                 case DeclareTableVariableStatement table:
                     string temp = "tv" + System.Threading.Interlocked.Increment(ref tableVariableCount) + "_" + table.Body.VariableName.Value.TrimStart('@');
-                    NonQuery(CreateTableSql(temp, table.Body.Definition, true, f));
+                    NonQuery(CreateTableSql(temp, table.Body.Definition, true));
                     f.Tables[table.Body.VariableName.Value] = temp;
-                    break;
-                case SetVariableStatement set:
-                    Assign(f, set.Variable.Name, Eval(set.Expression, f));
                     break;
                 case IfStatement ifs:
                     if (Truth(ifs.Predicate, f)) Exec(ifs.ThenStatement, f, source);
                     else if (ifs.ElseStatement != null) Exec(ifs.ElseStatement, f, source);
-                    break;
-                case WhileStatement loop:
-                    while (!f.Returned && Truth(loop.Predicate, f))
-                        Exec(loop.Statement, f, source);
                     break;
                 case BeginEndBlockStatement block:
                     foreach (var inner in block.StatementList.Statements)
@@ -183,12 +166,7 @@ namespace VistaDB
                     var r = new Renderer(f);
                     string sql = (st is InsertStatement ? InsertSkippingIdentity((InsertStatement)st, r) : null) ?? r.Render(st);
                     if (st is InsertStatement) sql = Regex.Replace(sql, @"^\s*INSERT\s+(?!INTO\b)", "INSERT INTO ", RegexOptions.IgnoreCase);
-                    f.RowCount = NonQuery(sql, r);
-                    f.Outcome.RowsAffected += f.RowCount;
-                    break;
-                case PredicateSetStatement _:
-                case PrintStatement _:
-                case TransactionStatement _:
+                    f.Outcome.RowsAffected += NonQuery(sql, r);
                     break;
                 default:
                     throw new VistaDBException("Statement not supported: " + st.GetType().Name);
@@ -200,23 +178,7 @@ namespace VistaDB
             var r = new Renderer(f);
             string sql = r.Render(select);
             using (var cmd = Command(sql, r))
-            {
-                if (r.Targets.Count == 0)
-                {
-                    f.Outcome.Results.Add(ReadTable(cmd));
-                    f.RowCount = f.Outcome.Results[f.Outcome.Results.Count - 1].Rows.Count;
-                    return;
-                }
-                // SELECT @a = x, @b = y assigns from each row in turn, so the last row wins.
-                f.RowCount = 0;
-                using (var rd = cmd.ExecuteReader())
-                    while (rd.Read())
-                    {
-                        f.RowCount++;
-                        for (int i = 0; i < r.Targets.Count; i++)
-                            Assign(f, r.Targets[i], ReadValue(rd, i));
-                    }
-            }
+                f.Outcome.Results.Add(ReadTable(cmd));
         }
 
         private void ExecuteProcedure(ExecuteStatement exec, Frame f)
@@ -224,19 +186,12 @@ namespace VistaDB
             var entity = exec.ExecuteSpecification.ExecutableEntity as ExecutableProcedureReference;
             if (entity == null || entity.ProcedureReference.ProcedureReference == null)
                 throw new VistaDBException("Only stored procedures can be executed");
-            var positional = new List<object>();
-            var named = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
-            foreach (var p in entity.Parameters)
-            {
-                object value = Eval(p.ParameterValue, f);
-                if (p.Variable != null) named[p.Variable.Name.TrimStart('@')] = value;
-                else positional.Add(value);
-            }
-            var outcome = Call(entity.ProcedureReference.ProcedureReference.Name.BaseIdentifier.Value, positional, named);
+            if (entity.Parameters.Any(p => p.Variable != null))
+                throw new VistaDBException("Only positional arguments are supported");
+            var positional = entity.Parameters.Select(p => Eval(p.ParameterValue, f)).ToList();
+            var outcome = Call(entity.ProcedureReference.ProcedureReference.Name.BaseIdentifier.Value, positional, null);
             f.Outcome.Results.AddRange(outcome.Results);
             f.Outcome.RowsAffected += outcome.RowsAffected;
-            if (exec.ExecuteSpecification.Variable != null)
-                Assign(f, exec.ExecuteSpecification.Variable.Name, outcome.ReturnValue ?? 0);
         }
 
         /// <summary>
@@ -261,14 +216,6 @@ namespace VistaDB
             return "INSERT INTO " + r.Render(target) + " " + list(spec.Columns) + " VALUES "
                 + string.Join(", ", values.RowValues.Select(row => list(row.ColumnValues)));
         }
-
-        private static void Assign(Frame f, string name, object value)
-        {
-            if (!f.Vars.ContainsKey(name))
-                throw new VistaDBException("Must declare the scalar variable \"" + name + "\".");
-            string type;
-            f.Vars[name] = f.Types.TryGetValue(name, out type) ? ConvertTo(value, type) : Normalize(value);
-        }
         #endregion
 
         #region Stored procedures
@@ -288,10 +235,7 @@ namespace VistaDB
                 object value = null;
                 if (named != null && named.ContainsKey(key)) value = named[key];
                 else if (positional != null && i < positional.Count) value = positional[i];
-                else if (p.Value != null) value = Eval(p.Value, frame);
-                string type = TypeName(p.DataType);
-                frame.Types[p.VariableName.Value] = type;
-                frame.Vars[p.VariableName.Value] = ConvertTo(value, type);
+                frame.Vars[p.VariableName.Value] = ConvertTo(value, TypeName(p.DataType));
             }
             if (named != null)
                 foreach (var key in named.Keys)
@@ -353,13 +297,10 @@ namespace VistaDB
             }
         }
 
-        private void DropProcedure(string name, bool ifExists)
+        private void DropProcedure(string name)
         {
             if (LookupProcedure(name) == null)
-            {
-                if (ifExists) return;
                 throw new VistaDBException("Stored procedure not found: " + name);
-            }
             using (var cmd = Command("DELETE FROM [" + SchemaTable + "] WHERE TypeID = " + ProcedureTypeID + " AND Name = @n", null))
             {
                 cmd.Parameters.Add(new SqliteParameter("@n", name));
@@ -369,9 +310,9 @@ namespace VistaDB
         #endregion
 
         #region Tables
-        private static string CreateTableSql(string name, TableDefinition def, bool temp, Frame f)
+        private static string CreateTableSql(string name, TableDefinition def, bool temp)
         {
-            var parts = def.ColumnDefinitions.Select(c => ColumnSql(c, f)).ToList();
+            var parts = def.ColumnDefinitions.Select(ColumnSql).ToList();
             var identity = def.ColumnDefinitions.Where(c => c.IdentityOptions != null).Select(c => c.ColumnIdentifier.Value).ToList();
             foreach (var u in def.TableConstraints.OfType<UniqueConstraintDefinition>())
             {
@@ -383,21 +324,14 @@ namespace VistaDB
             return "CREATE " + (temp ? "TEMP " : "") + "TABLE [" + name + "] (" + string.Join(", ", parts) + ")";
         }
 
-        private static string ColumnSql(ColumnDefinition c, Frame f)
+        private static string ColumnSql(ColumnDefinition c)
         {
             var sb = new StringBuilder("[" + c.ColumnIdentifier.Value + "] ");
             bool identity = c.IdentityOptions != null;
             if (identity) sb.Append("INTEGER PRIMARY KEY AUTOINCREMENT");
             else sb.Append(TypeText(c.DataType));
-            foreach (var k in c.Constraints)
-            {
-                var u = k as UniqueConstraintDefinition;
-                if (u != null && !identity) sb.Append(u.IsPrimaryKey ? " PRIMARY KEY" : " UNIQUE");
-                var n = k as NullableConstraintDefinition;
-                if (n != null && !n.Nullable && !identity) sb.Append(" NOT NULL");
-            }
-            if (c.DefaultConstraint != null)
-                sb.Append(" DEFAULT (" + new Renderer(f).Render(c.DefaultConstraint.Expression) + ")");
+            foreach (var n in c.Constraints.OfType<NullableConstraintDefinition>())
+                if (!n.Nullable && !identity) sb.Append(" NOT NULL");
             if (Family(TypeName(c.DataType)) == "text") sb.Append(" COLLATE NOCASE");
             return sb.ToString();
         }
@@ -430,13 +364,13 @@ namespace VistaDB
         {
             switch (type)
             {
-                case "int": case "integer": case "bigint": case "smallint": case "tinyint": return "int";
+                case "int": case "integer": return "int";
                 case "bit": return "bit";
-                case "money": case "smallmoney": case "decimal": case "numeric": return "decimal";
-                case "float": case "real": return "float";
-                case "datetime": case "date": case "smalldatetime": case "datetime2": return "date";
-                case "image": case "varbinary": case "binary": case "timestamp": return "binary";
-                case "char": case "varchar": case "nchar": case "nvarchar": case "text": case "ntext": return "text";
+                case "money": case "decimal": return "decimal";
+                case "float": return "float";
+                case "datetime": return "date";
+                case "image": return "binary";
+                case "varchar": case "nvarchar": case "ntext": return "text";
                 default: return "";
             }
         }
@@ -542,7 +476,7 @@ namespace VistaDB
             if (name == "") return null;
             switch (Family(name))
             {
-                case "int": return name == "bigint" ? typeof(long) : typeof(int);
+                case "int": return typeof(int);
                 case "bit": return typeof(bool);
                 case "decimal": return typeof(decimal);
                 case "float": return typeof(double);
@@ -637,7 +571,6 @@ namespace VistaDB
         {
             private readonly Frame frame;
             public readonly List<SqliteParameter> Params = new List<SqliteParameter>();
-            public readonly List<string> Targets = new List<string>();
 
             public Renderer(Frame f) { frame = f; }
 
@@ -654,11 +587,9 @@ namespace VistaDB
 
             private static bool IsSpecial(TSqlFragment n)
             {
-                if (n is VariableReference || n is GlobalVariableExpression || n is TopRowFilter || n is SelectSetVariable
-                    || n is CastCall || n is ConvertCall || n is LeftFunctionCall || n is RightFunctionCall)
+                if (n is VariableReference || n is GlobalVariableExpression || n is TopRowFilter)
                     return true;
                 if (n is BinaryExpression) return ((BinaryExpression)n).BinaryExpressionType == BinaryExpressionType.Add;
-                if (n is StringLiteral) return ((StringLiteral)n).IsNational;
                 if (n is QuerySpecification) return ((QuerySpecification)n).TopRowFilter != null;
                 if (n is FunctionCall) return Functions.Contains(((FunctionCall)n).FunctionName.Value.ToUpperInvariant());
                 return false;
@@ -666,7 +597,7 @@ namespace VistaDB
 
             private static readonly HashSet<string> Functions = new HashSet<string>
             {
-                "GETDATE", "ISNULL", "LEN", "DATEDIFF", "DATEADD", "DATEPART", "YEAR", "MONTH", "DAY", "CHARINDEX", "SUBSTRING", "SCOPE_IDENTITY"
+                "GETDATE", "ISNULL", "DATEDIFF", "DATEADD"
             };
 
             public string Render(TSqlFragment x)
@@ -704,26 +635,19 @@ namespace VistaDB
                 return name;
             }
 
-            private string Args(IList<ScalarExpression> args, int skip = 0)
+            private string Args(IList<ScalarExpression> args)
             {
-                return string.Join(", ", args.Skip(skip).Select(a => Render(a)));
+                return string.Join(", ", args.Select(a => Render(a)));
             }
 
-            private static string DatePart(ScalarExpression e)
+            /// <summary>The arguments after the date part of DATEDIFF or DATEADD, which counts in days only.</summary>
+            private string DayArgs(IList<ScalarExpression> args)
             {
-                var c = e as ColumnReferenceExpression;
-                return "'" + (c != null ? c.MultiPartIdentifier.Identifiers.Last().Value : ((Literal)e).Value).ToLowerInvariant() + "'";
-            }
-
-            private string Cast(ScalarExpression value, DataTypeReference type)
-            {
-                switch (Family(TypeName(type)))
-                {
-                    case "int": case "bit": return "CAST(" + Render(value) + " AS INTEGER)";
-                    case "decimal": case "float": return "CAST(" + Render(value) + " AS REAL)";
-                    case "date": return "tsql_todate(" + Render(value) + ")";
-                    default: return "CAST(" + Render(value) + " AS TEXT)";
-                }
+                var c = args[0] as ColumnReferenceExpression;
+                string part = c != null ? c.MultiPartIdentifier.Identifiers.Last().Value : ((Literal)args[0]).Value;
+                if (!part.Equals("day", StringComparison.OrdinalIgnoreCase))
+                    throw new VistaDBException("Date part not supported: " + part);
+                return string.Join(", ", args.Skip(1).Select(a => Render(a)));
             }
 
             private string Special(TSqlFragment x)
@@ -740,42 +664,22 @@ namespace VistaDB
                         switch (g.Name.ToUpperInvariant())
                         {
                             case "@@IDENTITY": return "last_insert_rowid()";
-                            case "@@ROWCOUNT": return Bind(frame.RowCount);
                             default: throw new VistaDBException("Not supported: " + g.Name);
                         }
                     case BinaryExpression b when b.BinaryExpressionType == BinaryExpressionType.Add:
                         return "tsql_add(" + Render(b.FirstExpression) + ", " + Render(b.SecondExpression) + ")";
-                    case StringLiteral s when s.IsNational:
-                        return "'" + s.Value.Replace("'", "''") + "'";
                     case TopRowFilter _:
                         return "";
                     case QuerySpecification q when q.TopRowFilter != null:
                         return Plain(q) + " LIMIT " + Render(q.TopRowFilter.Expression);
-                    case SelectSetVariable s:
-                        Targets.Add(s.Variable.Name);
-                        return Render(s.Expression);
-                    case CastCall c:
-                        return Cast(c.Parameter, c.DataType);
-                    case ConvertCall c:
-                        return Cast(c.Parameter, c.DataType);
-                    case LeftFunctionCall l:
-                        return "substr(" + Render(l.Parameters[0]) + ", 1, " + Render(l.Parameters[1]) + ")";
-                    case RightFunctionCall r:
-                        return "substr(" + Render(r.Parameters[0]) + ", -(" + Render(r.Parameters[1]) + "))";
                     case FunctionCall fc when Functions.Contains(fc.FunctionName.Value.ToUpperInvariant()):
                         var a = fc.Parameters;
                         switch (fc.FunctionName.Value.ToUpperInvariant())
                         {
                             case "GETDATE": return "tsql_getdate()";
-                            case "SCOPE_IDENTITY": return "last_insert_rowid()";
                             case "ISNULL": return "ifnull(" + Args(a) + ")";
-                            case "LEN": return "length(rtrim(" + Args(a) + "))";
-                            case "SUBSTRING": return "substr(" + Args(a) + ")";
-                            case "CHARINDEX": return "instr(" + Render(a[1]) + ", " + Render(a[0]) + ")";
-                            case "DATEDIFF": return "tsql_datediff(" + DatePart(a[0]) + ", " + Args(a, 1) + ")";
-                            case "DATEADD": return "tsql_dateadd(" + DatePart(a[0]) + ", " + Args(a, 1) + ")";
-                            case "DATEPART": return "tsql_datepart(" + DatePart(a[0]) + ", " + Args(a, 1) + ")";
-                            default: return "tsql_datepart('" + fc.FunctionName.Value.ToLowerInvariant() + "', " + Args(a) + ")";
+                            case "DATEDIFF": return "tsql_datediff(" + DayArgs(a) + ")";
+                            default: return "tsql_dateadd(" + DayArgs(a) + ")";
                         }
                     default:
                         return null;
@@ -816,74 +720,24 @@ namespace VistaDB
             }
         }
 
-        [SqliteFunction(Name = "tsql_todate", Arguments = 1, FuncType = FunctionType.Scalar)]
-        public class ToDateFunction : SqliteFunction
-        {
-            public override object Invoke(object[] args)
-            {
-                object v = Normalize(args[0]);
-                return v == null ? null : ToDate(v).ToString(DateFormat, CultureInfo.InvariantCulture);
-            }
-        }
-
-        [SqliteFunction(Name = "tsql_datediff", Arguments = 3, FuncType = FunctionType.Scalar)]
+        [SqliteFunction(Name = "tsql_datediff", Arguments = 2, FuncType = FunctionType.Scalar)]
         public class DateDiffFunction : SqliteFunction
         {
-            /// <summary>DATEDIFF counts the boundaries of the part crossed between the two dates.</summary>
+            /// <summary>DATEDIFF(day, a, b) counts the midnights crossed between the two dates.</summary>
             public override object Invoke(object[] args)
             {
-                if (Normalize(args[1]) == null || Normalize(args[2]) == null) return null;
-                DateTime a = ToDate(Normalize(args[1])), b = ToDate(Normalize(args[2]));
-                switch ((string)args[0])
-                {
-                    case "year": case "yy": case "yyyy": return (long)(b.Year - a.Year);
-                    case "month": case "mm": case "m": return (long)((b.Year - a.Year) * 12 + b.Month - a.Month);
-                    case "week": case "wk": case "ww": return (long)((b.Date.AddDays(-(int)b.DayOfWeek) - a.Date.AddDays(-(int)a.DayOfWeek)).Days / 7);
-                    case "hour": case "hh": return (long)Math.Floor((b - a).TotalHours);
-                    case "minute": case "mi": case "n": return (long)Math.Floor((b - a).TotalMinutes);
-                    case "second": case "ss": case "s": return (long)Math.Floor((b - a).TotalSeconds);
-                    default: return (long)(b.Date - a.Date).Days;
-                }
+                if (Normalize(args[0]) == null || Normalize(args[1]) == null) return null;
+                return (long)(ToDate(Normalize(args[1])).Date - ToDate(Normalize(args[0])).Date).Days;
             }
         }
 
-        [SqliteFunction(Name = "tsql_dateadd", Arguments = 3, FuncType = FunctionType.Scalar)]
+        [SqliteFunction(Name = "tsql_dateadd", Arguments = 2, FuncType = FunctionType.Scalar)]
         public class DateAddFunction : SqliteFunction
         {
             public override object Invoke(object[] args)
             {
-                if (Normalize(args[1]) == null || Normalize(args[2]) == null) return null;
-                int n = Convert.ToInt32(args[1]);
-                DateTime d = ToDate(Normalize(args[2]));
-                switch ((string)args[0])
-                {
-                    case "year": case "yy": case "yyyy": d = d.AddYears(n); break;
-                    case "month": case "mm": case "m": d = d.AddMonths(n); break;
-                    case "week": case "wk": case "ww": d = d.AddDays(7 * n); break;
-                    case "hour": case "hh": d = d.AddHours(n); break;
-                    case "minute": case "mi": case "n": d = d.AddMinutes(n); break;
-                    case "second": case "ss": case "s": d = d.AddSeconds(n); break;
-                    default: d = d.AddDays(n); break;
-                }
-                return d.ToString(DateFormat, CultureInfo.InvariantCulture);
-            }
-        }
-
-        [SqliteFunction(Name = "tsql_datepart", Arguments = 2, FuncType = FunctionType.Scalar)]
-        public class DatePartFunction : SqliteFunction
-        {
-            public override object Invoke(object[] args)
-            {
-                if (Normalize(args[1]) == null) return null;
-                DateTime d = ToDate(Normalize(args[1]));
-                switch ((string)args[0])
-                {
-                    case "year": case "yy": case "yyyy": return (long)d.Year;
-                    case "month": case "mm": case "m": return (long)d.Month;
-                    case "weekday": case "dw": return (long)d.DayOfWeek + 1;
-                    case "hour": case "hh": return (long)d.Hour;
-                    default: return (long)d.Day;
-                }
+                if (Normalize(args[0]) == null || Normalize(args[1]) == null) return null;
+                return ToDate(Normalize(args[1])).AddDays(Convert.ToInt32(args[0])).ToString(DateFormat, CultureInfo.InvariantCulture);
             }
         }
         #endregion

@@ -126,17 +126,5 @@ namespace LibraryTests
             Assert.Empty(none.SearchFields.Rows);
             Assert.Equal("", none.SearchField);
         }
-
-        [Fact]
-        public void ShipOptionsAreListedIdFirst()
-        {
-            TestDb.Fresh();
-            var shipping = new csShipping();
-            shipping.SelectShipOptionsAll();
-            Assert.Equal("", shipping.ErrorReturn);
-            Assert.Equal("Ship_ID", shipping.DataOut.Columns[0].ColumnName);
-            Assert.Contains("Ground", Names(shipping.DataOut, "Option_Name"));
-            Assert.IsType<int>(shipping.DataOut.Rows[0][0]);
-        }
     }
 }

@@ -2,7 +2,7 @@
 // it on SQLite. Stored procedures are kept in the database file, in the table [database schema]
 // (Name, TypeID = 14, Script). It runs what the project's own SQL uses: batches, procedures with
 // named or positional arguments and RETURN, DECLARE / IF, table variables, CREATE and ALTER
-// TABLE, TOP n, string joining with +, GETDATE, ISNULL, and DATEDIFF / DATEADD in days.
+// TABLE, TOP n, string joining with +, GETDATE, ISNULL, and DATEDIFF in days.
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -597,7 +597,7 @@ namespace VistaDB
 
             private static readonly HashSet<string> Functions = new HashSet<string>
             {
-                "GETDATE", "ISNULL", "DATEDIFF", "DATEADD"
+                "GETDATE", "ISNULL", "DATEDIFF"
             };
 
             public string Render(TSqlFragment x)
@@ -640,7 +640,7 @@ namespace VistaDB
                 return string.Join(", ", args.Select(a => Render(a)));
             }
 
-            /// <summary>The arguments after the date part of DATEDIFF or DATEADD, which counts in days only.</summary>
+            /// <summary>The arguments after the date part of DATEDIFF, which counts in days only.</summary>
             private string DayArgs(IList<ScalarExpression> args)
             {
                 var c = args[0] as ColumnReferenceExpression;
@@ -678,8 +678,7 @@ namespace VistaDB
                         {
                             case "GETDATE": return "tsql_getdate()";
                             case "ISNULL": return "ifnull(" + Args(a) + ")";
-                            case "DATEDIFF": return "tsql_datediff(" + DayArgs(a) + ")";
-                            default: return "tsql_dateadd(" + DayArgs(a) + ")";
+                            default: return "tsql_datediff(" + DayArgs(a) + ")";
                         }
                     default:
                         return null;
@@ -728,16 +727,6 @@ namespace VistaDB
             {
                 if (Normalize(args[0]) == null || Normalize(args[1]) == null) return null;
                 return (long)(ToDate(Normalize(args[1])).Date - ToDate(Normalize(args[0])).Date).Days;
-            }
-        }
-
-        [SqliteFunction(Name = "tsql_dateadd", Arguments = 2, FuncType = FunctionType.Scalar)]
-        public class DateAddFunction : SqliteFunction
-        {
-            public override object Invoke(object[] args)
-            {
-                if (Normalize(args[0]) == null || Normalize(args[1]) == null) return null;
-                return ToDate(Normalize(args[1])).AddDays(Convert.ToInt32(args[0])).ToString(DateFormat, CultureInfo.InvariantCulture);
             }
         }
         #endregion

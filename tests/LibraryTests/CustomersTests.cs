@@ -104,12 +104,12 @@ namespace LibraryTests
         {
             TestDb.Fresh();
             Add("C1", "Acme", "Active");
-            TestDb.Run("INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', DATEADD(day, 5, GETDATE()), 7) " +
-                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', DATEADD(day, -10, GETDATE()), 100) " +
-                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', DATEADD(day, -45, GETDATE()), 50) " +
-                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Paid', DATEADD(day, -45, GETDATE()), 999) " +
-                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', DATEADD(day, -100, GETDATE()), 25) " +
-                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (2, 'Pending', DATEADD(day, -10, GETDATE()), 3)");
+            TestDb.Run("INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', " + TestDb.Days(5) + ", 7) " +
+                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', " + TestDb.Days(-10) + ", 100) " +
+                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', " + TestDb.Days(-45) + ", 50) " +
+                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Paid', " + TestDb.Days(-45) + ", 999) " +
+                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (1, 'Pending', " + TestDb.Days(-100) + ", 25) " +
+                       "INSERT INTO tblInvoices (Customer_ID, Status, Pay_By, BalanceDue) VALUES (2, 'Pending', " + TestDb.Days(-10) + ", 3)");
 
             var customer = new csCustomers { Customer_ID = 1 };
             customer.SelectCustomers();

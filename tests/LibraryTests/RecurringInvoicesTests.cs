@@ -50,10 +50,10 @@ namespace LibraryTests
         public void DueAllAndCustomerListsOfRecurringInvoices()
         {
             TestDb.Fresh();
-            TestDb.Run("INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (1, 'R1', 'Recur', DATEADD(day, -1, GETDATE()), 0) " +
-                       "INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (2, 'R2', 'Recur', DATEADD(day, 5, GETDATE()), 7) " +
-                       "INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (1, 'R3', 'Recur', DATEADD(day, 20, GETDATE()), 7) " +
-                       "INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (1, 'R4', 'Void', DATEADD(day, -3, GETDATE()), 0)");
+            TestDb.Run("INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (1, 'R1', 'Recur', " + TestDb.Days(-1) + ", 0) " +
+                       "INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (2, 'R2', 'Recur', " + TestDb.Days(5) + ", 7) " +
+                       "INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (1, 'R3', 'Recur', " + TestDb.Days(20) + ", 7) " +
+                       "INSERT INTO tblRecurringInvoices (Customer_ID, Rec_Invoice_Number, Status, Next_Invoice, Recur_Days) VALUES (1, 'R4', 'Void', " + TestDb.Days(-3) + ", 0)");
 
             var search = new csRecurInvoiceSearch { Customer_ID = 1 };
             search.SearchRecurDue();

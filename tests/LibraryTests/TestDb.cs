@@ -80,6 +80,12 @@ namespace LibraryTests
             return file;
         }
 
+        /// <summary>The time this many days from now, as a SQL date literal.</summary>
+        public static string Days(int days)
+        {
+            return "'" + DateTime.Now.AddDays(days).ToString("yyyy-MM-dd HH:mm:ss.fff") + "'";
+        }
+
         /// <summary>Runs SQL on the current location through csData, failing on an error.</summary>
         public static void Run(string sql)
         {

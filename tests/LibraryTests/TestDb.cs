@@ -18,9 +18,6 @@ namespace LibraryTests
     {
         public static readonly string EvraTix = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "EvraTix");
 
-        /// <summary>What the data folder held before the tests: what they add there goes at the end.</summary>
-        public static readonly HashSet<string> Before = new HashSet<string>();
-
         /// <summary>
         /// When the run ends, the data folder is left as it was found: the files and folders the
         /// tests wrote are removed, DataLocations.txt gets its earlier text back, and the EvraTix
@@ -30,7 +27,7 @@ namespace LibraryTests
         {
             bool made = !Directory.Exists(EvraTix);
             Directory.CreateDirectory(EvraTix);
-            Before.UnionWith(Directory.GetFileSystemEntries(EvraTix, "*", SearchOption.AllDirectories));
+            var before = new HashSet<string>(Directory.GetFileSystemEntries(EvraTix, "*", SearchOption.AllDirectories));
             string locations = Path.Combine(EvraTix, "DataLocations.txt");
             string saved = File.Exists(locations) ? File.ReadAllText(locations) : null;
             EventHandler restore = (sender, e) =>
@@ -40,7 +37,7 @@ namespace LibraryTests
                     if (Directory.Exists(EvraTix)) Directory.Delete(EvraTix, true);
                     return;
                 }
-                foreach (string entry in Directory.GetFileSystemEntries(EvraTix, "*", SearchOption.AllDirectories).Where(entry => !Before.Contains(entry)))
+                foreach (string entry in Directory.GetFileSystemEntries(EvraTix, "*", SearchOption.AllDirectories).Where(entry => !before.Contains(entry)))
                 {
                     if (Directory.Exists(entry)) Directory.Delete(entry, true);
                     else if (File.Exists(entry)) File.Delete(entry);

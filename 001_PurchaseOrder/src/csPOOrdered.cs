@@ -367,7 +367,7 @@ namespace PurchaseOrder
 				if(long.TryParse(sID.Trim(), out lngID)) sIDs += (sIDs=="" ? "" : ",") + lngID;
 			}
 
-			sSQL="Delete From tblPOItemsOrdered Where [PO_Order_Item_ID] Not In (" + sIDs + ") and PO_ID = " + lngPO_ID;
+			sSQL="Delete From tblPOItemsOrdered Where " + (sIDs=="" ? "" : "[PO_Order_Item_ID] Not In (" + sIDs + ") and ") + "PO_ID = " + lngPO_ID;
 
 			//create the global object 
 			csGlobal objGlobal = new csGlobal();

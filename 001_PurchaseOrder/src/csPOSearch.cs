@@ -31,7 +31,7 @@ namespace PurchaseOrder
 					Records = "1000000000";
 				}
 				string sSQl = "";
-				sSQl += "Select Top " + sRecords;
+				sSQl += "Select Top " + sRecords + " ";
 				sSQl += "PO_ID ";
 				sSQl += ", PO_Number as [PO Number] ";
 				sSQl += ", PO_Date as [Order Date] ";

@@ -138,11 +138,14 @@ namespace Quotes
             if (oData.ErrorReturn == "")
             {
                 dtItemsSubTotals = oData.DataOut;
+                decItemsTotal = 0;
+                decItemsTaxSum = 0;
+                decItemsTaxSum2 = 0;
                 if (dtItemsSubTotals.Rows.Count > 0)
                 {
                     dr = dtItemsSubTotals.Rows[0] ;
-                    // A blank value means no items were summed, and that sum then stays at its
-                    // earlier value.
+                    // A blank value means no items were summed, and that sum then stays at
+                    // zero.
                     if (dr["ItemsTotal"].ToString() != "")
                     {
                         decItemsTotal = Convert.ToDecimal(dr["ItemsTotal"].ToString());  

@@ -143,31 +143,36 @@ namespace Quotes
 
                 if (bPaid == true)
                 {
-                    strSearch = strSearch + " And Status = 'Posted'";
+                    strSearch = strSearch + " And (Status = 'Posted'";
                 }
 
                 if (bPending == true)
                 {
-                    if (strSearch.Contains("And Status ="))
+                    if (bPaid == true)
                     {
                         strSearch = strSearch + " Or Status = 'Pending'";
                     }
                     else
                     {
-                        strSearch = strSearch + " And Status = 'Pending'";
+                        strSearch = strSearch + " And (Status = 'Pending'";
                     }
                 }
 
                 if (bVoided == true)
                 {
-                    if (strSearch.Contains("And Status ="))
+                    if (bPaid == true || bPending == true)
                     {
                         strSearch = strSearch + " Or Status = 'Void'";
                     }
                     else
                     {
-                        strSearch = strSearch + " And Status = 'Void'";
+                        strSearch = strSearch + " And (Status = 'Void'";
                     }
+                }
+
+                if (bPaid == true || bPending == true || bVoided == true)
+                {
+                    strSearch = strSearch + ")";
                 }
 
                 strSearch = strSearch + " ORDER BY Quote_Number Desc";

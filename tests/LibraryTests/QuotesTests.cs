@@ -111,6 +111,11 @@ namespace LibraryTests
             Assert.Equal("Anna Smith", Assert.Single(search.QuoteResults.Select())["Customer Name"]);
             Assert.True(search.QuoteResults.Columns.Contains("Estimate #"));
 
+            // Either status, and still only the quotes that match the text.
+            search = new csQuoteSearch { SearchText = "Smith", Paid = true, Pending = true };
+            search.SearchQuote();
+            Assert.Equal(new object[] { "Q2", "Q1" }, search.QuoteResults.Select().Select(r => r["Quote #"]).ToArray());
+
             search = new csQuoteSearch { SearchText = "Smith", Voided = true };
             search.SearchQuote();
             Assert.Empty(search.QuoteResults.Rows);

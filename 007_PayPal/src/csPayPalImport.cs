@@ -24,7 +24,7 @@ namespace PayPal
             
 		public DataTable PayPal
 		{
-			get{getUploadedFileData(); return dtPayPal;}
+			get{return dtPayPal;}
 		}
 
 		private void UpdateDataTable()
@@ -64,6 +64,8 @@ namespace PayPal
             string[] tokens = null;
             try
             {
+                dtPayPal.Clear();
+                dtPayPal.Columns.Clear();
                 using (StreamReader sr = new StreamReader(sFileLocation))
                 {
                     if ((sSample = sr.ReadLine()) != null)

@@ -114,8 +114,10 @@ namespace RecurringInvoices
             if (cData.ErrorReturn == "")
             {
                 dtItemsSubTotals = cData.DataOut;
-                // With no row or an empty column, the item sums keep their earlier values, which
-                // are zero for a new instance.
+                // With no row or an empty column, the item sums stay at zero.
+                decItemsTotal = 0;
+                decItemsTaxSum = 0;
+                decItemsTaxSum2 = 0;
                 if (dtItemsSubTotals.Rows.Count != 0)
                 {
                     dr = dtItemsSubTotals.Rows[0];

@@ -34,8 +34,8 @@ namespace Invoices
         private double dblTax_Rate2;
 
         /// <summary>
-        /// Item sums are only overwritten when the query returns a non-empty value, so a reused
-        /// instance can keep figures from the previous invoice.
+        /// Item sums are cleared on each successful load and only set when the query returns a
+        /// non-empty value.
         /// </summary>
         private decimal decItemsTotal;
         private decimal decItemsTaxSum;
@@ -170,13 +170,17 @@ namespace Invoices
                 //Load return datatable
                 dtItemsSubTotals = cData.DataOut;
 
+                decItemsTotal = 0;
+                decItemsTaxSum = 0;
+                decItemsTaxSum2 = 0;
+
                 if (dtItemsSubTotals.Rows.Count != 0)
                 {
                     //Set datarow
                     drItem = dtItemsSubTotals.Rows[0];
 
                     // A NULL column gives an empty string, e.g. an invoice with no items, and the
-                    // field then keeps its old value.
+                    // field then stays zero.
                     if (drItem["ItemsTotal"].ToString() != "")
                     {
                         decItemsTotal = Convert.ToDecimal(drItem["ItemsTotal"].ToString());
@@ -223,6 +227,8 @@ namespace Invoices
             {
                 //Load return datatable
                 dtPaymentTotals = cData.DataOut;
+
+                decPayments = 0;
 
                 if (dtPaymentTotals.Rows.Count != 0)
                 {

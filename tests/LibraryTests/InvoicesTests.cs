@@ -268,6 +268,9 @@ namespace LibraryTests
             var empty = new csCalcInvoice { Shipping = 5m, Tax_Rate = 10 };
             empty.Invoice_ID = 2;
             Assert.Equal(new[] { 0m, 0.5m, 5.5m, 0m, 5.5m }, new[] { empty.SubTotal, empty.Tax, empty.Total, empty.Payments, empty.BalanceDue });
+            // The same object moved on to the invoice with no items or payments keeps nothing of invoice 1.
+            plain.Invoice_ID = 2;
+            Assert.Equal(new[] { 0m, 0m }, new[] { plain.SubTotal, plain.Payments });
         }
 
         [Fact]

@@ -235,11 +235,12 @@ INSERT INTO tblProducts (Status, Product_Number, Product_Name, Cost) VALUES ('Ac
         public void AllItemsAreReceivedAndAReceivedItemDeleted()
         {
             SavedPO();
+            TestDb.Run("Update tblPOItemsOrdered Set Quantity = 2.5 Where Product_Number = 'W-100'");
             frmPurchaseOrder po = Edit(0);
             Click(po, "Receive All");
             Settle(po);
             UltraGrid received = Get<UltraGrid>(po, "ugReceiveItems");
-            Assert.Equal(new object[] { "W-100", 2m, "G-200", 1m }, received.Rows.SelectMany(r => new[] { r.Cells[3].Text, r.Cells[5].Value }).ToArray());
+            Assert.Equal(new object[] { "W-100", 2.5m, "G-200", 1m }, received.Rows.SelectMany(r => new[] { r.Cells[3].Text, r.Cells[5].Value }).ToArray());
 
             // The Delete key on the second row; its question is answered Yes.
             Answer();

@@ -40,11 +40,9 @@ namespace PurchaseOrderForms.Forms
                     this.cPOReceived = new csPOReceived();
                     this.cPOReceived.PO_ID = this.PO_ID;
                     // Order grid columns: 2 is the product id, 3 the product number (as text), 4
-                    // the vendor code and 5 the quantity. Convert.ToInt32 rounds a decimal
-                    // quantity to the nearest whole number, with halves going to even, so 2.5
-                    // becomes 2.
+                    // the vendor code and 5 the quantity. The quantity is kept as a decimal.
                     this.cPOReceived.Product_ID = Convert.ToInt32(row.Cells[2].Value);
-                    this.cPOReceived.Quantity = Convert.ToInt32(row.Cells[5].Value);
+                    this.cPOReceived.Quantity = Convert.ToDecimal(row.Cells[5].Value);
                     this.cPOReceived.Product_Number = Convert.ToString(row.Cells[3].Text);
                     this.cPOReceived.Vendor_Code = Convert.ToString(row.Cells[4].Value);
                     this.cPOReceived.Item_Received = true;
@@ -248,9 +246,10 @@ namespace PurchaseOrderForms.Forms
             // so those writes do not start another insert or update.
             if (!this.updatingItems)
             {
-                // Cell 3 holds the product id as its value and the product number as its text. The
-                // value must convert to an integer.
-                int num = Convert.ToInt32(e.Cell.Row.Cells[3].Value.ToString());
+                // Cell 3 holds the product id as its value and the product number as its text. An
+                // empty value is read as 0.
+                string productValue = e.Cell.Row.Cells[3].Value.ToString();
+                int num = (productValue == "") ? 0 : Convert.ToInt32(productValue);
                 text = e.Cell.Row.Cells[3].Text;
                 this.ucItemsListNew.Value = num;
                 // ucItemsListNew has no selected row when the id is not in its list. A row like

@@ -232,6 +232,10 @@ namespace PurchaseOrderForms.Forms
 
         private void cboVendor_RowSelected(object sender, Infragistics.Win.UltraWinGrid.RowSelectedEventArgs e)
         {
+            if (e.Row == null)
+            {
+                return;
+            }
             Vendors.csVendors cVendors = new Vendors.csVendors();
             // Cell 0 of the vendor list holds the vendor ID. It is hidden in the drop-down but
             // used here to fetch the full vendor record.
@@ -546,6 +550,10 @@ namespace PurchaseOrderForms.Forms
 
         private void bwItemsOrdered_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
+            if (cPOOrdered == null)
+            {
+                return;
+            }
             if (cPOOrdered.DataOut != null)
             {
                 this.ugOrderItems.DataSource = cPOOrdered.DataOut;
@@ -577,6 +585,10 @@ namespace PurchaseOrderForms.Forms
 
         private void bwItemsReceived_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
+            if (cPOReceived == null)
+            {
+                return;
+            }
             if (cPOReceived.DataOut != null)
             {
                 this.ugReceiveItems.DataSource = cPOReceived.DataOut;
@@ -592,6 +604,10 @@ namespace PurchaseOrderForms.Forms
 
         private void bwPayments_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
+            if (cPOPayments == null)
+            {
+                return;
+            }
             if (cPOPayments.DataOut != null)
             {
                 ugPayments.DataSource = cPOPayments.DataOut;

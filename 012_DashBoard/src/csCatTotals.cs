@@ -11,11 +11,11 @@ namespace DashBoard
     public class csCatTotals
     {
         /// <summary>
-        /// Until FromDate is set, the range starts 114 days before today, formatted in the current
-        /// culture's short date.
+        /// Until FromDate is set, the range starts 114 days before today, formatted in the same
+        /// en-US form that the FromDate property produces.
         /// </summary>
-        private string sFromDate = System.DateTime.Today.AddDays(-114).ToShortDateString();
-        private string sToDate = System.DateTime.Today.ToShortDateString();
+        private string sFromDate = System.DateTime.Today.AddDays(-114).ToString("MM/dd/yyyy HH:mm", new System.Globalization.CultureInfo("en-US"));
+        private string sToDate = System.DateTime.Today.ToString("MM/dd/yyyy HH:mm", new System.Globalization.CultureInfo("en-US"));
 
         private long lngInvoice_ID = 0;
         private DataTable dtReportOut;
@@ -82,6 +82,7 @@ namespace DashBoard
             // The dates are spliced into the procedure call inside single quotes, so they must
             // keep the fixed en-US form set by the properties.
             sSQL = "sp_Dashboard_Products_Category_Totals '" + sFromDate + "', '" + sToDate + "'";
+            this.sErrorReturn = "";
             DashTotals.ConnVistaDB = Global.Conn.ToString();
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
@@ -104,6 +105,7 @@ namespace DashBoard
             csGlobal Global = new csGlobal();
             csData DashTotals = new csData();
             sSQL = "sp_Dashboard_Products_Category_Totals_Profit '" + sFromDate + "', '" + sToDate + "'";
+            this.sErrorReturn = "";
             DashTotals.ConnVistaDB = Global.Conn.ToString();
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
@@ -124,6 +126,7 @@ namespace DashBoard
             csGlobal Global = new csGlobal();
             csData DashTotals = new csData();
             sSQL = "sp_Dashboard_Products_Category_Totals_By_Day '" + sFromDate + "', '" + sToDate + "'";
+            this.sErrorReturn = "";
             DashTotals.ConnVistaDB = Global.Conn.ToString();
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();

@@ -48,6 +48,8 @@ namespace Reporting
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
+            ErrorReturn = "";
+
             // An empty ErrorReturn from the data layer means the fill succeeded. On failure
             // ReportOut keeps whatever table it held before.
             if (cDs.ErrorReturn == "")
@@ -84,6 +86,8 @@ namespace Reporting
             cDs.ConnVistaDB = gbl.Conn.ToString();
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
+
+            ErrorReturn = "";
 
             // Same success check as CustomerList; only the stored query differs.
             if (cDs.ErrorReturn == "")

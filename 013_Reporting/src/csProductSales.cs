@@ -99,12 +99,15 @@ namespace Reporting
                 //Fill data table and write out to XML format
                 //Clean off summary row from the query
                 dtReportOut = cDs.DataOut;
-                // Assumes the summary row comes back first. An empty result throws
-                // IndexOutOfRangeException here.
-                dr = dtReportOut.Rows[0];
-                // Delete only marks the row. It stays in Rows and counts toward Rows.Count, but
-                // reading its fields throws. WriteXml leaves it out of the file.
-                dr.Delete();
+                // Assumes the summary row comes back first. An empty result has no
+                // summary row to remove.
+                if (dtReportOut.Rows.Count > 0)
+                {
+                    dr = dtReportOut.Rows[0];
+                    // Delete only marks the row. It stays in Rows and counts toward Rows.Count, but
+                    // reading its fields throws. WriteXml leaves it out of the file.
+                    dr.Delete();
+                }
 
                 Path = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
                 Path += @"\EvraTix\Data\Product_Sales.xml";

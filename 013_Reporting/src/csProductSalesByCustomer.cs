@@ -100,12 +100,15 @@ namespace Reporting
                 //Fill data table and write out to XML format
                 //Clean off summary row from the query
                 dtReportOut = cDs.DataOut;
-                // Assumes the summary row comes back first. An empty result throws
-                // IndexOutOfRangeException here.
-                dr = dtReportOut.Rows[0];
-                // Delete only marks the row. It still counts in Rows.Count and reading it throws,
-                // but WriteXml leaves it out.
-                dr.Delete();
+                // Assumes the summary row comes back first. An empty result has no summary
+                // row to remove.
+                if (dtReportOut.Rows.Count > 0)
+                {
+                    dr = dtReportOut.Rows[0];
+                    // Delete only marks the row. It still counts in Rows.Count and reading it throws,
+                    // but WriteXml leaves it out.
+                    dr.Delete();
+                }
 
                 Path = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
                 Path += @"\EvraTix\Data\Product_Sales_By_Customer.xml";

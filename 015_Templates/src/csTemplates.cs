@@ -175,12 +175,12 @@ namespace Templates
             }
             else this.ErrorReturn = oD.ErrorReturn;
 
-            // Runs after the lookup even when no row matched or the select failed, so it acts on
-            // whatever values the fields already held. Replace changes every ".xml" in the name,
+            // Runs only when the lookup found a row, so it acts on the values read from that
+            // row. Replace changes every ".xml" in the name,
             // not only a trailing one: "a.xml.bak" becomes "a.repx.bak". The rename is written
             // back through UpdateTemplates straight away, so a lookup can change the stored
             // record.
-            if (strTemplate_File_Type.ToString() == "REPX" && strTemplate_File_Name.Contains(".xml") == true)
+            if (dr != null && strTemplate_File_Type.ToString() == "REPX" && strTemplate_File_Name.Contains(".xml") == true)
             {
                 strTemplate_File_Name = strTemplate_File_Name.Replace(".xml", ".repx");
                 UpdateTemplates();
@@ -298,8 +298,8 @@ namespace Templates
             else this.ErrorReturn = oD.ErrorReturn;
 
             // Same rename-and-save step as in SelectTemplates, here keyed on the row found by
-            // contents. It also runs when nothing matched, using the values set before the call.
-            if (strTemplate_File_Type.ToString() == "REPX" && strTemplate_File_Name.Contains(".xml") == true)
+            // contents. It runs only when a row matched.
+            if (dr != null && strTemplate_File_Type.ToString() == "REPX" && strTemplate_File_Name.Contains(".xml") == true)
             {
                 strTemplate_File_Name = strTemplate_File_Name.Replace(".xml", ".repx");
                 UpdateTemplates();

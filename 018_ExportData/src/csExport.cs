@@ -37,6 +37,7 @@ namespace ExportData
 			}
 			catch (Exception)
 			{
+				throw;
 			}
 
 		}

@@ -283,7 +283,7 @@ namespace Vendors
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
                 {
-                    dtProductsVendor = CoData.DataOut;
+                    dtVendorsProduct = CoData.DataOut;
                 }
                 else
                     ErrorReturn = CoData.ErrorReturn;
@@ -296,7 +296,8 @@ namespace Vendors
 
         public void DeleteVendorsProduct()
         {
-            String sSPName = "Delete From tblProductVendors Where [LineNo] Not In (" + NumericList(strVendorItems) + ") and Product_ID = " + lngProduct_ID;
+            String sItems = NumericList(strVendorItems);
+            String sSPName = "Delete From tblProductVendors Where " + (sItems == "" ? "" : "[LineNo] Not In (" + sItems + ") and ") + "Product_ID = " + lngProduct_ID;
 
             GarnoNex.csGlobal cg = new GarnoNex.csGlobal();
             PCData.csData CoData = new PCData.csData();
@@ -319,7 +320,8 @@ namespace Vendors
 
         public void DeleteProductsVendors()
         {
-            String sSPName = "Delete From tblProductVendors Where [LineNo] Not In (" + NumericList(strVendorItems) + ") and Vendor_ID = " + lngVendor_ID;
+            String sItems = NumericList(strVendorItems);
+            String sSPName = "Delete From tblProductVendors Where " + (sItems == "" ? "" : "[LineNo] Not In (" + sItems + ") and ") + "Vendor_ID = " + lngVendor_ID;
 
             GarnoNex.csGlobal cg = new GarnoNex.csGlobal();
             PCData.csData CoData = new PCData.csData();

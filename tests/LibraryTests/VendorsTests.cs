@@ -138,7 +138,7 @@ INSERT INTO tblPO (Vendor_ID, PO_Number, PO_Date, PO_Total, PO_BalanceDue) VALUE
             var ofProduct = new csVendorProducts { Product_ID = bolt };
             ofProduct.SelectVendorsProducts();
             Assert.Equal("", ofProduct.ErrorReturn);
-            Assert.Equal(new object[] { "Acme", "Beta" }, ofProduct.ProductsVendor.Rows.Cast<DataRow>().Select(r => r["Company Name"]).ToArray());
+            Assert.Equal(new object[] { "Acme", "Beta" }, ofProduct.VendorsProduct.Rows.Cast<DataRow>().Select(r => r["Company Name"]).ToArray());
 
             // The vendor keeps line 1 only; line 3 (Beta's) is another vendor's and stays.
             var prune = new csVendorProducts { Vendor_ID = acme, VendorItems = "1" };
@@ -151,7 +151,7 @@ INSERT INTO tblPO (Vendor_ID, PO_Number, PO_Date, PO_Total, PO_BalanceDue) VALUE
             prune = new csVendorProducts { Product_ID = bolt, VendorItems = "3" };
             prune.DeleteVendorsProduct();
             ofProduct.SelectVendorsProducts();
-            Assert.Equal(new object[] { "Beta" }, ofProduct.ProductsVendor.Rows.Cast<DataRow>().Select(r => r["Company Name"]).ToArray());
+            Assert.Equal(new object[] { "Beta" }, ofProduct.VendorsProduct.Rows.Cast<DataRow>().Select(r => r["Company Name"]).ToArray());
         }
     }
 }

@@ -235,9 +235,9 @@ namespace PCData
 				}
 
 				DataTable dtFillDate = new DataTable("FillDate");
-				// The name is appended unconditionally, and the field keeps the result. Later
-				// calls on this instance see ".vdb4" and stay on the clean file.
-				sConnVistaDB = sConnVistaDB + sDataBaseNameClean;
+				// Any file name already appended is replaced by the clean name, and the field keeps
+				// the result. Later calls on this instance see ".vdb4" and stay on the clean file.
+				sConnVistaDB = sConnVistaDB.Replace(sDataBaseNameClean, "").Replace(sDataBaseName, "") + sDataBaseNameClean;
 
 				oConn.ConnectionString = sConnVistaDB;
 				oComm.SelectCommand = new VistaDBCommand(sSQL,oConn);
@@ -313,6 +313,8 @@ namespace PCData
 			{
 				sErrorReturn = oErr.Message;
 				oErr = null;
+				if (oConn != null)
+					oConn.Close();
 			}
 
 		}
@@ -497,8 +499,8 @@ namespace PCData
 			try
 			{
 				cmd.ExecuteNonQuery();
-				// The cast requires an int return value. A null or other type throws here, which
-				// skips the Close below.
+				// The cast requires an int return value. A null or other type throws here, and the
+				// connection is then closed in the catch.
 				iInsertID = (int)cmd.Parameters["RETURN_VALUE"].Value;
 				cmd.Connection.Close();
 				oConn = null;
@@ -509,6 +511,8 @@ namespace PCData
 				// Appends to earlier messages instead of replacing them, so errors from parameter
 				// setup stay visible.
 				sErrorReturn = sErrorReturn + oErr.Message;
+				if (cmd != null && cmd.Connection != null)
+					cmd.Connection.Close();
 				oErr = null;
 			}
 
@@ -526,6 +530,8 @@ namespace PCData
 			{
 				sErrorReturn = oErr.Message;
 				oErr = null;
+				if (cmd != null && cmd.Connection != null)
+					cmd.Connection.Close();
 			}
 
 		}
@@ -560,6 +566,8 @@ namespace PCData
 			{
 				sErrorReturn = oErr.Message;
 				oErr = null;
+				if (oConn != null)
+					oConn.Close();
 			}
 
 		}

@@ -56,7 +56,14 @@ namespace InvoiceItems
                 strSQL = strSQL + "    , Price ";
                 strSQL = strSQL + "    , Price * Quantity as [Line Total] ";
                 strSQL = strSQL + " From tblInvoiceItems ";
-                strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator.ToString() + " " + sSearchText.ToString();
+                if (sSearchOperator.Contains("<value>"))
+                {
+                    strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator.Replace("<value>", sSearchText.Replace("'", "''"));
+                }
+                else
+                {
+                    strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator.ToString() + " " + sSearchText.ToString();
+                }
                 strSQL = strSQL + " Order By Item_Order ";
 
                 return strSQL;

@@ -299,6 +299,7 @@ namespace InvoiceItems
             clsData.ExecuteUpdateSQL();
 
             UpdateStockLevel();
+            this.QuantityHold = this.Quantity;
 
             if (clsData.ErrorReturn != "")
             {
@@ -359,6 +360,7 @@ namespace InvoiceItems
             this.Item_ID = clsData.InsertID;
 
             UpdateStockLevel();
+            this.QuantityHold = this.Quantity;
 
             if (clsData.ErrorReturn != "")
             {

@@ -205,6 +205,9 @@ namespace LibraryTests
             read.UpdateInvoiceItems();
             Assert.Equal("", read.ErrorReturn);
             Assert.Equal(5, stock());
+            // Saved again unchanged, the item takes no more stock.
+            read.UpdateInvoiceItems();
+            Assert.Equal(5, stock());
 
             var again = new csInvoiceItem { Item_ID = 1 };
             again.SelectInvoiceItems();

@@ -44,6 +44,7 @@ namespace DashBoard
             DashTotals.ConnVistaDB = Global.Conn.ToString();
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
+            this.ErrorReturn = "";
             // ReportOut is replaced only on success; on error it keeps any earlier table and
             // ErrorReturn carries the message.
             if (DashTotals.ErrorReturn == "")

@@ -98,6 +98,8 @@ namespace Reporting
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
+            ErrorReturn = "";
+
             if (cDs.ErrorReturn == "")
             {
                 //Fill data table and write out to XML format
@@ -128,6 +130,8 @@ namespace Reporting
             cDs.ConnVistaDB = gbl.Conn.ToString();
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
+
+            ErrorReturn = "";
 
             if (cDs.ErrorReturn == "")
             {

@@ -94,6 +94,8 @@ namespace Reporting
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
+            ErrorReturn = "";
+
             // On failure ReportOut is not replaced and no file is written.
             if (cDs.ErrorReturn == "")
             {

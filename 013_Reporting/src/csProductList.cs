@@ -47,6 +47,8 @@ namespace Reporting
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
+            ErrorReturn = "";
+
             // An empty ErrorReturn means success. On failure ReportOut and the XML file are left
             // as they were.
             if (cDs.ErrorReturn == "")

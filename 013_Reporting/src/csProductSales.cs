@@ -92,6 +92,8 @@ namespace Reporting
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
+            ErrorReturn = "";
+
             dr = null;
 
             if (cDs.ErrorReturn == "")

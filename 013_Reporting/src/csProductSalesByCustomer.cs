@@ -93,6 +93,8 @@ namespace Reporting
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
+            ErrorReturn = "";
+
             dr = null;
 
             if (cDs.ErrorReturn == "")

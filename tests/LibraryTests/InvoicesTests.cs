@@ -205,6 +205,9 @@ namespace LibraryTests
             read.UpdateInvoiceItems();
             Assert.Equal("", read.ErrorReturn);
             Assert.Equal(5, stock());
+            // Saved again unchanged, the item takes no more stock.
+            read.UpdateInvoiceItems();
+            Assert.Equal(5, stock());
 
             var again = new csInvoiceItem { Item_ID = 1 };
             again.SelectInvoiceItems();
@@ -268,6 +271,9 @@ namespace LibraryTests
             var empty = new csCalcInvoice { Shipping = 5m, Tax_Rate = 10 };
             empty.Invoice_ID = 2;
             Assert.Equal(new[] { 0m, 0.5m, 5.5m, 0m, 5.5m }, new[] { empty.SubTotal, empty.Tax, empty.Total, empty.Payments, empty.BalanceDue });
+            // The same object moved on to the invoice with no items or payments keeps nothing of invoice 1.
+            plain.Invoice_ID = 2;
+            Assert.Equal(new[] { 0m, 0m }, new[] { plain.SubTotal, plain.Payments });
         }
 
         [Fact]

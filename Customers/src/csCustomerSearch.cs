@@ -109,7 +109,7 @@ namespace Customers
 
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             
             oData.SQL = sSQL;
             oData.FillDataTableVistaDB();

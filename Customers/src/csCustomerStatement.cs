@@ -39,7 +39,7 @@ namespace Customers
 
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             
             oData.SQL = msSQL;
             oData.FillDataTableVistaDB();
@@ -66,7 +66,7 @@ namespace Customers
 
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             oData.SQL = msSQL;
             oData.FillDataSetVistaDB();
@@ -92,7 +92,7 @@ namespace Customers
 
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             
             oData.SQL = msSQL;
             oData.FillDataTableVistaDB();

@@ -912,7 +912,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1236,7 +1236,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandUpdate( "sp_Customers_Update" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
@@ -1323,7 +1323,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandUpdate( "sp_Customers_Update_All_Active" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
@@ -1369,7 +1369,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandInsert( "sp_Customers_Insert" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
@@ -1461,7 +1461,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1504,7 +1504,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1545,7 +1545,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1594,7 +1594,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandUpdate( "sp_Customers_Update_30_60_90" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
@@ -1624,7 +1624,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1653,7 +1653,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1686,7 +1686,7 @@ namespace Customers
 			GarnoNex.csGlobal cC = new GarnoNex.csGlobal( );
 			PCData.csData cD = new PCData.csData( );
 
-			cD.ConnVistaDB = cC.Conn.ToString( );
+			cD.ConnVistaDB = cC.Conn;
 			cD.SQL = strSQL;
 			cD.FillDataTableVistaDB( );
 
@@ -1706,7 +1706,7 @@ namespace Customers
 			GarnoNex.csGlobal cC = new GarnoNex.csGlobal( );
 			PCData.csData cD = new PCData.csData( );
 
-			cD.ConnVistaDB = cC.Conn.ToString( );
+			cD.ConnVistaDB = cC.Conn;
 			cD.SetCommandUpdate( "sp_Customer_Delete" );
 
 			cD.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );

@@ -83,7 +83,7 @@ namespace DashBoard
             // keep the fixed en-US form set by the properties.
             sSQL = "sp_Dashboard_Products_Category_Totals '" + sFromDate + "', '" + sToDate + "'";
             this.sErrorReturn = "";
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             // An empty ErrorReturn is the only success signal; on failure ReportOut keeps whatever
@@ -106,7 +106,7 @@ namespace DashBoard
             csData DashTotals = new csData();
             sSQL = "sp_Dashboard_Products_Category_Totals_Profit '" + sFromDate + "', '" + sToDate + "'";
             this.sErrorReturn = "";
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             if (DashTotals.ErrorReturn == "")
@@ -127,7 +127,7 @@ namespace DashBoard
             csData DashTotals = new csData();
             sSQL = "sp_Dashboard_Products_Category_Totals_By_Day '" + sFromDate + "', '" + sToDate + "'";
             this.sErrorReturn = "";
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             if (DashTotals.ErrorReturn == "")

@@ -41,7 +41,7 @@ namespace DashBoard
             string sSQL = "sp_Customers_Get_30_60_90_ALL";
             csGlobal Global = new csGlobal();
             csData DashTotals = new csData();
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             this.ErrorReturn = "";

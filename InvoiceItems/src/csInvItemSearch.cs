@@ -81,7 +81,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
 
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 

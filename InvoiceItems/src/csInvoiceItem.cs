@@ -231,7 +231,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
             System.Data.DataRow myRow = null;
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 
@@ -277,7 +277,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
 
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SetCommandUpdate("sp_InvoiceItems_Update");
             clsData.SetParameterInt("@Item_ID", Convert.ToInt32(lngItem_ID));
             clsData.SetParameterInt("@Invoice_ID", Convert.ToInt32(lngInvoice_ID));
@@ -320,7 +320,7 @@ namespace InvoiceItems
             GarnoNex.csGlobal clsGlobal = new GarnoNex.csGlobal();
             PCData.csData clsData = new PCData.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SetCommandUpdate("sp_InvoiceItems_Delete");
             clsData.SetParameterInt("@Item_ID", Convert.ToInt32(lngItem_ID));
             clsData.ExecuteUpdateSQL();
@@ -337,7 +337,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
 
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SetCommandInsert("sp_InvoiceItems_Insert");
             clsData.SetParameterInt("@Item_ID", Convert.ToInt32(lngItem_ID));
             clsData.SetParameterInt("@Invoice_ID", Convert.ToInt32(lngInvoice_ID));

@@ -176,7 +176,7 @@ namespace InvoicePayments
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
             System.Data.DataRow dr = null;
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -249,7 +249,7 @@ namespace InvoicePayments
             //initiate classes                     
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();                        
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -269,7 +269,7 @@ namespace InvoicePayments
             //initiate classes                     
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -289,7 +289,7 @@ namespace InvoicePayments
             //initiate classes                     
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -308,7 +308,7 @@ namespace InvoicePayments
             //initiate classes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SetCommandUpdate("sp_Payments_Update");
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
@@ -347,7 +347,7 @@ namespace InvoicePayments
             //initiate classes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SetCommandUpdate("sp_Payments_Delete");
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.ExecuteUpdateSQL();
@@ -363,7 +363,7 @@ namespace InvoicePayments
             //initiate classes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SetCommandInsert("sp_Payments_Insert");
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));

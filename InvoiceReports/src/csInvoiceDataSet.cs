@@ -40,7 +40,7 @@ namespace InvoiceReports
 			
 			PCData.csData AccessData=new PCData.csData();
 
-			AccessData.ConnVistaDB=Global.Conn.ToString();
+			AccessData.ConnVistaDB=Global.Conn;
 			AccessData.SQL=SQLStr;
 			AccessData.FillDataTableVistaDB();
 			// An empty ErrorReturn from the data layer is the only success signal checked here.

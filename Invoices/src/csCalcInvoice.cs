@@ -157,7 +157,7 @@ namespace Invoices
             DataRow drItem = null;
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values
@@ -217,7 +217,7 @@ namespace Invoices
             DataRow drItem = null;
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values

@@ -86,7 +86,7 @@ namespace Invoices
             bInvoiceOk = false;
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values
@@ -133,7 +133,7 @@ namespace Invoices
             csData cData = new csData();
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values

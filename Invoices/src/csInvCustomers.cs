@@ -71,7 +71,7 @@ namespace Invoices
             csData cData = new csData();
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values
@@ -104,7 +104,7 @@ namespace Invoices
             csData cData = new csData();
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values

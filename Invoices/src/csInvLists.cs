@@ -53,7 +53,7 @@ namespace Invoices
             csData cData = new csData();
 
             //Initialize the class
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
 
             //Load values

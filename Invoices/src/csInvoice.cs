@@ -754,7 +754,7 @@ namespace Invoices
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
             DataRow dr = null;
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             // The ID is joined straight into the command text. It is a long, so only digits and an
             // optional minus sign can appear in it.
             strSQL = "sp_Invoices_Select " + Invoice_ID;
@@ -1027,7 +1027,7 @@ namespace Invoices
         {
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandUpdate("sp_Invoices_Update");
             // Invoice_ID and EmployeeID are long in this class but go out as 32-bit ints.
             // Convert.ToInt32 throws OverflowException for a value above Int32.MaxValue, before
@@ -1113,7 +1113,7 @@ namespace Invoices
         {
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandUpdate("sp_Invoice_Delete");
             csData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
             csData.ExecuteUpdateSQL();
@@ -1132,7 +1132,7 @@ namespace Invoices
         {
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandUpdate("sp_Invoices_Update_Customer_ID");
             csData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
             csData.SetParameterDouble("@Customer_ID", System.Convert.ToDouble(dblCustomer_ID));
@@ -1148,7 +1148,7 @@ namespace Invoices
         {
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandInsert("sp_Invoices_Insert");
             // The ID passed in here is the current value. The key the database assigns is read
             // back from InsertID once the insert has run.
@@ -1233,7 +1233,7 @@ namespace Invoices
         {
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandUpdate("sp_Invoices_Update_Template");
             csData.SetParameterVarChar("@Template", strTemplate);
             csData.ExecuteUpdateSQL();
@@ -1251,7 +1251,7 @@ namespace Invoices
         {
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandUpdate("sp_Invoices_Update_Terms");
             csData.SetParameterVarChar("@Terms", strTerms);
             csData.ExecuteUpdateSQL();
@@ -1274,7 +1274,7 @@ namespace Invoices
             string strSQL;
             GarnoNex.csGlobal csGlobal = new GarnoNex.csGlobal();
             PCData.csData csData = new PCData.csData();
-            csData.ConnVistaDB = csGlobal.Conn.ToString();
+            csData.ConnVistaDB = csGlobal.Conn;
             // The query text has no values from the object in it, so nothing here depends on the
             // current invoice's fields.
             strSQL = "select * from tblInvoices where Status = 'Paid' and Invoice_ID Not In (Select Invoice_ID From tblPayments)";

@@ -175,7 +175,7 @@ namespace Invoices
             csGlobal GlobalClass = new csGlobal();
             csData Data = new csData();
 
-            Data.ConnVistaDB = GlobalClass.Conn.ToString();
+            Data.ConnVistaDB = GlobalClass.Conn;
             Data.SQL = sSQL;
             Data.FillDataTableVistaDB();
 

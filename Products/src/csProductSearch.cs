@@ -185,7 +185,7 @@ namespace Products
                 csGlobal Conn = new csGlobal();
                 csData cData = new csData();
 
-                cData.ConnVistaDB = Conn.Conn.ToString();
+                cData.ConnVistaDB = Conn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -213,7 +213,7 @@ namespace Products
                     csGlobal Conn = new csGlobal();
                     csData cData = new csData();
 
-                    cData.ConnVistaDB = Conn.Conn.ToString();
+                    cData.ConnVistaDB = Conn.Conn;
                     cData.SQL = strSelect;
                     cData.FillDataTableVistaDB();
 

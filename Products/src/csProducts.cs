@@ -206,7 +206,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -279,7 +279,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SetCommandUpdate("sp_Products_Update");
 
                 cData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -325,7 +325,7 @@ namespace Products
                 if (cConn == null)
                     cConn = new csGlobal();
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SetCommandInsert("sp_Products_Insert");
 
                 cData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -373,7 +373,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SetCommandUpdate("sp_Products_Delete");
 
                 cData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -402,7 +402,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -430,7 +430,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 

@@ -88,7 +88,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -113,7 +113,7 @@ namespace Products
                 csData cData2 = new csData();
                 DataRow dr = null;
 
-                cData2.ConnVistaDB = cConn2.Conn.ToString();
+                cData2.ConnVistaDB = cConn2.Conn;
                 cData2.SQL = strSelect;
                 cData2.FillDataTableVistaDB();
 
@@ -151,7 +151,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 

@@ -95,7 +95,7 @@ namespace PurchaseOrder
 			csData objData = new csData();
 						
 			// assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 
 			DataRow drDataOut=null;
                 
@@ -133,7 +133,7 @@ namespace PurchaseOrder
 			csData objData = new csData();
 						
 			// assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 
 			//create the SQL select statement
 			sSQL = "sp_PO_Number_Increment";

@@ -455,7 +455,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				datGateway.SQL = strSQL;
 				datGateway.FillDataTableVistaDB();
 
@@ -663,7 +663,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				datGateway.SQL = strSQL;
 				datGateway.FillDataTableVistaDB();
 
@@ -688,7 +688,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				
 				datGateway.SetCommandUpdate(spName);
 				// Each long id is narrowed with Convert.ToInt32, which throws OverflowException
@@ -761,7 +761,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				
 				datGateway.SetCommandUpdate(spName);
 				datGateway.SetParameterInt("@PO_ID", Convert.ToInt32(lngPO_ID));
@@ -783,7 +783,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				
 				datGateway.SetCommandInsert(spName);
 				// The current PO_ID is sent on insert as well, so the procedure receives every
@@ -871,7 +871,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-			datGateway.ConnVistaDB = go.Conn.ToString();
+			datGateway.ConnVistaDB = go.Conn;
 			datGateway.SQL = strSQL;
 			datGateway.FillDataTableVistaDB();
 

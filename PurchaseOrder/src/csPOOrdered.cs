@@ -204,7 +204,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POItemsOrdered_Select " + PO_Order_Item_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -248,7 +248,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POItemsOrdered_Select_All";
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -277,7 +277,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POItemsOrdered_Select_All_PO " + PO_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -300,7 +300,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandUpdate("sp_POItemsOrdered_Update");
 
@@ -330,7 +330,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandInsert("sp_POItemsOrdered_Insert");
 
@@ -374,7 +374,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			// assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = sSQL;
 			objData.UpdateDataVistaDB();
 

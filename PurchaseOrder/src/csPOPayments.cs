@@ -345,7 +345,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POPayments_Select " + lngPO_Payment_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -401,7 +401,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POPayments_Select_All";
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -430,7 +430,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POPayments_Select_All_List " + lngPO_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -453,7 +453,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandUpdate("sp_POPayments_Update");
 
@@ -495,7 +495,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandInsert("sp_POPayments_Insert");
 
@@ -543,7 +543,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			// assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = sSQL;
 			objData.UpdateDataVistaDB();
 

@@ -85,7 +85,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -127,7 +127,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -148,7 +148,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -168,7 +168,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandUpdate("sp_POItemsReceived_Update");
 			oData.SetParameterInt("@PO_Receive_Item_ID", System.Convert.ToInt32(lngPO_Receive_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
@@ -190,7 +190,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandInsert("sp_POItemsReceived_Insert");
 			oData.SetParameterInt("@PO_Receive_Item_ID", System.Convert.ToInt32(lngPO_Receive_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
@@ -214,7 +214,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.UpdateDataVistaDB();
 			if (oData.ErrorReturn != "")

@@ -91,7 +91,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -138,7 +138,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -184,7 +184,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -204,7 +204,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandUpdate("sp_POItemsReturned_Update");
 			oData.SetParameterInt("@PO_Return_Item_ID", System.Convert.ToInt32(lngPO_Return_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
@@ -228,7 +228,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandInsert("sp_POItemsReturned_Insert");
 			oData.SetParameterInt("@PO_Return_Item_ID", System.Convert.ToInt32(lngPO_Return_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));

@@ -55,7 +55,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 

@@ -73,7 +73,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -113,7 +113,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -134,7 +134,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -154,7 +154,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandUpdate("sp_POItemsUnstock_Update");
 			oData.SetParameterInt("@PO_Unstock_Item_ID", System.Convert.ToInt32(lngPO_Unstock_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
@@ -175,7 +175,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandInsert("sp_POItemsUnstock_Insert");
 			oData.SetParameterInt("@PO_Unstock_Item_ID", System.Convert.ToInt32(lngPO_Unstock_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));

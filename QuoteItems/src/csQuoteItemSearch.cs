@@ -44,7 +44,7 @@ namespace QuoteItems
 
           // Get the data
           csData oData = new csData();
-          oData.ConnVistaDB = oGlobal.Conn.ToString();
+          oData.ConnVistaDB = oGlobal.Conn;
           oData.SQL = sSQL;
           oData.FillDataTableVistaDB();
 

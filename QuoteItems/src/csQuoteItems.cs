@@ -129,7 +129,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
 
@@ -174,7 +174,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
 
@@ -195,7 +195,7 @@ namespace QuoteItems
             csData oData = new csData();
 
             //  Connect to the data
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             //  Build the update command
             oData.SetCommandUpdate("sp_QuoteItems_Update");
@@ -235,7 +235,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             //  Build the insert command
             oData.SetCommandInsert("sp_QuoteItems_Insert");
@@ -276,7 +276,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             //  Build the delete command
             oData.SetCommandUpdate("sp_QuoteItems_Delete");

@@ -51,7 +51,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
 

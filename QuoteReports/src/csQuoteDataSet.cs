@@ -51,7 +51,7 @@ namespace QuoteReports
             csGlobal clsGlobal = new csGlobal();
             csData clsData = new csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
 

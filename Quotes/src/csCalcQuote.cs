@@ -129,7 +129,7 @@ namespace Quotes
             csData oData = new csData();
             DataRow dr = null;
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
 

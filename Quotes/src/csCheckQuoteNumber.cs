@@ -70,7 +70,7 @@ namespace Quotes
             csData oData = new csData();
             DataRow dr = null;
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
             
@@ -109,7 +109,7 @@ namespace Quotes
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
             

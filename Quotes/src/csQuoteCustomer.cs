@@ -54,7 +54,7 @@ namespace Quotes
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL ;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -81,7 +81,7 @@ namespace Quotes
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL ;
 			oData.FillDataTableVistaDB();
 

@@ -200,7 +200,7 @@ namespace Quotes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData cData;
             cData = new PCData.csData();
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = sCommand;
             cData.FillDataTableVistaDB();
             if (cData.ErrorReturn == "")

@@ -519,7 +519,7 @@ namespace Quotes
             PCData.csData     cData;
             DataRow drReturn = null;
             cData = new PCData.csData();
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = sCommand;
             cData.FillDataTableVistaDB();
             if (cData.ErrorReturn == "")
@@ -751,7 +751,7 @@ namespace Quotes
 			PCData.csData cData = new PCData.csData();
 			
 
-			cData.ConnVistaDB = cGlobal.Conn.ToString();
+			cData.ConnVistaDB = cGlobal.Conn;
 			cData.SetCommandUpdate("sp_Quotes_Update");
 
 			cData.SetParameterInt("@Quote_ID", Convert.ToInt32(lngQuote_ID));
@@ -823,7 +823,7 @@ namespace Quotes
 			GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
 			PCData.csData cData = new PCData.csData();
 
-			cData.ConnVistaDB = cGlobal.Conn.ToString();
+			cData.ConnVistaDB = cGlobal.Conn;
 			cData.SetCommandInsert("sp_Quotes_Insert");
 
 			cData.SetParameterDouble("@Customer_ID", Convert.ToDouble(dblCustomer_ID));
@@ -894,7 +894,7 @@ namespace Quotes
 			GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
 			PCData.csData cData = new PCData.csData();
 			
-			cData.ConnVistaDB = cGlobal.Conn.ToString();
+			cData.ConnVistaDB = cGlobal.Conn;
 			cData.SetCommandUpdate("sp_Quote_Delete"); 
 
             cData.SetParameterInt("@Quote_ID", Convert.ToInt32(lngQuote_ID));

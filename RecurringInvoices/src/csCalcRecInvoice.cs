@@ -107,7 +107,7 @@ namespace RecurringInvoices
             csData cData = new csData();
             DataRow dr = null;
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 

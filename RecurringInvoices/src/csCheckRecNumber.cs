@@ -70,7 +70,7 @@ namespace RecurringInvoices
             // free.
             bRecInvoiceOk = false;
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -104,7 +104,7 @@ namespace RecurringInvoices
                 csGlobal cGlobal = new csGlobal();
                 csData cData = new csData();
 
-                cData.ConnVistaDB = cGlobal.Conn.ToString();
+                cData.ConnVistaDB = cGlobal.Conn;
                 cData.SQL = strSql;
                 cData.FillDataTableVistaDB();
 
@@ -122,7 +122,7 @@ namespace RecurringInvoices
             csData cData = new csData();
             DataRow dr = null;
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 

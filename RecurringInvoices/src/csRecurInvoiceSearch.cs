@@ -56,7 +56,7 @@ namespace RecurringInvoices
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -69,7 +69,7 @@ namespace RecurringInvoices
             {
                 // The error text has the connection string added to it, so anything shown or
                 // logged from ErrorReturn contains it too.
-                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn.ToString();
+                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn;
             }
 
             cData = null;
@@ -83,7 +83,7 @@ namespace RecurringInvoices
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -93,7 +93,7 @@ namespace RecurringInvoices
             }
             else
             {
-                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn.ToString();
+                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn;
             }
 
             cData = null;
@@ -108,7 +108,7 @@ namespace RecurringInvoices
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -118,7 +118,7 @@ namespace RecurringInvoices
             }
             else
             {
-                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn.ToString();
+                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn;
             }
 
             cData = null;

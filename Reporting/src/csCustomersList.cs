@@ -44,7 +44,7 @@ namespace Reporting
             csGlobal gbl = new csGlobal();
             csData cDs = new csData();
 
-            cDs.ConnVistaDB = gbl.Conn.ToString();
+            cDs.ConnVistaDB = gbl.Conn;
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 
@@ -83,7 +83,7 @@ namespace Reporting
             csGlobal gbl = new csGlobal();
             csData cDs = new csData();
 
-            cDs.ConnVistaDB = gbl.Conn.ToString();
+            cDs.ConnVistaDB = gbl.Conn;
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 

@@ -43,7 +43,7 @@ namespace Reporting
             csGlobal gbl = new csGlobal();
             csData cDs = new csData();
 
-            cDs.ConnVistaDB = gbl.Conn.ToString();
+            cDs.ConnVistaDB = gbl.Conn;
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 

@@ -89,7 +89,7 @@ namespace Reporting
             csData cDs = new csData();
             DataRow dr;
 
-            cDs.ConnVistaDB = gbl.Conn.ToString();
+            cDs.ConnVistaDB = gbl.Conn;
             cDs.SQL = sSQL;
             cDs.FillDataTableVistaDB();
 

@@ -86,7 +86,7 @@ namespace Settings
 			PCData.csData oData=new PCData.csData();
 			System.Data.DataRow drDataList=null;
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SQL=sSQL;
 			oData.FillDataTableVistaDB();
 			
@@ -127,7 +127,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SQL=sSQL;
 			oData.FillDataTableVistaDB();
 			
@@ -149,7 +149,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SQL=sSQL;
 			oData.FillDataTableVistaDB();
 			
@@ -172,7 +172,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SetCommandUpdate("sp_PaymentTypes_Update");
 			// Convert.ToInt32 throws OverflowException for an ID outside the int range; this is
 			// not turned into ErrorReturn.
@@ -193,7 +193,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SetCommandInsert("sp_PaymentTypes_Insert");
 			oData.SetParameterInt("@Payment_ID",System.Convert.ToInt32(lngPayment_ID));
 			oData.SetParameterVarChar("@Option_Name",strOption_Name);
@@ -212,7 +212,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			// Delete runs through the insert command path with only the ID parameter.
 			oData.SetCommandInsert("sp_PaymentTypes_Delete");
 			oData.SetParameterInt("@Payment_ID",System.Convert.ToInt32(lngPayment_ID));

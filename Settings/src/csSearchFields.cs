@@ -107,7 +107,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SQL=sSQL;
 			oData.FillDataTableVistaDB();
 			
@@ -132,7 +132,7 @@ namespace Settings
 			PCData.csData oData=new PCData.csData();
 			System.Data.DataRow drDataList=null;
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SQL=sSQL;
 			oData.FillDataTableVistaDB();
 			

@@ -1360,7 +1360,7 @@ namespace Settings
             DataRow dr = null;
 
             // setup the search parmeters
-            csD.ConnVistaDB = csG.Conn.ToString();
+            csD.ConnVistaDB = csG.Conn;
             csD.SQL = strSQL;
 
             // run the search
@@ -1620,7 +1620,7 @@ namespace Settings
             PCData.csData csD = new PCData.csData();
 
             // setup the search parmeters
-            csD.ConnVistaDB = csG.Conn.ToString();
+            csD.ConnVistaDB = csG.Conn;
 
             // run the search
             csD.SetCommandUpdate("sp_Settings_Update");

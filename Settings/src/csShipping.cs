@@ -25,7 +25,7 @@ namespace Settings
 			GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
 			PCData.csData oData=new PCData.csData();
 			
-			oData.ConnVistaDB=oG.Conn.ToString();
+			oData.ConnVistaDB=oG.Conn;
 			oData.SQL=sSQL;
 			oData.FillDataTableVistaDB();
 			

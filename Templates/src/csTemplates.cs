@@ -84,7 +84,7 @@ namespace Templates
             // category is sent as an empty string.
             string SQL = "sp_Templates_Select_All '" + (this.Template_Category ?? "").Replace("'", "''") + "'";
 
-            oD.ConnVistaDB = oG.Conn.ToString();
+            oD.ConnVistaDB = oG.Conn;
             oD.SQL = SQL;
             oD.FillDataTableVistaDB();
 
@@ -107,7 +107,7 @@ namespace Templates
             // Lists only rows whose type is exactly 'REPX', whatever the current category is.
             string SQL = "Select * From tblTemplates Where Template_File_Type = 'REPX'";
 
-            oD.ConnVistaDB = oG.Conn.ToString();
+            oD.ConnVistaDB = oG.Conn;
             oD.SQL = SQL;
             oD.FillDataTableVistaDB();
 
@@ -128,7 +128,7 @@ namespace Templates
             PCData.csData oD = new PCData.csData();
             DataRow dr = null;
 
-            oD.ConnVistaDB = oG.Conn.ToString();
+            oD.ConnVistaDB = oG.Conn;
             oD.SQL = SQL;
             oD.FillDataTableVistaDB();
 
@@ -194,7 +194,7 @@ namespace Templates
             GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
             PCData.csData oD = new PCData.csData();
 
-            oD.ConnVistaDB = oG.Conn.ToString();
+            oD.ConnVistaDB = oG.Conn;
             oD.SetCommandUpdate("sp_Templates_Update");
 
             // Convert.ToInt32 throws OverflowException if the long ID is outside the Int32 range.
@@ -219,7 +219,7 @@ namespace Templates
             GarnoNex.csGlobal oG = new GarnoNex.csGlobal();
             PCData.csData oD = new PCData.csData();
 
-            oD.ConnVistaDB = oG.Conn.ToString();
+            oD.ConnVistaDB = oG.Conn;
             oD.SetCommandInsert("sp_Templates_Insert");
             // The current ID is sent to the insert procedure as well. A value past the Int32 range
             // throws before anything is saved.
@@ -251,7 +251,7 @@ namespace Templates
             PCData.csData oD = new PCData.csData();
             DataRow dr = null;
 
-            oD.ConnVistaDB = oG.Conn.ToString();
+            oD.ConnVistaDB = oG.Conn;
             oD.SQL = SQL;
             oD.FillDataTableVistaDB();
 

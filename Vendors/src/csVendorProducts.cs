@@ -124,7 +124,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -165,7 +165,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -203,7 +203,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandUpdate("sp_ProductVendors_Update");
                 CoData.SetParameterInt("@LineNo", Convert.ToInt32(lngLineNo));
                 CoData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -227,7 +227,7 @@ namespace Vendors
             PCData.csData CoData = new PCData.csData();
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandInsert("sp_ProductVendors_Insert");
                 CoData.SetParameterInt("@LineNo", Convert.ToInt32(lngLineNo));
                 CoData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -254,7 +254,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -278,7 +278,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -304,7 +304,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.UpdateDataVistaDB();
                 if (CoData.ErrorReturn != "")
@@ -328,7 +328,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.UpdateDataVistaDB();
                 if (CoData.ErrorReturn != "")

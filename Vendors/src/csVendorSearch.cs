@@ -82,7 +82,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")

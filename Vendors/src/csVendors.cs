@@ -245,7 +245,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -321,7 +321,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandUpdate("sp_Vendors_Update");
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
                 CoData.SetParameterVarChar("@Terms", strTerms);
@@ -364,7 +364,7 @@ namespace Vendors
             PCData.csData CoData = new PCData.csData();
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandInsert("sp_Vendors_Insert");
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
                 CoData.SetParameterVarChar("@Terms", strTerms);
@@ -407,7 +407,7 @@ namespace Vendors
             PCData.csData CoData = new PCData.csData();
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandUpdate("sp_Vendors_Delete");
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
                 CoData.ExecuteUpdateSQL();
@@ -428,7 +428,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")

@@ -62,7 +62,7 @@ namespace InvoiceItems
                 }
                 else
                 {
-                    strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator.ToString() + " " + sSearchText.ToString();
+                    strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator + " " + sSearchText.ToString();
                 }
                 strSQL = strSQL + " Order By Item_Order ";
 

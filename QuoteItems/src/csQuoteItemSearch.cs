@@ -91,7 +91,7 @@ namespace QuoteItems
               sSQL = sSQL + " From tblQuoteItems ";
 
               // Where
-              sSQL = sSQL + "WHERE " + sSearchBy.ToString() + " " + (sSearchOperator.Contains("<value>") ? sSearchOperator.Replace("<value>", sSearchText.Replace("'", "''")) : sSearchOperator.ToString() + " " + sSearchText.ToString());
+              sSQL = sSQL + "WHERE " + sSearchBy.ToString() + " " + (sSearchOperator.Contains("<value>") ? sSearchOperator.Replace("<value>", sSearchText.Replace("'", "''")) : sSearchOperator + " " + sSearchText.ToString());
 
               // Order By
               sSQL = sSQL + " Order By Item_Order ";

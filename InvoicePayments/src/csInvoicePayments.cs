@@ -313,9 +313,9 @@ namespace InvoicePayments
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
             csPCData.SetParameterInt("@Customer_ID", System.Convert.ToInt32(lngCustomer_ID));
-            csPCData.SetParameterDateTime("@DateCreated", System.Convert.ToDateTime(dtDateCreated));
+            csPCData.SetParameterDateTime("@DateCreated", dtDateCreated);
             csPCData.SetParameterVarChar("@Payment_Type", strPayment_Type);
-            csPCData.SetParameterDecimal("@Payment_Amount", System.Convert.ToDecimal(decPayment_Amount));
+            csPCData.SetParameterDecimal("@Payment_Amount", decPayment_Amount);
             csPCData.SetParameterVarChar("@Check_Number", strCheck_Number);
             csPCData.SetParameterVarChar("@CC_Name", strCC_Name);
             csPCData.SetParameterVarChar("@CC_Street1", strCC_Street1);
@@ -330,9 +330,9 @@ namespace InvoicePayments
             csPCData.SetParameterVarChar("@CC_Exp_Year", strCC_Exp_Year);
             csPCData.SetParameterVarChar("@CC_CVV2", strCC_CVV2);
             csPCData.SetParameterVarChar("@Notes", strNotes);
-            csPCData.SetParameterBit("@Void", System.Convert.ToBoolean(blVoid));
+            csPCData.SetParameterBit("@Void", blVoid);
             csPCData.SetParameterVarChar("@Transaction_Log", strTransaction_Log);
-            csPCData.SetParameterDecimal("@Payment_Applied", System.Convert.ToDecimal(decPayment_Applied));
+            csPCData.SetParameterDecimal("@Payment_Applied", decPayment_Applied);
             csPCData.SetParameterInt("@Credit_ID", System.Convert.ToInt32(lngCredit_ID));
             csPCData.ExecuteUpdateSQL();
             if (csPCData.ErrorReturn != "")
@@ -368,9 +368,9 @@ namespace InvoicePayments
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
             csPCData.SetParameterInt("@Customer_ID", System.Convert.ToInt32(lngCustomer_ID));
-            csPCData.SetParameterDateTime("@DateCreated", System.Convert.ToDateTime(dtDateCreated));
+            csPCData.SetParameterDateTime("@DateCreated", dtDateCreated);
             csPCData.SetParameterVarChar("@Payment_Type", strPayment_Type);
-            csPCData.SetParameterDecimal("@Payment_Amount", System.Convert.ToDecimal(decPayment_Amount));
+            csPCData.SetParameterDecimal("@Payment_Amount", decPayment_Amount);
             csPCData.SetParameterVarChar("@Check_Number", strCheck_Number);
             csPCData.SetParameterVarChar("@CC_Name", strCC_Name);
             csPCData.SetParameterVarChar("@CC_Street1", strCC_Street1);
@@ -385,9 +385,9 @@ namespace InvoicePayments
             csPCData.SetParameterVarChar("@CC_Exp_Year", strCC_Exp_Year);
             csPCData.SetParameterVarChar("@CC_CVV2", strCC_CVV2);
             csPCData.SetParameterVarChar("@Notes", strNotes);
-            csPCData.SetParameterBit("@Void", System.Convert.ToBoolean(blVoid));
+            csPCData.SetParameterBit("@Void", blVoid);
             csPCData.SetParameterVarChar("@Transaction_Log", strTransaction_Log);
-            csPCData.SetParameterDecimal("@Payment_Applied", System.Convert.ToDecimal(decPayment_Applied));
+            csPCData.SetParameterDecimal("@Payment_Applied", decPayment_Applied);
             csPCData.SetParameterInt("@Credit_ID", System.Convert.ToInt32(lngCredit_ID));
             csPCData.ExecuteInsertSQL();
             if (csPCData.ErrorReturn != "")

@@ -1033,8 +1033,8 @@ namespace Invoices
             // Convert.ToInt32 throws OverflowException for a value above Int32.MaxValue, before
             // any SQL runs.
             csData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(this.lngInvoice_ID));
-            csData.SetParameterDouble("@Customer_ID", System.Convert.ToDouble(this.dblCustomer_ID));
-            csData.SetParameterDateTime("@Date_Created", System.Convert.ToDateTime(this.dtDate_Created));
+            csData.SetParameterDouble("@Customer_ID", this.dblCustomer_ID);
+            csData.SetParameterDateTime("@Date_Created", this.dtDate_Created);
             csData.SetParameterVarChar("@Invoice_Number", this.strInvoice_Number);
             // the update date should always be today
             csData.SetParameterDateTime("@Date_Updated", System.DateTime.Today);
@@ -1061,38 +1061,38 @@ namespace Invoices
             // round-tripping.
             csData.SetParameterVarChar("@Ship_Zi", this.strShip_Zip);
             csData.SetParameterVarChar("@Invoice_Notes", this.strInvoice_Notes);
-            csData.SetParameterDecimal("@SubTotal", System.Convert.ToDecimal(this.decSubTotal));
-            csData.SetParameterDecimal("@Shipping", System.Convert.ToDecimal(this.decShipping));
-            csData.SetParameterDecimal("@Tax", System.Convert.ToDecimal(this.decTax));
-            csData.SetParameterDecimal("@Tax2", System.Convert.ToDecimal(this.decTax2));
-            csData.SetParameterDecimal("@BalanceDue", System.Convert.ToDecimal(this.decBalanceDue));
-            csData.SetParameterDecimal("@Total", System.Convert.ToDecimal(this.decTotal));
-            csData.SetParameterDouble("@Recur_Master", System.Convert.ToDouble(this.dblRecur_Master));
-            csData.SetParameterDateTime("@Next_Invoice", System.Convert.ToDateTime(this.dtNext_Invoice));
+            csData.SetParameterDecimal("@SubTotal", this.decSubTotal);
+            csData.SetParameterDecimal("@Shipping", this.decShipping);
+            csData.SetParameterDecimal("@Tax", this.decTax);
+            csData.SetParameterDecimal("@Tax2", this.decTax2);
+            csData.SetParameterDecimal("@BalanceDue", this.decBalanceDue);
+            csData.SetParameterDecimal("@Total", this.decTotal);
+            csData.SetParameterDouble("@Recur_Master", this.dblRecur_Master);
+            csData.SetParameterDateTime("@Next_Invoice", this.dtNext_Invoice);
             csData.SetParameterVarChar("@Recur_Type", this.strRecur_Type);
-            csData.SetParameterBit("@Past_Due", System.Convert.ToBoolean(this.blPast_Due));
-            csData.SetParameterBit("@Recur_Error", System.Convert.ToBoolean(this.blRecur_Error));
+            csData.SetParameterBit("@Past_Due", this.blPast_Due);
+            csData.SetParameterBit("@Recur_Error", this.blRecur_Error);
             csData.SetParameterVarChar("@PO", this.strPO);
-            csData.SetParameterDouble("@Ship_Option", System.Convert.ToDouble(this.dblShip_Option));
+            csData.SetParameterDouble("@Ship_Option", this.dblShip_Option);
             csData.SetParameterInt("@EmployeeID", System.Convert.ToInt32(this.lngEmployeeID));
             csData.SetParameterVarChar("@Terms", this.strTerms);
-            csData.SetParameterDateTime("@Invoice_Date", System.Convert.ToDateTime(this.dtInvoice_Date));
-            csData.SetParameterDateTime("@Pay_By", System.Convert.ToDateTime(this.dtPay_By));
-            csData.SetParameterDateTime("@Emailed_On", System.Convert.ToDateTime(this.dtEmailed_On));
+            csData.SetParameterDateTime("@Invoice_Date", this.dtInvoice_Date);
+            csData.SetParameterDateTime("@Pay_By", this.dtPay_By);
+            csData.SetParameterDateTime("@Emailed_On", this.dtEmailed_On);
             csData.SetParameterVarChar("@Ship_Other", this.strShip_Other);
-            csData.SetParameterDateTime("@Printed_On", System.Convert.ToDateTime(this.dtPrinted_On));
-            csData.SetParameterBit("@Ship_Address_Same", System.Convert.ToBoolean(this.blShip_Address_Same));
-            csData.SetParameterDouble("@Tax_Rate", System.Convert.ToDouble(this.dblTax_Rate));
-            csData.SetParameterDouble("@Tax_Rate2", System.Convert.ToDouble(this.dblTax_Rate2));
-            csData.SetParameterDateTime("@Last_Invoice", System.Convert.ToDateTime(this.dtLast_Invoice));
+            csData.SetParameterDateTime("@Printed_On", this.dtPrinted_On);
+            csData.SetParameterBit("@Ship_Address_Same", this.blShip_Address_Same);
+            csData.SetParameterDouble("@Tax_Rate", this.dblTax_Rate);
+            csData.SetParameterDouble("@Tax_Rate2", this.dblTax_Rate2);
+            csData.SetParameterDateTime("@Last_Invoice", this.dtLast_Invoice);
             csData.SetParameterVarChar("@Template", this.strTemplate);
-            csData.SetParameterBit("@Print_Due_Date", System.Convert.ToBoolean(this.blPrint_Due_Date));
-            csData.SetParameterDouble("@Recur_Days", System.Convert.ToDouble(this.dblRecur_Days));
+            csData.SetParameterBit("@Print_Due_Date", this.blPrint_Due_Date);
+            csData.SetParameterDouble("@Recur_Days", this.dblRecur_Days);
             csData.SetParameterVarChar("@BillTo_Text", this.strBillTo_Text);
-            csData.SetParameterBit("@No_Batch_Print", System.Convert.ToBoolean(this.blNo_Batch_Print));
+            csData.SetParameterBit("@No_Batch_Print", this.blNo_Batch_Print);
             csData.SetParameterVarChar("@ShipTo_Text", this.strShipTo_Text);
             csData.SetParameterVarChar("@Bill_Name", this.strBill_Name);
-            csData.SetParameterBit("@Recur_Autopay", System.Convert.ToBoolean(this.blRecur_Autopay));
+            csData.SetParameterBit("@Recur_Autopay", this.blRecur_Autopay);
             csData.ExecuteUpdateSQL();
             if (csData.ErrorReturn != "")
             {
@@ -1135,7 +1135,7 @@ namespace Invoices
             csData.ConnVistaDB = csGlobal.Conn;
             csData.SetCommandUpdate("sp_Invoices_Update_Customer_ID");
             csData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
-            csData.SetParameterDouble("@Customer_ID", System.Convert.ToDouble(dblCustomer_ID));
+            csData.SetParameterDouble("@Customer_ID", dblCustomer_ID);
             csData.ExecuteUpdateSQL();
             if (csData.ErrorReturn != "")
             {
@@ -1153,12 +1153,12 @@ namespace Invoices
             // The ID passed in here is the current value. The key the database assigns is read
             // back from InsertID once the insert has run.
             csData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
-            csData.SetParameterDouble("@Customer_ID", System.Convert.ToDouble(dblCustomer_ID));
-            csData.SetParameterDateTime("@Date_Created", System.Convert.ToDateTime(dtDate_Created));
+            csData.SetParameterDouble("@Customer_ID", dblCustomer_ID);
+            csData.SetParameterDateTime("@Date_Created", dtDate_Created);
             csData.SetParameterVarChar("@Invoice_Number", strInvoice_Number);
             // Unlike UpdateInvoices, the insert sends the stored Date_Updated, which defaults to
             // the day the object was created.
-            csData.SetParameterDateTime("@Date_Updated", System.Convert.ToDateTime(dtDate_Updated));
+            csData.SetParameterDateTime("@Date_Updated", dtDate_Updated);
             csData.SetParameterVarChar("@Customer_Number", strCustomer_Number);
             csData.SetParameterVarChar("@Status", strStatus);
             csData.SetParameterVarChar("@Customer_Email", strCustomer_Email);
@@ -1179,38 +1179,38 @@ namespace Invoices
             csData.SetParameterVarChar("@Ship_Country", strShip_Country);
             csData.SetParameterVarChar("@Ship_Zi", strShip_Zip);
             csData.SetParameterVarChar("@Invoice_Notes", strInvoice_Notes);
-            csData.SetParameterDecimal("@SubTotal", System.Convert.ToDecimal(decSubTotal));
-            csData.SetParameterDecimal("@Shipping", System.Convert.ToDecimal(decShipping));
-            csData.SetParameterDecimal("@Tax", System.Convert.ToDecimal(decTax));
-            csData.SetParameterDecimal("@Tax2", System.Convert.ToDecimal(decTax2));
-            csData.SetParameterDecimal("@BalanceDue", System.Convert.ToDecimal(decBalanceDue));
-            csData.SetParameterDecimal("@Total", System.Convert.ToDecimal(decTotal));
-            csData.SetParameterDouble("@Recur_Master", System.Convert.ToDouble(dblRecur_Master));
-            csData.SetParameterDateTime("@Next_Invoice", System.Convert.ToDateTime(dtNext_Invoice));
+            csData.SetParameterDecimal("@SubTotal", decSubTotal);
+            csData.SetParameterDecimal("@Shipping", decShipping);
+            csData.SetParameterDecimal("@Tax", decTax);
+            csData.SetParameterDecimal("@Tax2", decTax2);
+            csData.SetParameterDecimal("@BalanceDue", decBalanceDue);
+            csData.SetParameterDecimal("@Total", decTotal);
+            csData.SetParameterDouble("@Recur_Master", dblRecur_Master);
+            csData.SetParameterDateTime("@Next_Invoice", dtNext_Invoice);
             csData.SetParameterVarChar("@Recur_Type", strRecur_Type);
-            csData.SetParameterBit("@Past_Due", System.Convert.ToBoolean(blPast_Due));
-            csData.SetParameterBit("@Recur_Error", System.Convert.ToBoolean(blRecur_Error));
+            csData.SetParameterBit("@Past_Due", blPast_Due);
+            csData.SetParameterBit("@Recur_Error", blRecur_Error);
             csData.SetParameterVarChar("@PO", strPO);
-            csData.SetParameterDouble("@Ship_Option", System.Convert.ToDouble(dblShip_Option));
+            csData.SetParameterDouble("@Ship_Option", dblShip_Option);
             csData.SetParameterInt("@EmployeeID", System.Convert.ToInt32(lngEmployeeID));
             csData.SetParameterVarChar("@Terms", strTerms);
-            csData.SetParameterDateTime("@Invoice_Date", System.Convert.ToDateTime(dtInvoice_Date));
-            csData.SetParameterDateTime("@Pay_By", System.Convert.ToDateTime(dtPay_By));
-            csData.SetParameterDateTime("@Emailed_On", System.Convert.ToDateTime(dtEmailed_On));
+            csData.SetParameterDateTime("@Invoice_Date", dtInvoice_Date);
+            csData.SetParameterDateTime("@Pay_By", dtPay_By);
+            csData.SetParameterDateTime("@Emailed_On", dtEmailed_On);
             csData.SetParameterVarChar("@Ship_Other", strShip_Other);
-            csData.SetParameterDateTime("@Printed_On", System.Convert.ToDateTime(dtPrinted_On));
-            csData.SetParameterBit("@Ship_Address_Same", System.Convert.ToBoolean(blShip_Address_Same));
-            csData.SetParameterDouble("@Tax_Rate", System.Convert.ToDouble(dblTax_Rate));
-            csData.SetParameterDouble("@Tax_Rate2", System.Convert.ToDouble(dblTax_Rate2));
-            csData.SetParameterDateTime("@Last_Invoice", System.Convert.ToDateTime(dtLast_Invoice));
+            csData.SetParameterDateTime("@Printed_On", dtPrinted_On);
+            csData.SetParameterBit("@Ship_Address_Same", blShip_Address_Same);
+            csData.SetParameterDouble("@Tax_Rate", dblTax_Rate);
+            csData.SetParameterDouble("@Tax_Rate2", dblTax_Rate2);
+            csData.SetParameterDateTime("@Last_Invoice", dtLast_Invoice);
             csData.SetParameterVarChar("@Template", strTemplate);
-            csData.SetParameterBit("@Print_Due_Date", System.Convert.ToBoolean(blPrint_Due_Date));
-            csData.SetParameterDouble("@Recur_Days", System.Convert.ToDouble(dblRecur_Days));
+            csData.SetParameterBit("@Print_Due_Date", blPrint_Due_Date);
+            csData.SetParameterDouble("@Recur_Days", dblRecur_Days);
             csData.SetParameterVarChar("@BillTo_Text", strBillTo_Text);
-            csData.SetParameterBit("@No_Batch_Print", System.Convert.ToBoolean(blNo_Batch_Print));
+            csData.SetParameterBit("@No_Batch_Print", blNo_Batch_Print);
             csData.SetParameterVarChar("@ShipTo_Text", strShipTo_Text);
             csData.SetParameterVarChar("@Bill_Name", strBill_Name);
-            csData.SetParameterBit("@Recur_Autopay", System.Convert.ToBoolean(blRecur_Autopay));
+            csData.SetParameterBit("@Recur_Autopay", blRecur_Autopay);
             csData.ExecuteInsertSQL();
             // Invoice_ID is overwritten with the new key right after the insert, before the error
             // check. A later UpdateInvoices or DeleteInvoices on this object then targets the new

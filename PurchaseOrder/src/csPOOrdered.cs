@@ -309,11 +309,11 @@ namespace PurchaseOrder
 			objData.SetParameterInt("@Product_ID",Convert.ToInt32(lngProduct_ID));
 			objData.SetParameterVarChar("@Product_Number",strProduct_Number);
 			objData.SetParameterVarChar("@Vendor_Code",strVendor_Code);
-			objData.SetParameterDecimal("@Quantity",Convert.ToDecimal(decQuantity));
-			objData.SetParameterDecimal("@Discount",Convert.ToDecimal(decDiscount));
-			objData.SetParameterDecimal("@Unit_Price",Convert.ToDecimal(decUnit_Price));
-			objData.SetParameterDecimal("@SubTotal",Convert.ToDecimal(decSubTotal));
-			objData.SetParameterBit("@DiscPercent",Convert.ToBoolean(blDiscPercent));
+			objData.SetParameterDecimal("@Quantity",decQuantity);
+			objData.SetParameterDecimal("@Discount",decDiscount);
+			objData.SetParameterDecimal("@Unit_Price",decUnit_Price);
+			objData.SetParameterDecimal("@SubTotal",decSubTotal);
+			objData.SetParameterBit("@DiscPercent",blDiscPercent);
 			
 			objData.ExecuteUpdateSQL();
 
@@ -339,11 +339,11 @@ namespace PurchaseOrder
 			objData.SetParameterInt("@Product_ID",Convert.ToInt32(lngProduct_ID));
 			objData.SetParameterVarChar("@Product_Number",strProduct_Number);
 			objData.SetParameterVarChar("@Vendor_Code",strVendor_Code);
-			objData.SetParameterDecimal("@Quantity",Convert.ToDecimal(decQuantity));
-			objData.SetParameterDecimal("@Discount",Convert.ToDecimal(decDiscount));
-			objData.SetParameterDecimal("@Unit_Price",Convert.ToDecimal(decUnit_Price));
-			objData.SetParameterDecimal("@SubTotal",Convert.ToDecimal(decSubTotal));
-			objData.SetParameterBit("@DiscPercent",Convert.ToBoolean(blDiscPercent));
+			objData.SetParameterDecimal("@Quantity",decQuantity);
+			objData.SetParameterDecimal("@Discount",decDiscount);
+			objData.SetParameterDecimal("@Unit_Price",decUnit_Price);
+			objData.SetParameterDecimal("@SubTotal",decSubTotal);
+			objData.SetParameterBit("@DiscPercent",blDiscPercent);
 
 			objData.ExecuteInsertSQL();
 			lngPO_Order_Item_ID = objData.InsertID;

@@ -459,9 +459,9 @@ namespace PurchaseOrder
 
 			objData.SetParameterInt("@PO_Payment_ID",Convert.ToInt32(lngPO_Payment_ID));
 			objData.SetParameterInt("@PO_ID",Convert.ToInt32(lngPO_ID));		
-			objData.SetParameterDateTime("@DateCreated",Convert.ToDateTime(dtDateCreated));
+			objData.SetParameterDateTime("@DateCreated",dtDateCreated);
 			objData.SetParameterVarChar("@Payment_Type",strPayment_Type);
-			objData.SetParameterDecimal("@Payment_Amount",Convert.ToDecimal(decPayment_Amount));
+			objData.SetParameterDecimal("@Payment_Amount",decPayment_Amount);
 			objData.SetParameterVarChar("@Check_Number",strCheck_Number);
 			objData.SetParameterVarChar("@CC_Name",strCC_Name);
 			objData.SetParameterVarChar("@CC_Street1",strCC_Street1);
@@ -476,9 +476,9 @@ namespace PurchaseOrder
 			objData.SetParameterVarChar("@CC_Exp_Year",strCC_Exp_Year);
 			objData.SetParameterVarChar("@CC_CVV2",strCC_CVV2);
 			objData.SetParameterVarChar("@Notes",strNotes);
-			objData.SetParameterBit("@Void",Convert.ToBoolean(blVoid));
+			objData.SetParameterBit("@Void",blVoid);
 			objData.SetParameterVarChar("@Transaction_Log",strTransaction_Log);
-			objData.SetParameterDecimal("@Payment_Applied",Convert.ToDecimal(decPayment_Applied));						
+			objData.SetParameterDecimal("@Payment_Applied",decPayment_Applied);						
 			
 			objData.ExecuteUpdateSQL();
 
@@ -501,9 +501,9 @@ namespace PurchaseOrder
 
 			objData.SetParameterInt("@PO_Payment_ID",Convert.ToInt32(lngPO_Payment_ID));
 			objData.SetParameterInt("@PO_ID",Convert.ToInt32(lngPO_ID));
-			objData.SetParameterDateTime("@DateCreated",Convert.ToDateTime(dtDateCreated));
+			objData.SetParameterDateTime("@DateCreated",dtDateCreated);
 			objData.SetParameterVarChar("@Payment_Type",strPayment_Type);
-			objData.SetParameterDecimal("@Payment_Amount",Convert.ToDecimal(decPayment_Amount));
+			objData.SetParameterDecimal("@Payment_Amount",decPayment_Amount);
 			objData.SetParameterVarChar("@Check_Number",strCheck_Number);
 			objData.SetParameterVarChar("@CC_Name",strCC_Name);
 			objData.SetParameterVarChar("@CC_Street1",strCC_Street1);
@@ -518,9 +518,9 @@ namespace PurchaseOrder
 			objData.SetParameterVarChar("@CC_Exp_Year",strCC_Exp_Year);
 			objData.SetParameterVarChar("@CC_CVV2",strCC_CVV2);
 			objData.SetParameterVarChar("@Notes",strNotes);
-			objData.SetParameterBit("@Void",Convert.ToBoolean(blVoid));
+			objData.SetParameterBit("@Void",blVoid);
 			objData.SetParameterVarChar("@Transaction_Log",strTransaction_Log);
-			objData.SetParameterDecimal("@Payment_Applied",Convert.ToDecimal(decPayment_Applied));						
+			objData.SetParameterDecimal("@Payment_Applied",decPayment_Applied);						
 
 			objData.ExecuteInsertSQL();
 			lngPO_Payment_ID = objData.InsertID;

@@ -175,9 +175,9 @@ namespace PurchaseOrder
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDateTime("@Date_Received", System.Convert.ToDateTime(dtDate_Received));
-			oData.SetParameterBit("@Item_Received", System.Convert.ToBoolean(blItem_Received));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDateTime("@Date_Received", dtDate_Received);
+			oData.SetParameterBit("@Item_Received", blItem_Received);
 			oData.ExecuteUpdateSQL();
 			if (oData.ErrorReturn != "")
 			{
@@ -197,9 +197,9 @@ namespace PurchaseOrder
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDateTime("@Date_Received", System.Convert.ToDateTime(dtDate_Received));
-			oData.SetParameterBit("@Item_Received", System.Convert.ToBoolean(blItem_Received));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDateTime("@Date_Received", dtDate_Received);
+			oData.SetParameterBit("@Item_Received", blItem_Received);
 			oData.ExecuteInsertSQL();
 			lngPO_Receive_Item_ID = oData.InsertID;
 			if (oData.ErrorReturn != "")

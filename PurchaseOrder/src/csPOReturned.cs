@@ -211,11 +211,11 @@ namespace PurchaseOrder
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDecimal("@Discount", System.Convert.ToDecimal(decDiscount));
-			oData.SetParameterDecimal("@Unit_Price", System.Convert.ToDecimal(decUnit_Price));
-			oData.SetParameterDecimal("@SubTotal", System.Convert.ToDecimal(decSubTotal));
-			oData.SetParameterBit("@DiscPercent", System.Convert.ToBoolean(blDiscPercent));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDecimal("@Discount", decDiscount);
+			oData.SetParameterDecimal("@Unit_Price", decUnit_Price);
+			oData.SetParameterDecimal("@SubTotal", decSubTotal);
+			oData.SetParameterBit("@DiscPercent", blDiscPercent);
 			oData.ExecuteUpdateSQL();
 			if (oData.ErrorReturn != "")
 			{
@@ -235,11 +235,11 @@ namespace PurchaseOrder
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDecimal("@Discount", System.Convert.ToDecimal(decDiscount));
-			oData.SetParameterDecimal("@Unit_Price", System.Convert.ToDecimal(decUnit_Price));
-			oData.SetParameterDecimal("@SubTotal", System.Convert.ToDecimal(decSubTotal));
-			oData.SetParameterBit("@DiscPercent", System.Convert.ToBoolean(blDiscPercent));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDecimal("@Discount", decDiscount);
+			oData.SetParameterDecimal("@Unit_Price", decUnit_Price);
+			oData.SetParameterDecimal("@SubTotal", decSubTotal);
+			oData.SetParameterBit("@DiscPercent", blDiscPercent);
 			oData.ExecuteInsertSQL();
 			lngPO_Return_Item_ID = oData.InsertID;
 			if (oData.ErrorReturn != "")

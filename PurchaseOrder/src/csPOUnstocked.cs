@@ -160,9 +160,9 @@ namespace PurchaseOrder
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDateTime("@Date_Unstocked", System.Convert.ToDateTime(dtDate_Unstocked));
-			oData.SetParameterBit("@Item_Unstocked", System.Convert.ToBoolean(blItem_Unstocked));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDateTime("@Date_Unstocked", dtDate_Unstocked);
+			oData.SetParameterBit("@Item_Unstocked", blItem_Unstocked);
 			oData.ExecuteUpdateSQL();
 			if (oData.ErrorReturn != "")
 			{
@@ -181,9 +181,9 @@ namespace PurchaseOrder
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDateTime("@Date_Unstocked", System.Convert.ToDateTime(dtDate_Unstocked));
-			oData.SetParameterBit("@Item_Unstocked", System.Convert.ToBoolean(blItem_Unstocked));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDateTime("@Date_Unstocked", dtDate_Unstocked);
+			oData.SetParameterBit("@Item_Unstocked", blItem_Unstocked);
 			oData.ExecuteInsertSQL();
 			lngPO_Unstock_Item_ID = oData.InsertID;
 			if (oData.ErrorReturn != "")

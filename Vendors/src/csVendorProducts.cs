@@ -208,9 +208,9 @@ namespace Vendors
                 CoData.SetParameterInt("@LineNo", Convert.ToInt32(lngLineNo));
                 CoData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
-                CoData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-                CoData.SetParameterDecimal("@Last_Cost", Convert.ToDecimal(decLast_Cost));
-                CoData.SetParameterDecimal("@Ave_Cost", Convert.ToDecimal(decAve_Cost));
+                CoData.SetParameterDecimal("@Cost", decCost);
+                CoData.SetParameterDecimal("@Last_Cost", decLast_Cost);
+                CoData.SetParameterDecimal("@Ave_Cost", decAve_Cost);
                 CoData.ExecuteUpdateSQL();
                 if (CoData.ErrorReturn != "")
                     ErrorReturn = CoData.ErrorReturn;
@@ -232,9 +232,9 @@ namespace Vendors
                 CoData.SetParameterInt("@LineNo", Convert.ToInt32(lngLineNo));
                 CoData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
-                CoData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-                CoData.SetParameterDecimal("@Last_Cost", Convert.ToDecimal(decLast_Cost));
-                CoData.SetParameterDecimal("@Ave_Cost", Convert.ToDecimal(decAve_Cost));
+                CoData.SetParameterDecimal("@Cost", decCost);
+                CoData.SetParameterDecimal("@Last_Cost", decLast_Cost);
+                CoData.SetParameterDecimal("@Ave_Cost", decAve_Cost);
                 CoData.ExecuteInsertSQL();
                 LineNo = CoData.InsertID;
                 if (CoData.ErrorReturn != "")

@@ -52,8 +52,7 @@ namespace DashBoard
                 // "MM/dd/yyyy HH:mm", so 25/03/2024 under en-GB becomes "03/25/2024 00:00".
                 // Unparseable text throws FormatException and leaves the old value.
                 DateTime dtReporting = DateTime.Parse(hhmm, System.Globalization.CultureInfo.CurrentCulture);
-                string szTime = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
-                this.sFromDate = szTime;
+                this.sFromDate = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
             }
         }
 
@@ -66,8 +65,7 @@ namespace DashBoard
                 // Same conversion as FromDate; a date without a time gives 00:00, so that day's
                 // later hours may fall outside the range.
                 DateTime dtReporting = DateTime.Parse(hhmm, System.Globalization.CultureInfo.CurrentCulture);
-                string szTime = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
-                this.sToDate = szTime;
+                this.sToDate = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
             }
         }
 

@@ -38,9 +38,7 @@ namespace Reporting
                 DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
                 // The en-US provider makes "/" print as a slash, where some cultures would print
                 // another separator such as a dot. HH:mm drops seconds, so 14:30:45 becomes 14:30.
-                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
-
-                sFromDate = result;
+                sFromDate = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
             }
         }
 
@@ -58,9 +56,7 @@ namespace Reporting
                 //Format the date for SQLServer calls
                 sValue = value;
                 DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
-                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
-
-                sToDate = result;
+                sToDate = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
             }
         }
 

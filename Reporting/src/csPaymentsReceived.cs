@@ -35,9 +35,7 @@ namespace Reporting
                 // Throws FormatException for unreadable text, which leaves the earlier value in
                 // place.
                 DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
-                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
-
-                sFromDate = result;
+                sFromDate = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
             }
         }
 
@@ -55,9 +53,7 @@ namespace Reporting
                 //Format the date for SQLServer calls
                 sValue = value;
                 DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
-                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
-
-                sToDate = result;
+                sToDate = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
             }
         }
 

@@ -34,9 +34,7 @@ namespace Reporting
                 sValue = value;
                 // Throws FormatException for unreadable text.
                 DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
-                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
-
-                sFromDate = result;
+                sFromDate = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
             }
         }
 
@@ -54,9 +52,7 @@ namespace Reporting
                 //Format the date for SQLServer calls
                 sValue = value;
                 DateTime dt = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
-                string result = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
-
-                sToDate = result;
+                sToDate = dt.ToString("MM/dd/yyyy HH:mm", oProvider);
             }
         }
 

@@ -46,12 +46,12 @@ namespace DashBoard
         {
             set
             {
-                string hhmm = value;
+                string sValue = value;
                 System.Globalization.CultureInfo c = new System.Globalization.CultureInfo("en-US");
                 // The incoming text is parsed in the current culture but re-emitted in en-US
                 // "MM/dd/yyyy HH:mm", so 25/03/2024 under en-GB becomes "03/25/2024 00:00".
                 // Unparseable text throws FormatException and leaves the old value.
-                DateTime dtReporting = DateTime.Parse(hhmm, System.Globalization.CultureInfo.CurrentCulture);
+                DateTime dtReporting = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
                 this.sFromDate = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
             }
         }
@@ -60,11 +60,11 @@ namespace DashBoard
         {
             set
             {
-                string hhmm = value;
+                string sValue = value;
                 System.Globalization.CultureInfo c = new System.Globalization.CultureInfo("en-US");
                 // Same conversion as FromDate; a date without a time gives 00:00, so that day's
                 // later hours may fall outside the range.
-                DateTime dtReporting = DateTime.Parse(hhmm, System.Globalization.CultureInfo.CurrentCulture);
+                DateTime dtReporting = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
                 this.sToDate = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
             }
         }

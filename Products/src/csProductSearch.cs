@@ -182,10 +182,10 @@ namespace Products
 
                 strSelect = ReturnProductSearch;
 
-                csGlobal Conn = new csGlobal();
+                csGlobal cGlobal = new csGlobal();
                 csData cData = new csData();
 
-                cData.ConnVistaDB = Conn.Conn;
+                cData.ConnVistaDB = cGlobal.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -210,10 +210,10 @@ namespace Products
                 {
                     string strSelect = "sp_Products_Select_DropDown";
 
-                    csGlobal Conn = new csGlobal();
+                    csGlobal cGlobal = new csGlobal();
                     csData cData = new csData();
 
-                    cData.ConnVistaDB = Conn.Conn;
+                    cData.ConnVistaDB = cGlobal.Conn;
                     cData.SQL = strSelect;
                     cData.FillDataTableVistaDB();
 

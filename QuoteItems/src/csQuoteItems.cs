@@ -63,8 +63,8 @@ namespace QuoteItems
 
         public decimal Quantity
         {
-            get { return lngQuantity;  }
-            set { lngQuantity = value;  }
+            get { return decQuantity;  }
+            set { decQuantity = value;  }
         }
 
         public decimal Price
@@ -208,7 +208,7 @@ namespace QuoteItems
             oData.SetParameterVarChar("@Product_Name", strProduct_Name);
             oData.SetParameterVarChar("@SKU", strSKU);
             oData.SetParameterVarChar("@Description", strDescription);
-            oData.SetParameterDecimal("@Quantity", lngQuantity);
+            oData.SetParameterDecimal("@Quantity", decQuantity);
             oData.SetParameterDecimal("@Price", decPrice);
             oData.SetParameterDecimal("@Cost", decCost);
             oData.SetParameterBit("@Taxable", blTaxable);
@@ -247,7 +247,7 @@ namespace QuoteItems
             oData.SetParameterVarChar("@Product_Name", strProduct_Name);
             oData.SetParameterVarChar("@SKU", strSKU);
             oData.SetParameterVarChar("@Description", strDescription);
-            oData.SetParameterDecimal("@Quantity", lngQuantity);
+            oData.SetParameterDecimal("@Quantity", decQuantity);
             oData.SetParameterDecimal("@Price", decPrice);
             oData.SetParameterDecimal("@Cost", decCost);
             oData.SetParameterBit("@Taxable", blTaxable);
@@ -301,7 +301,7 @@ namespace QuoteItems
         private long lngItem_ID;
         private long lngQuote_ID;
         private long lngProduct_ID;
-        private decimal lngQuantity;
+        private decimal decQuantity;
         private decimal decPrice;
         private decimal decCost;
         private bool blTaxable;

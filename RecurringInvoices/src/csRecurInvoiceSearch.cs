@@ -12,7 +12,7 @@ namespace RecurringInvoices
     /// </summary>
     public class csRecurInvoiceSearch
     {
-        private long ingCustomer_ID;
+        private long lngCustomer_ID;
 
         private String sErrorReturn = "";
 
@@ -26,7 +26,7 @@ namespace RecurringInvoices
         /// </summary>
         public long Customer_ID
         {
-            set { ingCustomer_ID = value; }
+            set { lngCustomer_ID = value; }
         }
         public DataTable RecurDueResults
         {
@@ -103,7 +103,7 @@ namespace RecurringInvoices
         public void SearchRecurAllCustomer()
         {
             // The ID is a long, so adding it to the command text adds digits only.
-            String strSql = "sp_RecurringInvoices_AllSearch_Customer " + ingCustomer_ID;
+            String strSql = "sp_RecurringInvoices_AllSearch_Customer " + lngCustomer_ID;
 
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();

@@ -33,7 +33,7 @@ namespace Customers
 
         public void SelectCustomerStatement()
         {
-            string msBackUpFileName = "";
+            string msReportFileName = "";
             string msSQL = "";
             msSQL = "sp_Customers_Statement " + Customer_ID;
 
@@ -47,9 +47,9 @@ namespace Customers
             {
                 dtReportOut = oData.DataOut;
 
-                msBackUpFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
-                msBackUpFileName = msBackUpFileName + "\\EvraTix\\Data\\CustomerStatement.xml";
-                dtReportOut.WriteXml(msBackUpFileName, System.Data.XmlWriteMode.WriteSchema);
+                msReportFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                msReportFileName = msReportFileName + "\\EvraTix\\Data\\CustomerStatement.xml";
+                dtReportOut.WriteXml(msReportFileName, System.Data.XmlWriteMode.WriteSchema);
             }
             else
             {
@@ -60,7 +60,7 @@ namespace Customers
 
         public void SelectCustomerStatementItems()
         {
-            string msBackUpFileName = "";
+            string msReportFileName = "";
             string msSQL = "";
             msSQL = "sp_Customers_Statement_With_Items " + Customer_ID;
 
@@ -74,9 +74,9 @@ namespace Customers
             {
                 dsReportOut = oData.DataSetOut;
 
-                msBackUpFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
-                msBackUpFileName = msBackUpFileName + "\\EvraTix\\Data\\CustomerStatement.xml";
-                dsReportOut.WriteXml(msBackUpFileName, System.Data.XmlWriteMode.WriteSchema);
+                msReportFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                msReportFileName = msReportFileName + "\\EvraTix\\Data\\CustomerStatement.xml";
+                dsReportOut.WriteXml(msReportFileName, System.Data.XmlWriteMode.WriteSchema);
             }
             else
             {
@@ -86,7 +86,7 @@ namespace Customers
         }
         public void SelectCustomerStatementAll()
         {
-            string msBackUpFileName = "";
+            string msReportFileName = "";
             string msSQL = "";
             msSQL = "sp_Customers_Statement_All " + Customer_ID;
 
@@ -100,9 +100,9 @@ namespace Customers
             {
                 dtReportOut = oData.DataOut;
 
-                msBackUpFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
-                msBackUpFileName = msBackUpFileName + "\\EvraTix\\Data\\CustomerStatementAll.xml";
-                dtReportOut.WriteXml(msBackUpFileName, System.Data.XmlWriteMode.WriteSchema);
+                msReportFileName = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData);
+                msReportFileName = msReportFileName + "\\EvraTix\\Data\\CustomerStatementAll.xml";
+                dtReportOut.WriteXml(msReportFileName, System.Data.XmlWriteMode.WriteSchema);
             }
             else
             {

@@ -912,7 +912,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1236,12 +1236,12 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandUpdate( "sp_Customers_Update" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
-			cData.SetParameterDateTime( "@Created", System.Convert.ToDateTime( dtCreated ) );
-			cData.SetParameterDateTime( "@Updated", System.Convert.ToDateTime( dtUpdated ) );
+			cData.SetParameterDateTime( "@Created", dtCreated );
+			cData.SetParameterDateTime( "@Updated", dtUpdated );
 			cData.SetParameterVarChar( "@Customer_Number", strCustomer_Number );
 			cData.SetParameterVarChar( "@Customer_Name", strCustomer_Name );
 			cData.SetParameterVarChar( "@Bill_Street1", strBill_Street1 );
@@ -1273,32 +1273,32 @@ namespace Customers
 			cData.SetParameterVarChar( "@Contact_Phone2", strContact_Phone2 );
 			cData.SetParameterVarChar( "@Contact_Fax", strContact_Fax );
 			cData.SetParameterVarChar( "@Customer_Notes", strCustomer_Notes );
-			cData.SetParameterBit( "@Balance_Forward", System.Convert.ToBoolean( blBalance_Forward ) );
-			cData.SetParameterDouble( "@Finance_Rate", System.Convert.ToDouble( dblFinance_Rate ) );
-			cData.SetParameterBit( "@Penalize", System.Convert.ToBoolean( blPenalize ) );
+			cData.SetParameterBit( "@Balance_Forward", blBalance_Forward );
+			cData.SetParameterDouble( "@Finance_Rate", dblFinance_Rate );
+			cData.SetParameterBit( "@Penalize", blPenalize );
 			cData.SetParameterVarChar( "@Misc1", strMisc1 );
 			cData.SetParameterVarChar( "@Misc2", strMisc2 );
 			cData.SetParameterVarChar( "@Misc3", strMisc3 );
 			cData.SetParameterInt( "@Category_ID", System.Convert.ToInt32( lngCategory_ID ) );
-			cData.SetParameterBit( "@Credit", System.Convert.ToBoolean( blCredit ) );
-			cData.SetParameterBit( "@Mail_List", System.Convert.ToBoolean( blMail_List ) );
+			cData.SetParameterBit( "@Credit", blCredit );
+			cData.SetParameterBit( "@Mail_List", blMail_List );
 			cData.SetParameterVarChar( "@Penalty_Type", strPenalty_Type );
-			cData.SetParameterBit( "@Paper_Invoice", System.Convert.ToBoolean( blPaper_Invoice ) );
-			cData.SetParameterBit( "@Email_Invoice", System.Convert.ToBoolean( blEmail_Invoice ) );
+			cData.SetParameterBit( "@Paper_Invoice", blPaper_Invoice );
+			cData.SetParameterBit( "@Email_Invoice", blEmail_Invoice );
 			cData.SetParameterVarChar( "@Invoice_Template", strInvoice_Template );
-			cData.SetParameterBit( "@Auto_Charge_Card", System.Convert.ToBoolean( blAuto_Charge_Card ) );
-			cData.SetParameterDouble( "@Tax_Rate", System.Convert.ToDouble( dblTax_Rate ) );
-			cData.SetParameterDouble( "@Tax_Rate2", System.Convert.ToDouble( dblTax_Rate2 ) );
+			cData.SetParameterBit( "@Auto_Charge_Card", blAuto_Charge_Card );
+			cData.SetParameterDouble( "@Tax_Rate", dblTax_Rate );
+			cData.SetParameterDouble( "@Tax_Rate2", dblTax_Rate2 );
 			cData.SetParameterVarChar( "@Format_Credit", strFormat_Credit );
-			cData.SetParameterDecimal( "@Past_Due_30", System.Convert.ToDecimal( decPast_Due_30 ) );
-			cData.SetParameterDecimal("@Past_Due_60", System.Convert.ToDecimal(decPast_Due_60));
-			cData.SetParameterDecimal( "@Past_Due_90", System.Convert.ToDecimal( decPast_Due_90 ) );
-			cData.SetParameterDecimal( "@Past_Due_120", System.Convert.ToDecimal( decPast_Due_120 ) );
-			cData.SetParameterBit( "@Tax_Exempt", System.Convert.ToBoolean( blTax_Exempt ) );
+			cData.SetParameterDecimal( "@Past_Due_30", decPast_Due_30 );
+			cData.SetParameterDecimal("@Past_Due_60", decPast_Due_60);
+			cData.SetParameterDecimal( "@Past_Due_90", decPast_Due_90 );
+			cData.SetParameterDecimal( "@Past_Due_120", decPast_Due_120 );
+			cData.SetParameterBit( "@Tax_Exempt", blTax_Exempt );
 			cData.SetParameterVarChar( "@Bill_Name", strBill_Name );
 			cData.SetParameterVarChar( "@Default_Terms", strDefault_Terms );
 			cData.SetParameterVarChar( "@Default_Payment_Type", strDefault_Payment_Type );
-			cData.SetParameterDecimal( "@Cust_Balance", System.Convert.ToDecimal( decCust_Balance ) );
+			cData.SetParameterDecimal( "@Cust_Balance", decCust_Balance );
 			cData.SetParameterVarChar( "@Quote_Template", strQuote_Template );
 			cData.SetParameterVarChar( "@ACH_Account_Number", strACH_Account_Number );
 			cData.SetParameterVarChar("@ACH_Routing_Number", strACH_Routing_Number);
@@ -1323,7 +1323,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandUpdate( "sp_Customers_Update_All_Active" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
@@ -1346,8 +1346,8 @@ namespace Customers
 			cData.SetParameterVarChar("@Ship_Zi", strShip_Zip);
 			cData.SetParameterVarChar("@Terms", strDefault_Terms);
 			cData.SetParameterBit("@Ship_Address_Same", blShip_Address_Same);
-			cData.SetParameterDouble("@Tax_Rate", System.Convert.ToDouble(dblTax_Rate));
-			cData.SetParameterDouble("@Tax_Rate2", System.Convert.ToDouble(dblTax_Rate2));
+			cData.SetParameterDouble("@Tax_Rate", dblTax_Rate);
+			cData.SetParameterDouble("@Tax_Rate2", dblTax_Rate2);
 			cData.SetParameterVarChar( "@Bill_Name", strBill_Name );
 
 			cData.ExecuteUpdateSQL( );
@@ -1369,12 +1369,12 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandInsert( "sp_Customers_Insert" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
-			cData.SetParameterDateTime( "@Created", System.Convert.ToDateTime( dtCreated ) );
-			cData.SetParameterDateTime( "@Updated", System.Convert.ToDateTime( dtUpdated ) );
+			cData.SetParameterDateTime( "@Created", dtCreated );
+			cData.SetParameterDateTime( "@Updated", dtUpdated );
 			cData.SetParameterVarChar( "@Customer_Number", strCustomer_Number );
 			cData.SetParameterVarChar( "@Customer_Name", strCustomer_Name );
 			cData.SetParameterVarChar( "@Bill_Street1", strBill_Street1 );
@@ -1406,32 +1406,32 @@ namespace Customers
 			cData.SetParameterVarChar( "@Contact_Phone2", strContact_Phone2 );
 			cData.SetParameterVarChar( "@Contact_Fax", strContact_Fax );
 			cData.SetParameterVarChar( "@Customer_Notes", strCustomer_Notes );
-			cData.SetParameterBit( "@Balance_Forward", System.Convert.ToBoolean( blBalance_Forward ) );
-			cData.SetParameterDouble( "@Finance_Rate", System.Convert.ToDouble( dblFinance_Rate ) );
-			cData.SetParameterBit( "@Penalize", System.Convert.ToBoolean( blPenalize ) );
+			cData.SetParameterBit( "@Balance_Forward", blBalance_Forward );
+			cData.SetParameterDouble( "@Finance_Rate", dblFinance_Rate );
+			cData.SetParameterBit( "@Penalize", blPenalize );
 			cData.SetParameterVarChar( "@Misc1", strMisc1 );
 			cData.SetParameterVarChar( "@Misc2", strMisc2 );
 			cData.SetParameterVarChar( "@Misc3", strMisc3 );
 			cData.SetParameterInt( "@Category_ID", System.Convert.ToInt32( lngCategory_ID ) );
-			cData.SetParameterBit( "@Credit", System.Convert.ToBoolean( blCredit ) );
-			cData.SetParameterBit( "@Mail_List", System.Convert.ToBoolean( blMail_List ) );
+			cData.SetParameterBit( "@Credit", blCredit );
+			cData.SetParameterBit( "@Mail_List", blMail_List );
 			cData.SetParameterVarChar( "@Penalty_Type", strPenalty_Type );
-			cData.SetParameterBit( "@Paper_Invoice", System.Convert.ToBoolean( blPaper_Invoice ) );
-			cData.SetParameterBit( "@Email_Invoice", System.Convert.ToBoolean( blEmail_Invoice ) );
+			cData.SetParameterBit( "@Paper_Invoice", blPaper_Invoice );
+			cData.SetParameterBit( "@Email_Invoice", blEmail_Invoice );
 			cData.SetParameterVarChar( "@Invoice_Template", strInvoice_Template );
-			cData.SetParameterBit( "@Auto_Charge_Card", System.Convert.ToBoolean( blAuto_Charge_Card ) );
-			cData.SetParameterDouble( "@Tax_Rate", System.Convert.ToDouble( dblTax_Rate ) );
-			cData.SetParameterDouble( "@Tax_Rate2", System.Convert.ToDouble( dblTax_Rate2 ) );
+			cData.SetParameterBit( "@Auto_Charge_Card", blAuto_Charge_Card );
+			cData.SetParameterDouble( "@Tax_Rate", dblTax_Rate );
+			cData.SetParameterDouble( "@Tax_Rate2", dblTax_Rate2 );
 			cData.SetParameterVarChar( "@Format_Credit", strFormat_Credit );
-			cData.SetParameterDecimal( "@Past_Due_30", System.Convert.ToDecimal( decPast_Due_30 ) );
-			cData.SetParameterDecimal("@Past_Due_60", System.Convert.ToDecimal(decPast_Due_60));
-			cData.SetParameterDecimal( "@Past_Due_90", System.Convert.ToDecimal( decPast_Due_90 ) );
-			cData.SetParameterDecimal( "@Past_Due_120", System.Convert.ToDecimal( decPast_Due_120 ) );
-			cData.SetParameterBit( "@Tax_Exempt", System.Convert.ToBoolean( blTax_Exempt ) );
+			cData.SetParameterDecimal( "@Past_Due_30", decPast_Due_30 );
+			cData.SetParameterDecimal("@Past_Due_60", decPast_Due_60);
+			cData.SetParameterDecimal( "@Past_Due_90", decPast_Due_90 );
+			cData.SetParameterDecimal( "@Past_Due_120", decPast_Due_120 );
+			cData.SetParameterBit( "@Tax_Exempt", blTax_Exempt );
 			cData.SetParameterVarChar( "@Bill_Name", strBill_Name );
 			cData.SetParameterVarChar( "@Default_Terms", strDefault_Terms );
 			cData.SetParameterVarChar( "@Default_Payment_Type", strDefault_Payment_Type );
-			cData.SetParameterDecimal( "@Cust_Balance", System.Convert.ToDecimal( decCust_Balance ) );
+			cData.SetParameterDecimal( "@Cust_Balance", decCust_Balance );
 			cData.SetParameterVarChar( "@Quote_Template", strQuote_Template );
 			cData.SetParameterVarChar( "@ACH_Account_Number", strACH_Account_Number );
 			cData.SetParameterVarChar("@ACH_Routing_Number", strACH_Routing_Number);
@@ -1461,7 +1461,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1504,7 +1504,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1545,7 +1545,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1594,14 +1594,14 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SetCommandUpdate( "sp_Customers_Update_30_60_90" );
 
 			cData.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );
-			cData.SetParameterDecimal( "@Past_Due_30", System.Convert.ToDecimal( decPast_Due_30 ) );
-			cData.SetParameterDecimal( "@Past_Due_60", System.Convert.ToDecimal( decPast_Due_60 ) );
-			cData.SetParameterDecimal( "@Past_Due_90", System.Convert.ToDecimal( decPast_Due_90 ) );
-			cData.SetParameterDecimal( "@Past_Due_120", System.Convert.ToDecimal( decPast_Due_120 ) );
+			cData.SetParameterDecimal( "@Past_Due_30", decPast_Due_30 );
+			cData.SetParameterDecimal( "@Past_Due_60", decPast_Due_60 );
+			cData.SetParameterDecimal( "@Past_Due_90", decPast_Due_90 );
+			cData.SetParameterDecimal( "@Past_Due_120", decPast_Due_120 );
 
 			cData.ExecuteUpdateSQL();
 
@@ -1624,7 +1624,7 @@ namespace Customers
 				cData = new PCData.csData( );
 			}
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1653,7 +1653,7 @@ namespace Customers
 
 			DataRow drRow = null;
 
-			cData.ConnVistaDB = cConn.Conn.ToString( );
+			cData.ConnVistaDB = cConn.Conn;
 			cData.SQL = strSQL;
 			cData.FillDataTableVistaDB( );
 			if( cData.ErrorReturn == "" )
@@ -1686,7 +1686,7 @@ namespace Customers
 			GarnoNex.csGlobal cC = new GarnoNex.csGlobal( );
 			PCData.csData cD = new PCData.csData( );
 
-			cD.ConnVistaDB = cC.Conn.ToString( );
+			cD.ConnVistaDB = cC.Conn;
 			cD.SQL = strSQL;
 			cD.FillDataTableVistaDB( );
 
@@ -1706,7 +1706,7 @@ namespace Customers
 			GarnoNex.csGlobal cC = new GarnoNex.csGlobal( );
 			PCData.csData cD = new PCData.csData( );
 
-			cD.ConnVistaDB = cC.Conn.ToString( );
+			cD.ConnVistaDB = cC.Conn;
 			cD.SetCommandUpdate( "sp_Customer_Delete" );
 
 			cD.SetParameterInt( "@Customer_ID", System.Convert.ToInt32( lngCustomer_ID ) );

@@ -46,14 +46,13 @@ namespace DashBoard
         {
             set
             {
-                string hhmm = value;
+                string sValue = value;
                 System.Globalization.CultureInfo c = new System.Globalization.CultureInfo("en-US");
                 // The incoming text is parsed in the current culture but re-emitted in en-US
                 // "MM/dd/yyyy HH:mm", so 25/03/2024 under en-GB becomes "03/25/2024 00:00".
                 // Unparseable text throws FormatException and leaves the old value.
-                DateTime dtReporting = DateTime.Parse(hhmm, System.Globalization.CultureInfo.CurrentCulture);
-                string szTime = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
-                this.sFromDate = szTime;
+                DateTime dtReporting = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
+                this.sFromDate = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
             }
         }
 
@@ -61,13 +60,12 @@ namespace DashBoard
         {
             set
             {
-                string hhmm = value;
+                string sValue = value;
                 System.Globalization.CultureInfo c = new System.Globalization.CultureInfo("en-US");
                 // Same conversion as FromDate; a date without a time gives 00:00, so that day's
                 // later hours may fall outside the range.
-                DateTime dtReporting = DateTime.Parse(hhmm, System.Globalization.CultureInfo.CurrentCulture);
-                string szTime = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
-                this.sToDate = szTime;
+                DateTime dtReporting = DateTime.Parse(sValue, System.Globalization.CultureInfo.CurrentCulture);
+                this.sToDate = dtReporting.ToString("MM/dd/yyyy HH:mm", c);
             }
         }
 
@@ -83,7 +81,7 @@ namespace DashBoard
             // keep the fixed en-US form set by the properties.
             sSQL = "sp_Dashboard_Products_Category_Totals '" + sFromDate + "', '" + sToDate + "'";
             this.sErrorReturn = "";
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             // An empty ErrorReturn is the only success signal; on failure ReportOut keeps whatever
@@ -106,7 +104,7 @@ namespace DashBoard
             csData DashTotals = new csData();
             sSQL = "sp_Dashboard_Products_Category_Totals_Profit '" + sFromDate + "', '" + sToDate + "'";
             this.sErrorReturn = "";
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             if (DashTotals.ErrorReturn == "")
@@ -127,7 +125,7 @@ namespace DashBoard
             csData DashTotals = new csData();
             sSQL = "sp_Dashboard_Products_Category_Totals_By_Day '" + sFromDate + "', '" + sToDate + "'";
             this.sErrorReturn = "";
-            DashTotals.ConnVistaDB = Global.Conn.ToString();
+            DashTotals.ConnVistaDB = Global.Conn;
             DashTotals.SQL = sSQL;
             DashTotals.FillDataTableVistaDB();
             if (DashTotals.ErrorReturn == "")

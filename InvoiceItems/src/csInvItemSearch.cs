@@ -62,7 +62,7 @@ namespace InvoiceItems
                 }
                 else
                 {
-                    strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator.ToString() + " " + sSearchText.ToString();
+                    strSQL = strSQL + "WHERE " + sSearchBy.ToString() + " " + sSearchOperator + " " + sSearchText.ToString();
                 }
                 strSQL = strSQL + " Order By Item_Order ";
 
@@ -81,7 +81,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
 
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 

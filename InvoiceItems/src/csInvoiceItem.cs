@@ -231,7 +231,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
             System.Data.DataRow myRow = null;
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 
@@ -277,7 +277,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
 
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SetCommandUpdate("sp_InvoiceItems_Update");
             clsData.SetParameterInt("@Item_ID", Convert.ToInt32(lngItem_ID));
             clsData.SetParameterInt("@Invoice_ID", Convert.ToInt32(lngInvoice_ID));
@@ -286,13 +286,13 @@ namespace InvoiceItems
             clsData.SetParameterVarChar("@Product_Name", strProduct_Name);
             clsData.SetParameterVarChar("@SKU", strSKU);
             clsData.SetParameterVarChar("@Description", strDescription);
-            clsData.SetParameterDecimal("@Quantity", Convert.ToDecimal(decQuantity));
-            clsData.SetParameterDecimal("@Price", Convert.ToDecimal(decPrice));
-            clsData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-            clsData.SetParameterBit("@Taxable", Convert.ToBoolean(blTaxable));
-            clsData.SetParameterBit("@Taxable2", Convert.ToBoolean(blTaxable2));
+            clsData.SetParameterDecimal("@Quantity", decQuantity);
+            clsData.SetParameterDecimal("@Price", decPrice);
+            clsData.SetParameterDecimal("@Cost", decCost);
+            clsData.SetParameterBit("@Taxable", blTaxable);
+            clsData.SetParameterBit("@Taxable2", blTaxable2);
             clsData.SetParameterInt("@Item_Order", Convert.ToInt32(lngItem_Order));
-            clsData.SetParameterBit("@Memo_Item", Convert.ToBoolean(blMemo_Item));
+            clsData.SetParameterBit("@Memo_Item", blMemo_Item);
             clsData.SetParameterVarChar("@Bin_Location", strBin_Location);
             clsData.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
             clsData.SetParameterVarChar("@Default_Pricing", strDefault_Pricing);
@@ -320,7 +320,7 @@ namespace InvoiceItems
             GarnoNex.csGlobal clsGlobal = new GarnoNex.csGlobal();
             PCData.csData clsData = new PCData.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SetCommandUpdate("sp_InvoiceItems_Delete");
             clsData.SetParameterInt("@Item_ID", Convert.ToInt32(lngItem_ID));
             clsData.ExecuteUpdateSQL();
@@ -337,7 +337,7 @@ namespace InvoiceItems
             PCData.csData clsData = new PCData.csData();
 
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SetCommandInsert("sp_InvoiceItems_Insert");
             clsData.SetParameterInt("@Item_ID", Convert.ToInt32(lngItem_ID));
             clsData.SetParameterInt("@Invoice_ID", Convert.ToInt32(lngInvoice_ID));
@@ -346,13 +346,13 @@ namespace InvoiceItems
             clsData.SetParameterVarChar("@Product_Name", strProduct_Name);
             clsData.SetParameterVarChar("@SKU", strSKU);
             clsData.SetParameterVarChar("@Description", strDescription);
-            clsData.SetParameterDecimal("@Quantity", Convert.ToDecimal(decQuantity));
-            clsData.SetParameterDecimal("@Price", Convert.ToDecimal(decPrice));
-            clsData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-            clsData.SetParameterBit("@Taxable", Convert.ToBoolean(blTaxable));
-            clsData.SetParameterBit("@Taxable2", Convert.ToBoolean(blTaxable2));
+            clsData.SetParameterDecimal("@Quantity", decQuantity);
+            clsData.SetParameterDecimal("@Price", decPrice);
+            clsData.SetParameterDecimal("@Cost", decCost);
+            clsData.SetParameterBit("@Taxable", blTaxable);
+            clsData.SetParameterBit("@Taxable2", blTaxable2);
             clsData.SetParameterInt("@Item_Order", Convert.ToInt32(lngItem_Order));
-            clsData.SetParameterBit("@Memo_Item", Convert.ToBoolean(blMemo_Item));
+            clsData.SetParameterBit("@Memo_Item", blMemo_Item);
             clsData.SetParameterVarChar("@Bin_Location", strBin_Location);
             clsData.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
             clsData.SetParameterVarChar("@Default_Pricing", strDefault_Pricing);

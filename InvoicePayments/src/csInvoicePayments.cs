@@ -176,7 +176,7 @@ namespace InvoicePayments
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
             System.Data.DataRow dr = null;
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -249,7 +249,7 @@ namespace InvoicePayments
             //initiate classes                     
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();                        
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -269,7 +269,7 @@ namespace InvoicePayments
             //initiate classes                     
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -289,7 +289,7 @@ namespace InvoicePayments
             //initiate classes                     
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SQL = cmdText;
             csPCData.FillDataTableVistaDB();
             if (csPCData.ErrorReturn == "")
@@ -308,14 +308,14 @@ namespace InvoicePayments
             //initiate classes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SetCommandUpdate("sp_Payments_Update");
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
             csPCData.SetParameterInt("@Customer_ID", System.Convert.ToInt32(lngCustomer_ID));
-            csPCData.SetParameterDateTime("@DateCreated", System.Convert.ToDateTime(dtDateCreated));
+            csPCData.SetParameterDateTime("@DateCreated", dtDateCreated);
             csPCData.SetParameterVarChar("@Payment_Type", strPayment_Type);
-            csPCData.SetParameterDecimal("@Payment_Amount", System.Convert.ToDecimal(decPayment_Amount));
+            csPCData.SetParameterDecimal("@Payment_Amount", decPayment_Amount);
             csPCData.SetParameterVarChar("@Check_Number", strCheck_Number);
             csPCData.SetParameterVarChar("@CC_Name", strCC_Name);
             csPCData.SetParameterVarChar("@CC_Street1", strCC_Street1);
@@ -330,9 +330,9 @@ namespace InvoicePayments
             csPCData.SetParameterVarChar("@CC_Exp_Year", strCC_Exp_Year);
             csPCData.SetParameterVarChar("@CC_CVV2", strCC_CVV2);
             csPCData.SetParameterVarChar("@Notes", strNotes);
-            csPCData.SetParameterBit("@Void", System.Convert.ToBoolean(blVoid));
+            csPCData.SetParameterBit("@Void", blVoid);
             csPCData.SetParameterVarChar("@Transaction_Log", strTransaction_Log);
-            csPCData.SetParameterDecimal("@Payment_Applied", System.Convert.ToDecimal(decPayment_Applied));
+            csPCData.SetParameterDecimal("@Payment_Applied", decPayment_Applied);
             csPCData.SetParameterInt("@Credit_ID", System.Convert.ToInt32(lngCredit_ID));
             csPCData.ExecuteUpdateSQL();
             if (csPCData.ErrorReturn != "")
@@ -347,7 +347,7 @@ namespace InvoicePayments
             //initiate classes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SetCommandUpdate("sp_Payments_Delete");
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.ExecuteUpdateSQL();
@@ -363,14 +363,14 @@ namespace InvoicePayments
             //initiate classes
             GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
             PCData.csData csPCData = new PCData.csData();
-            csPCData.ConnVistaDB = cGlobal.Conn.ToString();
+            csPCData.ConnVistaDB = cGlobal.Conn;
             csPCData.SetCommandInsert("sp_Payments_Insert");
             csPCData.SetParameterInt("@Payment_ID", System.Convert.ToInt32(lngPayment_ID));
             csPCData.SetParameterInt("@Invoice_ID", System.Convert.ToInt32(lngInvoice_ID));
             csPCData.SetParameterInt("@Customer_ID", System.Convert.ToInt32(lngCustomer_ID));
-            csPCData.SetParameterDateTime("@DateCreated", System.Convert.ToDateTime(dtDateCreated));
+            csPCData.SetParameterDateTime("@DateCreated", dtDateCreated);
             csPCData.SetParameterVarChar("@Payment_Type", strPayment_Type);
-            csPCData.SetParameterDecimal("@Payment_Amount", System.Convert.ToDecimal(decPayment_Amount));
+            csPCData.SetParameterDecimal("@Payment_Amount", decPayment_Amount);
             csPCData.SetParameterVarChar("@Check_Number", strCheck_Number);
             csPCData.SetParameterVarChar("@CC_Name", strCC_Name);
             csPCData.SetParameterVarChar("@CC_Street1", strCC_Street1);
@@ -385,9 +385,9 @@ namespace InvoicePayments
             csPCData.SetParameterVarChar("@CC_Exp_Year", strCC_Exp_Year);
             csPCData.SetParameterVarChar("@CC_CVV2", strCC_CVV2);
             csPCData.SetParameterVarChar("@Notes", strNotes);
-            csPCData.SetParameterBit("@Void", System.Convert.ToBoolean(blVoid));
+            csPCData.SetParameterBit("@Void", blVoid);
             csPCData.SetParameterVarChar("@Transaction_Log", strTransaction_Log);
-            csPCData.SetParameterDecimal("@Payment_Applied", System.Convert.ToDecimal(decPayment_Applied));
+            csPCData.SetParameterDecimal("@Payment_Applied", decPayment_Applied);
             csPCData.SetParameterInt("@Credit_ID", System.Convert.ToInt32(lngCredit_ID));
             csPCData.ExecuteInsertSQL();
             if (csPCData.ErrorReturn != "")

@@ -206,7 +206,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -279,7 +279,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SetCommandUpdate("sp_Products_Update");
 
                 cData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -291,15 +291,15 @@ namespace Products
                 cData.SetParameterVarChar("@Description", strDescription);
                 cData.SetParameterInt("@Stock", Convert.ToInt32(lngStock));
                 cData.SetParameterInt("@Low_Limit", Convert.ToInt32(lngLow_Limit));
-                cData.SetParameterDecimal("@Price", Convert.ToDecimal(decPrice));
-                cData.SetParameterDecimal("@PriceB", Convert.ToDecimal(decPriceB));
-                cData.SetParameterDecimal("@PriceC", Convert.ToDecimal(decPriceC));
-                cData.SetParameterDecimal("@PriceD", Convert.ToDecimal(decPriceD));
-                cData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-                cData.SetParameterDecimal("@Shipping", Convert.ToDecimal(decShipping));
-                cData.SetParameterBit("@Taxable", Convert.ToBoolean(blTaxable));
-                cData.SetParameterBit("@Taxable2", Convert.ToBoolean(blTaxable2));
-                cData.SetParameterBit("@Service", Convert.ToBoolean(blService));
+                cData.SetParameterDecimal("@Price", decPrice);
+                cData.SetParameterDecimal("@PriceB", decPriceB);
+                cData.SetParameterDecimal("@PriceC", decPriceC);
+                cData.SetParameterDecimal("@PriceD", decPriceD);
+                cData.SetParameterDecimal("@Cost", decCost);
+                cData.SetParameterDecimal("@Shipping", decShipping);
+                cData.SetParameterBit("@Taxable", blTaxable);
+                cData.SetParameterBit("@Taxable2", blTaxable2);
+                cData.SetParameterBit("@Service", blService);
                 cData.SetParameterVarChar("@Private_Notes", strPrivate_Notes);
                 cData.SetParameterVarChar("@Bin_Location", strBin_Location);
                 cData.SetParameterImage("@Product_Image", ref bProduct_Image);
@@ -325,7 +325,7 @@ namespace Products
                 if (cConn == null)
                     cConn = new csGlobal();
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SetCommandInsert("sp_Products_Insert");
 
                 cData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -337,15 +337,15 @@ namespace Products
                 cData.SetParameterVarChar("@Description", strDescription);
                 cData.SetParameterInt("@Stock", Convert.ToInt32(lngStock));
                 cData.SetParameterInt("@Low_Limit", Convert.ToInt32(lngLow_Limit));
-                cData.SetParameterDecimal("@Price", Convert.ToDecimal(decPrice));
-                cData.SetParameterDecimal("@PriceB", Convert.ToDecimal(decPriceB));
-                cData.SetParameterDecimal("@PriceC", Convert.ToDecimal(decPriceC));
-                cData.SetParameterDecimal("@PriceD", Convert.ToDecimal(decPriceD));
-                cData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-                cData.SetParameterDecimal("@Shipping", Convert.ToDecimal(decShipping));
-                cData.SetParameterBit("@Taxable", Convert.ToBoolean(blTaxable));
-                cData.SetParameterBit("@Taxable2", Convert.ToBoolean(blTaxable2));
-                cData.SetParameterBit("@Service", Convert.ToBoolean(blService));
+                cData.SetParameterDecimal("@Price", decPrice);
+                cData.SetParameterDecimal("@PriceB", decPriceB);
+                cData.SetParameterDecimal("@PriceC", decPriceC);
+                cData.SetParameterDecimal("@PriceD", decPriceD);
+                cData.SetParameterDecimal("@Cost", decCost);
+                cData.SetParameterDecimal("@Shipping", decShipping);
+                cData.SetParameterBit("@Taxable", blTaxable);
+                cData.SetParameterBit("@Taxable2", blTaxable2);
+                cData.SetParameterBit("@Service", blService);
                 cData.SetParameterVarChar("@Private_Notes", strPrivate_Notes);
                 cData.SetParameterVarChar("@Bin_Location", strBin_Location);
                 cData.SetParameterImage("@Product_Image", ref bProduct_Image);
@@ -373,7 +373,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SetCommandUpdate("sp_Products_Delete");
 
                 cData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
@@ -402,7 +402,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 
@@ -430,7 +430,7 @@ namespace Products
                     cData = new csData();
                 }
 
-                cData.ConnVistaDB = cConn.Conn.ToString();
+                cData.ConnVistaDB = cConn.Conn;
                 cData.SQL = strSelect;
                 cData.FillDataTableVistaDB();
 

@@ -455,7 +455,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				datGateway.SQL = strSQL;
 				datGateway.FillDataTableVistaDB();
 
@@ -663,7 +663,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				datGateway.SQL = strSQL;
 				datGateway.FillDataTableVistaDB();
 
@@ -688,7 +688,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				
 				datGateway.SetCommandUpdate(spName);
 				// Each long id is narrowed with Convert.ToInt32, which throws OverflowException
@@ -700,8 +700,8 @@ namespace PurchaseOrder {
 				datGateway.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
 				datGateway.SetParameterVarChar("@PO_Number", strPO_Number);
 				datGateway.SetParameterVarChar("@Invoice_Number", strInvoice_Number);
-				datGateway.SetParameterDateTime("@PO_Date_Created", Convert.ToDateTime(dtPO_Date_Created));
-				datGateway.SetParameterDateTime("@PO_Date_Updated", Convert.ToDateTime(dtPO_Date_Updated));
+				datGateway.SetParameterDateTime("@PO_Date_Created", dtPO_Date_Created);
+				datGateway.SetParameterDateTime("@PO_Date_Updated", dtPO_Date_Updated);
 				datGateway.SetParameterVarChar("@PO_Status", strPO_Status);
 				datGateway.SetParameterVarChar("@Vendor_Email", strVendor_Email);
 				datGateway.SetParameterVarChar("@Vendor_Name", strVendor_Name);
@@ -722,23 +722,23 @@ namespace PurchaseOrder {
 				datGateway.SetParameterVarChar("@Ship_Country", strShip_Country);
 				datGateway.SetParameterVarChar("@Ship_Zip", strShip_Zip);
 				datGateway.SetParameterVarChar("@PO_Notes", strPO_Notes);
-				datGateway.SetParameterDecimal("@PO_SubTotal", Convert.ToDecimal(decPO_SubTotal));
-				datGateway.SetParameterDecimal("@PO_Shipping", Convert.ToDecimal(decPO_Shipping));
-				datGateway.SetParameterDecimal("@PO_Tax", Convert.ToDecimal(decPO_Tax));
-				datGateway.SetParameterDecimal("@PO_Tax2", Convert.ToDecimal(decPO_Tax2));
-				datGateway.SetParameterDecimal("@PO_BalanceDue", Convert.ToDecimal(decPO_BalanceDue));
-				datGateway.SetParameterDecimal("@PO_Total", Convert.ToDecimal(decPO_Total));
-				datGateway.SetParameterDouble("@Ship_Option", Convert.ToDouble(dblShip_Option));
+				datGateway.SetParameterDecimal("@PO_SubTotal", decPO_SubTotal);
+				datGateway.SetParameterDecimal("@PO_Shipping", decPO_Shipping);
+				datGateway.SetParameterDecimal("@PO_Tax", decPO_Tax);
+				datGateway.SetParameterDecimal("@PO_Tax2", decPO_Tax2);
+				datGateway.SetParameterDecimal("@PO_BalanceDue", decPO_BalanceDue);
+				datGateway.SetParameterDecimal("@PO_Total", decPO_Total);
+				datGateway.SetParameterDouble("@Ship_Option", dblShip_Option);
 				datGateway.SetParameterVarChar("@Terms", strTerms);
-				datGateway.SetParameterDateTime("@PO_Date", Convert.ToDateTime(dtPO_Date));
-				datGateway.SetParameterDateTime("@PO_Pay_By", Convert.ToDateTime(dtPO_Pay_By));
+				datGateway.SetParameterDateTime("@PO_Date", dtPO_Date);
+				datGateway.SetParameterDateTime("@PO_Pay_By", dtPO_Pay_By);
 				datGateway.SetParameterVarChar("@Ship_Other", strShip_Other);
-				datGateway.SetParameterDateTime("@PO_Printed_On", Convert.ToDateTime(dtPO_Printed_On));
+				datGateway.SetParameterDateTime("@PO_Printed_On", dtPO_Printed_On);
 				// The bool goes out as a bit parameter, matching the bit column read back in
 				// SelectPO.
-				datGateway.SetParameterBit("@Ship_Address_Same", Convert.ToBoolean(blShip_Address_Same));
-				datGateway.SetParameterDouble("@PO_Tax_Rate", Convert.ToDouble(dblPO_Tax_Rate));
-				datGateway.SetParameterDouble("@PO_Tax_Rate2", Convert.ToDouble(dblPO_Tax_Rate2));
+				datGateway.SetParameterBit("@Ship_Address_Same", blShip_Address_Same);
+				datGateway.SetParameterDouble("@PO_Tax_Rate", dblPO_Tax_Rate);
+				datGateway.SetParameterDouble("@PO_Tax_Rate2", dblPO_Tax_Rate2);
 				datGateway.SetParameterVarChar("@Template", strTemplate);
 				datGateway.SetParameterVarChar("@BillTo_Text", strBillTo_Text);
 				datGateway.SetParameterVarChar("@ShipTo_Text", strShipTo_Text);
@@ -761,7 +761,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				
 				datGateway.SetCommandUpdate(spName);
 				datGateway.SetParameterInt("@PO_ID", Convert.ToInt32(lngPO_ID));
@@ -783,7 +783,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-				datGateway.ConnVistaDB = go.Conn.ToString();
+				datGateway.ConnVistaDB = go.Conn;
 				
 				datGateway.SetCommandInsert(spName);
 				// The current PO_ID is sent on insert as well, so the procedure receives every
@@ -795,8 +795,8 @@ namespace PurchaseOrder {
 				datGateway.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
 				datGateway.SetParameterVarChar("@PO_Number", strPO_Number);
 				datGateway.SetParameterVarChar("@Invoice_Number", strInvoice_Number);
-				datGateway.SetParameterDateTime("@PO_Date_Created", Convert.ToDateTime(dtPO_Date_Created));
-				datGateway.SetParameterDateTime("@PO_Date_Updated", Convert.ToDateTime(dtPO_Date_Updated));
+				datGateway.SetParameterDateTime("@PO_Date_Created", dtPO_Date_Created);
+				datGateway.SetParameterDateTime("@PO_Date_Updated", dtPO_Date_Updated);
 				datGateway.SetParameterVarChar("@PO_Status", strPO_Status);
 				datGateway.SetParameterVarChar("@Vendor_Email", strVendor_Email);
 				datGateway.SetParameterVarChar("@Vendor_Name", strVendor_Name);
@@ -817,21 +817,21 @@ namespace PurchaseOrder {
 				datGateway.SetParameterVarChar("@Ship_Country", strShip_Country);
 				datGateway.SetParameterVarChar("@Ship_Zip", strShip_Zip);
 				datGateway.SetParameterVarChar("@PO_Notes", strPO_Notes);
-				datGateway.SetParameterDecimal("@PO_SubTotal", Convert.ToDecimal(decPO_SubTotal));
-				datGateway.SetParameterDecimal("@PO_Shipping", Convert.ToDecimal(decPO_Shipping));
-				datGateway.SetParameterDecimal("@PO_Tax", Convert.ToDecimal(decPO_Tax));
-				datGateway.SetParameterDecimal("@PO_Tax2", Convert.ToDecimal(decPO_Tax2));
-				datGateway.SetParameterDecimal("@PO_BalanceDue", Convert.ToDecimal(decPO_BalanceDue));
-				datGateway.SetParameterDecimal("@PO_Total", Convert.ToDecimal(decPO_Total));
-				datGateway.SetParameterDouble("@Ship_Option", Convert.ToDouble(dblShip_Option));
+				datGateway.SetParameterDecimal("@PO_SubTotal", decPO_SubTotal);
+				datGateway.SetParameterDecimal("@PO_Shipping", decPO_Shipping);
+				datGateway.SetParameterDecimal("@PO_Tax", decPO_Tax);
+				datGateway.SetParameterDecimal("@PO_Tax2", decPO_Tax2);
+				datGateway.SetParameterDecimal("@PO_BalanceDue", decPO_BalanceDue);
+				datGateway.SetParameterDecimal("@PO_Total", decPO_Total);
+				datGateway.SetParameterDouble("@Ship_Option", dblShip_Option);
 				datGateway.SetParameterVarChar("@Terms", strTerms);
-				datGateway.SetParameterDateTime("@PO_Date", Convert.ToDateTime(dtPO_Date));
-				datGateway.SetParameterDateTime("@PO_Pay_By", Convert.ToDateTime(dtPO_Pay_By));
+				datGateway.SetParameterDateTime("@PO_Date", dtPO_Date);
+				datGateway.SetParameterDateTime("@PO_Pay_By", dtPO_Pay_By);
 				datGateway.SetParameterVarChar("@Ship_Other", strShip_Other);
-				datGateway.SetParameterDateTime("@PO_Printed_On", Convert.ToDateTime(dtPO_Printed_On));
-				datGateway.SetParameterBit("@Ship_Address_Same", Convert.ToBoolean(blShip_Address_Same));
-				datGateway.SetParameterDouble("@PO_Tax_Rate", Convert.ToDouble(dblPO_Tax_Rate));
-				datGateway.SetParameterDouble("@PO_Tax_Rate2", Convert.ToDouble(dblPO_Tax_Rate2));
+				datGateway.SetParameterDateTime("@PO_Printed_On", dtPO_Printed_On);
+				datGateway.SetParameterBit("@Ship_Address_Same", blShip_Address_Same);
+				datGateway.SetParameterDouble("@PO_Tax_Rate", dblPO_Tax_Rate);
+				datGateway.SetParameterDouble("@PO_Tax_Rate2", dblPO_Tax_Rate2);
 				datGateway.SetParameterVarChar("@Template", strTemplate);
 				datGateway.SetParameterVarChar("@BillTo_Text", strBillTo_Text);
 				datGateway.SetParameterVarChar("@ShipTo_Text", strShipTo_Text);
@@ -871,7 +871,7 @@ namespace PurchaseOrder {
 
 			PCData.csData datGateway = new PCData.csData();
 			
-			datGateway.ConnVistaDB = go.Conn.ToString();
+			datGateway.ConnVistaDB = go.Conn;
 			datGateway.SQL = strSQL;
 			datGateway.FillDataTableVistaDB();
 

@@ -204,7 +204,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POItemsOrdered_Select " + PO_Order_Item_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -248,7 +248,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POItemsOrdered_Select_All";
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -277,7 +277,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POItemsOrdered_Select_All_PO " + PO_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -300,7 +300,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandUpdate("sp_POItemsOrdered_Update");
 
@@ -309,11 +309,11 @@ namespace PurchaseOrder
 			objData.SetParameterInt("@Product_ID",Convert.ToInt32(lngProduct_ID));
 			objData.SetParameterVarChar("@Product_Number",strProduct_Number);
 			objData.SetParameterVarChar("@Vendor_Code",strVendor_Code);
-			objData.SetParameterDecimal("@Quantity",Convert.ToDecimal(decQuantity));
-			objData.SetParameterDecimal("@Discount",Convert.ToDecimal(decDiscount));
-			objData.SetParameterDecimal("@Unit_Price",Convert.ToDecimal(decUnit_Price));
-			objData.SetParameterDecimal("@SubTotal",Convert.ToDecimal(decSubTotal));
-			objData.SetParameterBit("@DiscPercent",Convert.ToBoolean(blDiscPercent));
+			objData.SetParameterDecimal("@Quantity",decQuantity);
+			objData.SetParameterDecimal("@Discount",decDiscount);
+			objData.SetParameterDecimal("@Unit_Price",decUnit_Price);
+			objData.SetParameterDecimal("@SubTotal",decSubTotal);
+			objData.SetParameterBit("@DiscPercent",blDiscPercent);
 			
 			objData.ExecuteUpdateSQL();
 
@@ -330,7 +330,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandInsert("sp_POItemsOrdered_Insert");
 
@@ -339,11 +339,11 @@ namespace PurchaseOrder
 			objData.SetParameterInt("@Product_ID",Convert.ToInt32(lngProduct_ID));
 			objData.SetParameterVarChar("@Product_Number",strProduct_Number);
 			objData.SetParameterVarChar("@Vendor_Code",strVendor_Code);
-			objData.SetParameterDecimal("@Quantity",Convert.ToDecimal(decQuantity));
-			objData.SetParameterDecimal("@Discount",Convert.ToDecimal(decDiscount));
-			objData.SetParameterDecimal("@Unit_Price",Convert.ToDecimal(decUnit_Price));
-			objData.SetParameterDecimal("@SubTotal",Convert.ToDecimal(decSubTotal));
-			objData.SetParameterBit("@DiscPercent",Convert.ToBoolean(blDiscPercent));
+			objData.SetParameterDecimal("@Quantity",decQuantity);
+			objData.SetParameterDecimal("@Discount",decDiscount);
+			objData.SetParameterDecimal("@Unit_Price",decUnit_Price);
+			objData.SetParameterDecimal("@SubTotal",decSubTotal);
+			objData.SetParameterBit("@DiscPercent",blDiscPercent);
 
 			objData.ExecuteInsertSQL();
 			lngPO_Order_Item_ID = objData.InsertID;
@@ -374,7 +374,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			// assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = sSQL;
 			objData.UpdateDataVistaDB();
 

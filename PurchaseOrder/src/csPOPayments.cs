@@ -345,7 +345,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POPayments_Select " + lngPO_Payment_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -401,7 +401,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POPayments_Select_All";
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -430,7 +430,7 @@ namespace PurchaseOrder
 			sSQL = "sp_POPayments_Select_All_List " + lngPO_ID;
 			
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			// assign the SELECT SQL statement to the data object
 			objData.SQL = sSQL;
 			// and fill the data table
@@ -453,15 +453,15 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandUpdate("sp_POPayments_Update");
 
 			objData.SetParameterInt("@PO_Payment_ID",Convert.ToInt32(lngPO_Payment_ID));
 			objData.SetParameterInt("@PO_ID",Convert.ToInt32(lngPO_ID));		
-			objData.SetParameterDateTime("@DateCreated",Convert.ToDateTime(dtDateCreated));
+			objData.SetParameterDateTime("@DateCreated",dtDateCreated);
 			objData.SetParameterVarChar("@Payment_Type",strPayment_Type);
-			objData.SetParameterDecimal("@Payment_Amount",Convert.ToDecimal(decPayment_Amount));
+			objData.SetParameterDecimal("@Payment_Amount",decPayment_Amount);
 			objData.SetParameterVarChar("@Check_Number",strCheck_Number);
 			objData.SetParameterVarChar("@CC_Name",strCC_Name);
 			objData.SetParameterVarChar("@CC_Street1",strCC_Street1);
@@ -476,9 +476,9 @@ namespace PurchaseOrder
 			objData.SetParameterVarChar("@CC_Exp_Year",strCC_Exp_Year);
 			objData.SetParameterVarChar("@CC_CVV2",strCC_CVV2);
 			objData.SetParameterVarChar("@Notes",strNotes);
-			objData.SetParameterBit("@Void",Convert.ToBoolean(blVoid));
+			objData.SetParameterBit("@Void",blVoid);
 			objData.SetParameterVarChar("@Transaction_Log",strTransaction_Log);
-			objData.SetParameterDecimal("@Payment_Applied",Convert.ToDecimal(decPayment_Applied));						
+			objData.SetParameterDecimal("@Payment_Applied",decPayment_Applied);						
 			
 			objData.ExecuteUpdateSQL();
 
@@ -495,15 +495,15 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			//assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString(); 
+			objData.ConnVistaDB = objGlobal.Conn; 
 
 			objData.SetCommandInsert("sp_POPayments_Insert");
 
 			objData.SetParameterInt("@PO_Payment_ID",Convert.ToInt32(lngPO_Payment_ID));
 			objData.SetParameterInt("@PO_ID",Convert.ToInt32(lngPO_ID));
-			objData.SetParameterDateTime("@DateCreated",Convert.ToDateTime(dtDateCreated));
+			objData.SetParameterDateTime("@DateCreated",dtDateCreated);
 			objData.SetParameterVarChar("@Payment_Type",strPayment_Type);
-			objData.SetParameterDecimal("@Payment_Amount",Convert.ToDecimal(decPayment_Amount));
+			objData.SetParameterDecimal("@Payment_Amount",decPayment_Amount);
 			objData.SetParameterVarChar("@Check_Number",strCheck_Number);
 			objData.SetParameterVarChar("@CC_Name",strCC_Name);
 			objData.SetParameterVarChar("@CC_Street1",strCC_Street1);
@@ -518,9 +518,9 @@ namespace PurchaseOrder
 			objData.SetParameterVarChar("@CC_Exp_Year",strCC_Exp_Year);
 			objData.SetParameterVarChar("@CC_CVV2",strCC_CVV2);
 			objData.SetParameterVarChar("@Notes",strNotes);
-			objData.SetParameterBit("@Void",Convert.ToBoolean(blVoid));
+			objData.SetParameterBit("@Void",blVoid);
 			objData.SetParameterVarChar("@Transaction_Log",strTransaction_Log);
-			objData.SetParameterDecimal("@Payment_Applied",Convert.ToDecimal(decPayment_Applied));						
+			objData.SetParameterDecimal("@Payment_Applied",decPayment_Applied);						
 
 			objData.ExecuteInsertSQL();
 			lngPO_Payment_ID = objData.InsertID;
@@ -543,7 +543,7 @@ namespace PurchaseOrder
 			//declare the data object
 			csData objData = new csData();
 			// assign the connection string to the data object
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = sSQL;
 			objData.UpdateDataVistaDB();
 

@@ -85,7 +85,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -127,7 +127,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -148,7 +148,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -168,16 +168,16 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandUpdate("sp_POItemsReceived_Update");
 			oData.SetParameterInt("@PO_Receive_Item_ID", System.Convert.ToInt32(lngPO_Receive_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDateTime("@Date_Received", System.Convert.ToDateTime(dtDate_Received));
-			oData.SetParameterBit("@Item_Received", System.Convert.ToBoolean(blItem_Received));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDateTime("@Date_Received", dtDate_Received);
+			oData.SetParameterBit("@Item_Received", blItem_Received);
 			oData.ExecuteUpdateSQL();
 			if (oData.ErrorReturn != "")
 			{
@@ -190,16 +190,16 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandInsert("sp_POItemsReceived_Insert");
 			oData.SetParameterInt("@PO_Receive_Item_ID", System.Convert.ToInt32(lngPO_Receive_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDateTime("@Date_Received", System.Convert.ToDateTime(dtDate_Received));
-			oData.SetParameterBit("@Item_Received", System.Convert.ToBoolean(blItem_Received));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDateTime("@Date_Received", dtDate_Received);
+			oData.SetParameterBit("@Item_Received", blItem_Received);
 			oData.ExecuteInsertSQL();
 			lngPO_Receive_Item_ID = oData.InsertID;
 			if (oData.ErrorReturn != "")
@@ -214,7 +214,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.UpdateDataVistaDB();
 			if (oData.ErrorReturn != "")

@@ -91,7 +91,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -138,7 +138,7 @@ namespace PurchaseOrder
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
 			System.Data.DataRow dr = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 
@@ -184,7 +184,7 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQl;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")
@@ -204,18 +204,18 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandUpdate("sp_POItemsReturned_Update");
 			oData.SetParameterInt("@PO_Return_Item_ID", System.Convert.ToInt32(lngPO_Return_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDecimal("@Discount", System.Convert.ToDecimal(decDiscount));
-			oData.SetParameterDecimal("@Unit_Price", System.Convert.ToDecimal(decUnit_Price));
-			oData.SetParameterDecimal("@SubTotal", System.Convert.ToDecimal(decSubTotal));
-			oData.SetParameterBit("@DiscPercent", System.Convert.ToBoolean(blDiscPercent));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDecimal("@Discount", decDiscount);
+			oData.SetParameterDecimal("@Unit_Price", decUnit_Price);
+			oData.SetParameterDecimal("@SubTotal", decSubTotal);
+			oData.SetParameterBit("@DiscPercent", blDiscPercent);
 			oData.ExecuteUpdateSQL();
 			if (oData.ErrorReturn != "")
 			{
@@ -228,18 +228,18 @@ namespace PurchaseOrder
 			// Set Conn Object
 			GarnoNex.csGlobal oGlobal = new GarnoNex.csGlobal();
 			PCData.csData oData = new PCData.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SetCommandInsert("sp_POItemsReturned_Insert");
 			oData.SetParameterInt("@PO_Return_Item_ID", System.Convert.ToInt32(lngPO_Return_Item_ID));
 			oData.SetParameterInt("@PO_ID", System.Convert.ToInt32(lngPO_ID));
 			oData.SetParameterInt("@Product_ID", System.Convert.ToInt32(lngProduct_ID));
 			oData.SetParameterVarChar("@Product_Number", strProduct_Number);
 			oData.SetParameterVarChar("@Vendor_Code", strVendor_Code);
-			oData.SetParameterDecimal("@Quantity", System.Convert.ToDecimal(decQuantity));
-			oData.SetParameterDecimal("@Discount", System.Convert.ToDecimal(decDiscount));
-			oData.SetParameterDecimal("@Unit_Price", System.Convert.ToDecimal(decUnit_Price));
-			oData.SetParameterDecimal("@SubTotal", System.Convert.ToDecimal(decSubTotal));
-			oData.SetParameterBit("@DiscPercent", System.Convert.ToBoolean(blDiscPercent));
+			oData.SetParameterDecimal("@Quantity", decQuantity);
+			oData.SetParameterDecimal("@Discount", decDiscount);
+			oData.SetParameterDecimal("@Unit_Price", decUnit_Price);
+			oData.SetParameterDecimal("@SubTotal", decSubTotal);
+			oData.SetParameterBit("@DiscPercent", blDiscPercent);
 			oData.ExecuteInsertSQL();
 			lngPO_Return_Item_ID = oData.InsertID;
 			if (oData.ErrorReturn != "")

@@ -63,8 +63,8 @@ namespace QuoteItems
 
         public decimal Quantity
         {
-            get { return lngQuantity;  }
-            set { lngQuantity = value;  }
+            get { return decQuantity;  }
+            set { decQuantity = value;  }
         }
 
         public decimal Price
@@ -129,7 +129,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
 
@@ -174,7 +174,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = strSQL;
             oData.FillDataTableVistaDB();
 
@@ -195,7 +195,7 @@ namespace QuoteItems
             csData oData = new csData();
 
             //  Connect to the data
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             //  Build the update command
             oData.SetCommandUpdate("sp_QuoteItems_Update");
@@ -208,13 +208,13 @@ namespace QuoteItems
             oData.SetParameterVarChar("@Product_Name", strProduct_Name);
             oData.SetParameterVarChar("@SKU", strSKU);
             oData.SetParameterVarChar("@Description", strDescription);
-            oData.SetParameterDecimal("@Quantity", Convert.ToDecimal(lngQuantity));
-            oData.SetParameterDecimal("@Price", Convert.ToDecimal(decPrice));
-            oData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-            oData.SetParameterBit("@Taxable", Convert.ToBoolean(blTaxable));
-            oData.SetParameterBit("@Taxable2", Convert.ToBoolean(blTaxable2));
+            oData.SetParameterDecimal("@Quantity", decQuantity);
+            oData.SetParameterDecimal("@Price", decPrice);
+            oData.SetParameterDecimal("@Cost", decCost);
+            oData.SetParameterBit("@Taxable", blTaxable);
+            oData.SetParameterBit("@Taxable2", blTaxable2);
             oData.SetParameterInt("@Item_Order", Convert.ToInt32(lngItem_Order));
-            oData.SetParameterBit("@Memo_Item", Convert.ToBoolean(blMemo_Item));
+            oData.SetParameterBit("@Memo_Item", blMemo_Item);
             oData.SetParameterVarChar("@Bin_Location", strBin_Location);
             oData.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
             oData.SetParameterVarChar("@Default_Pricing", strDefault_Pricing);
@@ -235,7 +235,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             //  Build the insert command
             oData.SetCommandInsert("sp_QuoteItems_Insert");
@@ -247,13 +247,13 @@ namespace QuoteItems
             oData.SetParameterVarChar("@Product_Name", strProduct_Name);
             oData.SetParameterVarChar("@SKU", strSKU);
             oData.SetParameterVarChar("@Description", strDescription);
-            oData.SetParameterDecimal("@Quantity", Convert.ToDecimal(lngQuantity));
-            oData.SetParameterDecimal("@Price", Convert.ToDecimal(decPrice));
-            oData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-            oData.SetParameterBit("@Taxable", Convert.ToBoolean(blTaxable));
-            oData.SetParameterBit("@Taxable2", Convert.ToBoolean(blTaxable2));
+            oData.SetParameterDecimal("@Quantity", decQuantity);
+            oData.SetParameterDecimal("@Price", decPrice);
+            oData.SetParameterDecimal("@Cost", decCost);
+            oData.SetParameterBit("@Taxable", blTaxable);
+            oData.SetParameterBit("@Taxable2", blTaxable2);
             oData.SetParameterInt("@Item_Order", Convert.ToInt32(lngItem_Order));
-            oData.SetParameterBit("@Memo_Item", System.Convert.ToBoolean(blMemo_Item));
+            oData.SetParameterBit("@Memo_Item", blMemo_Item);
             oData.SetParameterVarChar("@Bin_Location", strBin_Location);
             oData.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
             oData.SetParameterVarChar("@Default_Pricing", strDefault_Pricing);
@@ -276,7 +276,7 @@ namespace QuoteItems
             csGlobal oGlobal = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
 
             //  Build the delete command
             oData.SetCommandUpdate("sp_QuoteItems_Delete");
@@ -301,7 +301,7 @@ namespace QuoteItems
         private long lngItem_ID;
         private long lngQuote_ID;
         private long lngProduct_ID;
-        private decimal lngQuantity;
+        private decimal decQuantity;
         private decimal decPrice;
         private decimal decCost;
         private bool blTaxable;

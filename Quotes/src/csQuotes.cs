@@ -519,7 +519,7 @@ namespace Quotes
             PCData.csData     cData;
             DataRow drReturn = null;
             cData = new PCData.csData();
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = sCommand;
             cData.FillDataTableVistaDB();
             if (cData.ErrorReturn == "")
@@ -751,15 +751,15 @@ namespace Quotes
 			PCData.csData cData = new PCData.csData();
 			
 
-			cData.ConnVistaDB = cGlobal.Conn.ToString();
+			cData.ConnVistaDB = cGlobal.Conn;
 			cData.SetCommandUpdate("sp_Quotes_Update");
 
 			cData.SetParameterInt("@Quote_ID", Convert.ToInt32(lngQuote_ID));
-			cData.SetParameterDouble("@Customer_ID", Convert.ToDouble(dblCustomer_ID));
+			cData.SetParameterDouble("@Customer_ID", dblCustomer_ID);
 			cData.SetParameterInt("@Inhvoice_ID", Convert.ToInt32(lngInhvoice_ID));
-			cData.SetParameterDateTime("@Date_Created", Convert.ToDateTime(dtDate_Created));
+			cData.SetParameterDateTime("@Date_Created", dtDate_Created);
 			cData.SetParameterVarChar("@Quote_Number", strQuote_Number);
-			cData.SetParameterDateTime("@Date_Updated", Convert.ToDateTime(dtDate_Updated));
+			cData.SetParameterDateTime("@Date_Updated", dtDate_Updated);
 			cData.SetParameterVarChar("@Customer_Number", strCustomer_Number);
 			cData.SetParameterVarChar("@Status", strStatus);
 			cData.SetParameterVarChar("@Customer_Email", strCustomer_Email);
@@ -780,34 +780,34 @@ namespace Quotes
 			cData.SetParameterVarChar("@Ship_Country", strShip_Country);
 			cData.SetParameterVarChar("@Ship_Zip", strShip_Zip);
 			cData.SetParameterVarChar("@Quote_Notes", strQuote_Notes);
-			cData.SetParameterDecimal("@SubTotal", Convert.ToDecimal(decSubTotal));
-			cData.SetParameterDecimal("@Shipping", Convert.ToDecimal(decShipping));
-			cData.SetParameterDecimal("@Tax", Convert.ToDecimal(decTax));
-			cData.SetParameterDecimal("@Tax2", Convert.ToDecimal(decTax2));
-			cData.SetParameterDecimal("@BalanceDue", Convert.ToDecimal(decBalanceDue));
-			cData.SetParameterDecimal("@Total", Convert.ToDecimal(decTotal));
+			cData.SetParameterDecimal("@SubTotal", decSubTotal);
+			cData.SetParameterDecimal("@Shipping", decShipping);
+			cData.SetParameterDecimal("@Tax", decTax);
+			cData.SetParameterDecimal("@Tax2", decTax2);
+			cData.SetParameterDecimal("@BalanceDue", decBalanceDue);
+			cData.SetParameterDecimal("@Total", decTotal);
 			cData.SetParameterVarChar("@PO", strPO);
-			cData.SetParameterDouble("@Ship_Option", Convert.ToDouble(dblShip_Option));
+			cData.SetParameterDouble("@Ship_Option", dblShip_Option);
 			
 			
 			cData.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
 			cData.SetParameterVarChar("@Terms", strTerms);
-			cData.SetParameterDateTime("@Quote_Date", Convert.ToDateTime(dtQuote_Date));
-			cData.SetParameterDateTime("@Pay_By", Convert.ToDateTime(dtPay_By));
-			cData.SetParameterDateTime("@Emailed_On", Convert.ToDateTime(dtEmailed_On));
+			cData.SetParameterDateTime("@Quote_Date", dtQuote_Date);
+			cData.SetParameterDateTime("@Pay_By", dtPay_By);
+			cData.SetParameterDateTime("@Emailed_On", dtEmailed_On);
 			cData.SetParameterVarChar("@Ship_Other", strShip_Other);
-			cData.SetParameterDateTime("@Printed_On", Convert.ToDateTime(dtPrinted_On));
-			cData.SetParameterBit("@Ship_Address_Same", Convert.ToBoolean(blShip_Address_Same));
-			cData.SetParameterDouble("@Tax_Rate", Convert.ToDouble(dblTax_Rate));
-			cData.SetParameterDouble("@Tax_Rate2", Convert.ToDouble(dblTax_Rate2));
+			cData.SetParameterDateTime("@Printed_On", dtPrinted_On);
+			cData.SetParameterBit("@Ship_Address_Same", blShip_Address_Same);
+			cData.SetParameterDouble("@Tax_Rate", dblTax_Rate);
+			cData.SetParameterDouble("@Tax_Rate2", dblTax_Rate2);
 			cData.SetParameterVarChar("@Template", strTemplate);
-			cData.SetParameterBit("@Print_Due_Date", Convert.ToBoolean(blPrint_Due_Date));
+			cData.SetParameterBit("@Print_Due_Date", blPrint_Due_Date);
 			cData.SetParameterVarChar("@BillTo_Text", strBillTo_Text);
-			cData.SetParameterBit("@No_Batch_Print", Convert.ToBoolean(blNo_Batch_Print));
+			cData.SetParameterBit("@No_Batch_Print", blNo_Batch_Print);
 			cData.SetParameterVarChar("@ShipTo_Text", strShipTo_Text);
 			cData.SetParameterVarChar("@Bill_Name", strBill_Name);
-			cData.SetParameterBit("@Recur_Autopay", Convert.ToBoolean(blRecur_Autopay));
-			cData.SetParameterDateTime("@Valid_Until", Convert.ToDateTime(dtValid_Until));
+			cData.SetParameterBit("@Recur_Autopay", blRecur_Autopay);
+			cData.SetParameterDateTime("@Valid_Until", dtValid_Until);
 			
 			cData.ExecuteUpdateSQL();
 
@@ -823,14 +823,14 @@ namespace Quotes
 			GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
 			PCData.csData cData = new PCData.csData();
 
-			cData.ConnVistaDB = cGlobal.Conn.ToString();
+			cData.ConnVistaDB = cGlobal.Conn;
 			cData.SetCommandInsert("sp_Quotes_Insert");
 
-			cData.SetParameterDouble("@Customer_ID", Convert.ToDouble(dblCustomer_ID));
+			cData.SetParameterDouble("@Customer_ID", dblCustomer_ID);
 			cData.SetParameterInt("@Inhvoice_ID", Convert.ToInt32(lngInhvoice_ID));
-			cData.SetParameterDateTime("@Date_Created", Convert.ToDateTime(dtDate_Created));
+			cData.SetParameterDateTime("@Date_Created", dtDate_Created);
 			cData.SetParameterVarChar("@Quote_Number", strQuote_Number);
-			cData.SetParameterDateTime("@Date_Updated", Convert.ToDateTime(dtDate_Updated));
+			cData.SetParameterDateTime("@Date_Updated", dtDate_Updated);
 			cData.SetParameterVarChar("@Customer_Number", strCustomer_Number);
 			cData.SetParameterVarChar("@Status", strStatus);
 			cData.SetParameterVarChar("@Customer_Email", strCustomer_Email);
@@ -851,32 +851,32 @@ namespace Quotes
 			cData.SetParameterVarChar("@Ship_Country", strShip_Country);
 			cData.SetParameterVarChar("@Ship_Zip", strShip_Zip);
 			cData.SetParameterVarChar("@Quote_Notes", strQuote_Notes);
-			cData.SetParameterDecimal("@SubTotal", Convert.ToDecimal(decSubTotal));
-			cData.SetParameterDecimal("@Shipping", Convert.ToDecimal(decShipping));
-			cData.SetParameterDecimal("@Tax", Convert.ToDecimal(decTax));
-			cData.SetParameterDecimal("@Tax2", Convert.ToDecimal(decTax2));
-			cData.SetParameterDecimal("@BalanceDue", Convert.ToDecimal(decBalanceDue));
-			cData.SetParameterDecimal("@Total", Convert.ToDecimal(decTotal));
+			cData.SetParameterDecimal("@SubTotal", decSubTotal);
+			cData.SetParameterDecimal("@Shipping", decShipping);
+			cData.SetParameterDecimal("@Tax", decTax);
+			cData.SetParameterDecimal("@Tax2", decTax2);
+			cData.SetParameterDecimal("@BalanceDue", decBalanceDue);
+			cData.SetParameterDecimal("@Total", decTotal);
 			cData.SetParameterVarChar("@PO", strPO);
-			cData.SetParameterDouble("@Ship_Option", Convert.ToDouble(dblShip_Option));
+			cData.SetParameterDouble("@Ship_Option", dblShip_Option);
 			cData.SetParameterInt("@EmployeeID", Convert.ToInt32(lngEmployeeID));
 			cData.SetParameterVarChar("@Terms", strTerms);
-			cData.SetParameterDateTime("@Quote_Date", Convert.ToDateTime(dtQuote_Date));
-			cData.SetParameterDateTime("@Pay_By", Convert.ToDateTime(dtPay_By));
-			cData.SetParameterDateTime("@Emailed_On", Convert.ToDateTime(dtEmailed_On));
+			cData.SetParameterDateTime("@Quote_Date", dtQuote_Date);
+			cData.SetParameterDateTime("@Pay_By", dtPay_By);
+			cData.SetParameterDateTime("@Emailed_On", dtEmailed_On);
 			cData.SetParameterVarChar("@Ship_Other", strShip_Other);
-			cData.SetParameterDateTime("@Printed_On", Convert.ToDateTime(dtPrinted_On));
-			cData.SetParameterBit("@Ship_Address_Same", Convert.ToBoolean(blShip_Address_Same));
-			cData.SetParameterDouble("@Tax_Rate", Convert.ToDouble(dblTax_Rate));
-			cData.SetParameterDouble("@Tax_Rate2", Convert.ToDouble(dblTax_Rate2));
+			cData.SetParameterDateTime("@Printed_On", dtPrinted_On);
+			cData.SetParameterBit("@Ship_Address_Same", blShip_Address_Same);
+			cData.SetParameterDouble("@Tax_Rate", dblTax_Rate);
+			cData.SetParameterDouble("@Tax_Rate2", dblTax_Rate2);
 			cData.SetParameterVarChar("@Template", strTemplate);
-			cData.SetParameterBit("@Print_Due_Date", Convert.ToBoolean(blPrint_Due_Date));
+			cData.SetParameterBit("@Print_Due_Date", blPrint_Due_Date);
 			cData.SetParameterVarChar("@BillTo_Text", strBillTo_Text);
-			cData.SetParameterBit("@No_Batch_Print", Convert.ToBoolean(blNo_Batch_Print));
+			cData.SetParameterBit("@No_Batch_Print", blNo_Batch_Print);
 			cData.SetParameterVarChar("@ShipTo_Text", strShipTo_Text);
 			cData.SetParameterVarChar("@Bill_Name", strBill_Name);
-			cData.SetParameterBit("@Recur_Autopay", Convert.ToBoolean(blRecur_Autopay));
-			cData.SetParameterDateTime("@Valid_Until", Convert.ToDateTime(dtValid_Until));
+			cData.SetParameterBit("@Recur_Autopay", blRecur_Autopay);
+			cData.SetParameterDateTime("@Valid_Until", dtValid_Until);
 
 			cData.ExecuteInsertSQL();
 
@@ -894,7 +894,7 @@ namespace Quotes
 			GarnoNex.csGlobal cGlobal = new GarnoNex.csGlobal();
 			PCData.csData cData = new PCData.csData();
 			
-			cData.ConnVistaDB = cGlobal.Conn.ToString();
+			cData.ConnVistaDB = cGlobal.Conn;
 			cData.SetCommandUpdate("sp_Quote_Delete"); 
 
             cData.SetParameterInt("@Quote_ID", Convert.ToInt32(lngQuote_ID));

@@ -12,7 +12,7 @@ namespace RecurringInvoices
     /// </summary>
     public class csRecurInvoiceSearch
     {
-        private long ingCustomer_ID;
+        private long lngCustomer_ID;
 
         private String sErrorReturn = "";
 
@@ -26,7 +26,7 @@ namespace RecurringInvoices
         /// </summary>
         public long Customer_ID
         {
-            set { ingCustomer_ID = value; }
+            set { lngCustomer_ID = value; }
         }
         public DataTable RecurDueResults
         {
@@ -56,7 +56,7 @@ namespace RecurringInvoices
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -69,7 +69,7 @@ namespace RecurringInvoices
             {
                 // The error text has the connection string added to it, so anything shown or
                 // logged from ErrorReturn contains it too.
-                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn.ToString();
+                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn;
             }
 
             cData = null;
@@ -83,7 +83,7 @@ namespace RecurringInvoices
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -93,7 +93,7 @@ namespace RecurringInvoices
             }
             else
             {
-                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn.ToString();
+                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn;
             }
 
             cData = null;
@@ -103,12 +103,12 @@ namespace RecurringInvoices
         public void SearchRecurAllCustomer()
         {
             // The ID is a long, so adding it to the command text adds digits only.
-            String strSql = "sp_RecurringInvoices_AllSearch_Customer " + ingCustomer_ID;
+            String strSql = "sp_RecurringInvoices_AllSearch_Customer " + lngCustomer_ID;
 
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.SQL = strSql;
             cData.FillDataTableVistaDB();
 
@@ -118,7 +118,7 @@ namespace RecurringInvoices
             }
             else
             {
-                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn.ToString();
+                sErrorReturn = cData.ErrorReturn + " " + cGlobal.Conn;
             }
 
             cData = null;

@@ -1360,7 +1360,7 @@ namespace Settings
             DataRow dr = null;
 
             // setup the search parmeters
-            csD.ConnVistaDB = csG.Conn.ToString();
+            csD.ConnVistaDB = csG.Conn;
             csD.SQL = strSQL;
 
             // run the search
@@ -1620,7 +1620,7 @@ namespace Settings
             PCData.csData csD = new PCData.csData();
 
             // setup the search parmeters
-            csD.ConnVistaDB = csG.Conn.ToString();
+            csD.ConnVistaDB = csG.Conn;
 
             // run the search
             csD.SetCommandUpdate("sp_Settings_Update");
@@ -1664,46 +1664,44 @@ namespace Settings
             csD.SetParameterVarChar("@CC_Auto_Void_Mismatch", strCC_Auto_Void_Mismatch);
             // The double is passed as a double, so no culture formatting happens on save, unlike
             // the string parsing on load.
-            csD.SetParameterDouble("@Tax_Rate", Convert.ToDouble(dblTax_Rate));
+            csD.SetParameterDouble("@Tax_Rate", dblTax_Rate);
             csD.SetParameterVarChar("@Invoice_Email_Body", strInvoice_Email_Body);
-            // The Convert.ToBoolean call on a bool returns the same value. It only matches the
-            // pattern used for the other bit parameters.
-            csD.SetParameterBit("@Text_Invoice", Convert.ToBoolean(blText_Invoice));
+            csD.SetParameterBit("@Text_Invoice", blText_Invoice);
             csD.SetParameterVarChar("@Invoice_Footer", strInvoice_Footer);
             csD.SetParameterVarChar("@Email_Username", strEmail_Username);
             csD.SetParameterVarChar("@Email_Password", strEmail_Password);
-            csD.SetParameterBit("@Check_Updates", Convert.ToBoolean(blCheck_Updates));
-            csD.SetParameterBit("@Invoice_Random", Convert.ToBoolean(blInvoice_Random));
-            csD.SetParameterBit("@Customer_Random", Convert.ToBoolean(blCustomer_Random));
-            csD.SetParameterBit("@Email_Paid_Invoices", Convert.ToBoolean(blEmail_Paid_Invoices));
-            csD.SetParameterBit("@Email_Unpaid_Invoices", Convert.ToBoolean(blEmail_Unpaid_Invoices));
-            csD.SetParameterBit("@Auto_Charge_Cards", Convert.ToBoolean(blAuto_Charge_Cards));
+            csD.SetParameterBit("@Check_Updates", blCheck_Updates);
+            csD.SetParameterBit("@Invoice_Random", blInvoice_Random);
+            csD.SetParameterBit("@Customer_Random", blCustomer_Random);
+            csD.SetParameterBit("@Email_Paid_Invoices", blEmail_Paid_Invoices);
+            csD.SetParameterBit("@Email_Unpaid_Invoices", blEmail_Unpaid_Invoices);
+            csD.SetParameterBit("@Auto_Charge_Cards", blAuto_Charge_Cards);
             csD.SetParameterVarChar("@Invoice_Note", strInvoice_Note);
             csD.SetParameterVarChar("@Tax_Text", strTax_Text);
             csD.SetParameterVarChar("@Invoice_Prefix", strInvoice_Prefix);
             csD.SetParameterVarChar("@Customer_Prefix", strCustomer_Prefix);
             csD.SetParameterVarChar("@Invoice_Font", strInvoice_Font);
-            csD.SetParameterBit("@Invoice_CC_Email", Convert.ToBoolean(blInvoice_CC_Email));
-            csD.SetParameterBit("@Invoice_Payment_Print", Convert.ToBoolean(blInvoice_Payment_Print));
+            csD.SetParameterBit("@Invoice_CC_Email", blInvoice_CC_Email);
+            csD.SetParameterBit("@Invoice_Payment_Print", blInvoice_Payment_Print);
             csD.SetParameterVarChar("@Date_Mask", strDate_Mask);
             csD.SetParameterVarChar("@CC_Partner", strCC_Partner);
             csD.SetParameterVarChar("@Invoice_Mode", strInvoice_Mode);
             csD.SetParameterVarChar("@Email_Type", strEmail_Type);
             csD.SetParameterVarChar("@Email_Type_No_Prompt", strEmail_Type_No_Prompt);
             csD.SetParameterVarChar("@Invoice_Text_Banner", strInvoice_Text_Banner);
-            csD.SetParameterBit("@Inc_Name", Convert.ToBoolean(blInc_Name));
-            csD.SetParameterBit("@Inc_Address", Convert.ToBoolean(blInc_Address));
-            csD.SetParameterBit("@Inc_Contact", Convert.ToBoolean(blInc_Contact));
-            csD.SetParameterBit("@Inc_Webpage", Convert.ToBoolean(blInc_Webpage));
-            csD.SetParameterBit("@Inc_Email", Convert.ToBoolean(blInc_Email));
-            csD.SetParameterBit("@Inc_Phone", Convert.ToBoolean(blInc_Phone));
-            csD.SetParameterBit("@Inc_Fax", Convert.ToBoolean(blInc_Fax));
-            csD.SetParameterBit("@Invoice_Save_Customer", Convert.ToBoolean(blInvoice_Save_Customer));
-            csD.SetParameterDouble("@Tax_Rate2", Convert.ToDouble(dblTax_Rate2));
+            csD.SetParameterBit("@Inc_Name", blInc_Name);
+            csD.SetParameterBit("@Inc_Address", blInc_Address);
+            csD.SetParameterBit("@Inc_Contact", blInc_Contact);
+            csD.SetParameterBit("@Inc_Webpage", blInc_Webpage);
+            csD.SetParameterBit("@Inc_Email", blInc_Email);
+            csD.SetParameterBit("@Inc_Phone", blInc_Phone);
+            csD.SetParameterBit("@Inc_Fax", blInc_Fax);
+            csD.SetParameterBit("@Invoice_Save_Customer", blInvoice_Save_Customer);
+            csD.SetParameterDouble("@Tax_Rate2", dblTax_Rate2);
             csD.SetParameterVarChar("@Tax_Text2", strTax_Text2);
-            csD.SetParameterBit("@Always_Show_Tax2", Convert.ToBoolean(blAlways_Show_Tax2));
-            csD.SetParameterBit("@Apply_Tax2_Tax1", Convert.ToBoolean(blApply_Tax2_Tax1));
-            csD.SetParameterBit("@Tax_shipping", Convert.ToBoolean(blTax_shipping));
+            csD.SetParameterBit("@Always_Show_Tax2", blAlways_Show_Tax2);
+            csD.SetParameterBit("@Apply_Tax2_Tax1", blApply_Tax2_Tax1);
+            csD.SetParameterBit("@Tax_shipping", blTax_shipping);
             csD.SetParameterVarChar("@Default_Invoice_Template", strDefault_Invoice_Template);
             csD.SetParameterVarChar("@Default_Payment_Type", strDefault_Payment_Type);
             csD.SetParameterVarChar("@Encoding", strEncoding);
@@ -1713,8 +1711,8 @@ namespace Settings
             csD.SetParameterVarChar("@BillTo_Format", strBillTo_Format);
             csD.SetParameterVarChar("@ShipTo_Format", strShipTo_Format);
             csD.SetParameterVarChar("@Currency_Symbol", strCurrency_Symbol);
-            // Decimal values are sent as decimals. Here the conversion returns the same value.
-            csD.SetParameterDecimal("@Default_Ship_Rate", Convert.ToDecimal(decDefault_Ship_Rate));
+            // Decimal values are sent as decimals.
+            csD.SetParameterDecimal("@Default_Ship_Rate", decDefault_Ship_Rate);
             csD.SetParameterVarChar("@Default_Ship_Option", strDefault_Ship_Option);
             csD.SetParameterVarChar("@SKU_Header", strSKU_Header);
             csD.SetParameterVarChar("@Description_Header", strDescription_Header);
@@ -1723,23 +1721,23 @@ namespace Settings
             csD.SetParameterVarChar("@Total_Header", strTotal_Header);
             csD.SetParameterVarChar("@Invoice_Text_Banner2", strInvoice_Text_Banner2);
             csD.SetParameterVarChar("@Return_Receipt", strReturn_Receipt);
-            csD.SetParameterBit("@Email_Format_Text", Convert.ToBoolean(blEmail_Format_Text));
-            csD.SetParameterBit("@Email_Format_Embedded", Convert.ToBoolean(blEmail_Format_Embedded));
-            csD.SetParameterBit("@Email_Format_PDF", Convert.ToBoolean(blEmail_Format_PDF));
-            csD.SetParameterBit("@Email_Format_Image", Convert.ToBoolean(blEmail_Format_Image));
+            csD.SetParameterBit("@Email_Format_Text", blEmail_Format_Text);
+            csD.SetParameterBit("@Email_Format_Embedded", blEmail_Format_Embedded);
+            csD.SetParameterBit("@Email_Format_PDF", blEmail_Format_PDF);
+            csD.SetParameterBit("@Email_Format_Image", blEmail_Format_Image);
             csD.SetParameterVarChar("@Ttitle2", strTtitle2);
-            csD.SetParameterBit("@Link_Addresses", Convert.ToBoolean(blLink_Addresses));
-            csD.SetParameterBit("@Cust_Default_Paper_Invoice", Convert.ToBoolean(blCust_Default_Paper_Invoice));
-            csD.SetParameterBit("@Cust_Default_Email_Invoice", Convert.ToBoolean(blCust_Default_Email_Invoice));
-            csD.SetParameterBit("@Cust_Default_mailing_List", Convert.ToBoolean(blCust_Default_mailing_List));
-            csD.SetParameterBit("@Cust_Default_Always_Penalize", Convert.ToBoolean(blCust_Default_Always_Penalize));
-            csD.SetParameterBit("@Cust_Default_Always_Forward", Convert.ToBoolean(blCust_Default_Always_Forward));
+            csD.SetParameterBit("@Link_Addresses", blLink_Addresses);
+            csD.SetParameterBit("@Cust_Default_Paper_Invoice", blCust_Default_Paper_Invoice);
+            csD.SetParameterBit("@Cust_Default_Email_Invoice", blCust_Default_Email_Invoice);
+            csD.SetParameterBit("@Cust_Default_mailing_List", blCust_Default_mailing_List);
+            csD.SetParameterBit("@Cust_Default_Always_Penalize", blCust_Default_Always_Penalize);
+            csD.SetParameterBit("@Cust_Default_Always_Forward", blCust_Default_Always_Forward);
             csD.SetParameterVarChar("@Default_Country", strDefault_Country);
-            csD.SetParameterBit("@Save_State_List", Convert.ToBoolean(blSave_State_List));
-            csD.SetParameterBit("@Always_Display_ShipTo", Convert.ToBoolean(blAlways_Display_ShipTo));
-            csD.SetParameterBit("@Disable_Product_Combo", Convert.ToBoolean(blDisable_Product_Combo));
+            csD.SetParameterBit("@Save_State_List", blSave_State_List);
+            csD.SetParameterBit("@Always_Display_ShipTo", blAlways_Display_ShipTo);
+            csD.SetParameterBit("@Disable_Product_Combo", blDisable_Product_Combo);
             csD.SetParameterVarChar("@Product_Combo_Sort", strProduct_Combo_Sort);
-            csD.SetParameterBit("@SMTP_SSL", Convert.ToBoolean(blSMTP_SSL));
+            csD.SetParameterBit("@SMTP_SSL", blSMTP_SSL);
             csD.SetParameterVarChar("@SMTP_Preset", strSMTP_Preset);
             csD.SetParameterBit("@Email_Custom_Server", blEmail_Custom_Server);
             csD.SetParameterBit("@Email_CC_Myself", blEmail_CC_Myself);
@@ -1758,8 +1756,8 @@ namespace Settings
             csD.SetParameterVarChar("@Terms_Header", strTerms_Header);
             csD.SetParameterVarChar("@Past_Due_Header", strPast_Due_Header);
             csD.SetParameterVarChar("@Shipping_Header", strShipping_Header);
-            csD.SetParameterBit("@Default_Tax_Exempt", Convert.ToBoolean(blDefault_Tax_Exempt));
-            csD.SetParameterBit("@Use_CRAM", Convert.ToBoolean(blUse_CRAM));
+            csD.SetParameterBit("@Default_Tax_Exempt", blDefault_Tax_Exempt);
+            csD.SetParameterBit("@Use_CRAM", blUse_CRAM);
             // Saved as-is. After a load this may be "" even when the column was null, because of
             // the check used when loading it.
             csD.SetParameterVarChar("@Statement_detail", strStatement_detail);
@@ -1770,21 +1768,21 @@ namespace Settings
             csD.SetParameterVarChar("@Statement_Email_Body", strStatement_Email_Body);
             // Narrowing from Int64 to Int32, which throws when out of range.
             csD.SetParameterInt("@Past_Due_Grace", Convert.ToInt32(lngPast_Due_Grace));
-            csD.SetParameterBit("@Tax_Shipping_Tax2", Convert.ToBoolean(blTax_Shipping_Tax2));
-            csD.SetParameterBit("@Use_Taxable_Total", Convert.ToBoolean(blUse_Taxable_Total));
-            csD.SetParameterBit("@Product_Tax_1_Default", Convert.ToBoolean(blProduct_Tax_1_Default));
-            csD.SetParameterBit("@Product_Tax_2_Default", Convert.ToBoolean(blProduct_Tax_2_Default));
-            csD.SetParameterBit("@Unpaid_Statements", Convert.ToBoolean(blUnpaid_Statements));
-            csD.SetParameterBit("@Print_Due_Dates", Convert.ToBoolean(blPrint_Due_Dates));
-            csD.SetParameterBit("@No_Credit_Use", Convert.ToBoolean(blNo_Credit_Use));
+            csD.SetParameterBit("@Tax_Shipping_Tax2", blTax_Shipping_Tax2);
+            csD.SetParameterBit("@Use_Taxable_Total", blUse_Taxable_Total);
+            csD.SetParameterBit("@Product_Tax_1_Default", blProduct_Tax_1_Default);
+            csD.SetParameterBit("@Product_Tax_2_Default", blProduct_Tax_2_Default);
+            csD.SetParameterBit("@Unpaid_Statements", blUnpaid_Statements);
+            csD.SetParameterBit("@Print_Due_Dates", blPrint_Due_Dates);
+            csD.SetParameterBit("@No_Credit_Use", blNo_Credit_Use);
             csD.SetParameterVarChar("@Default_Quote_Note", strDefault_Quote_Note);
             csD.SetParameterVarChar("@Default_Quote_Template", strDefault_Quote_Template);
             // The number counters below are all narrowed to Int32, so each must stay at or below
             // 2,147,483,647 for the save to run.
             csD.SetParameterInt("@Next_Quote_Number", Convert.ToInt32(lngNext_Quote_Number));
             csD.SetParameterVarChar("@Quote_Prefix", strQuote_Prefix);
-            csD.SetParameterBit("@Quote_Random", Convert.ToBoolean(blQuote_Random));
-            csD.SetParameterBit("@Customer_Sync", Convert.ToBoolean(blCustomer_Sync));
+            csD.SetParameterBit("@Quote_Random", blQuote_Random);
+            csD.SetParameterBit("@Customer_Sync", blCustomer_Sync);
             csD.SetParameterVarChar("@Quote_Printer", strQuote_Printer);
             csD.SetParameterVarChar("@Quote_Email_From", strQuote_Email_From);
             csD.SetParameterVarChar("@Quote_Email_Subject", strQuote_Email_Subject);
@@ -1802,51 +1800,51 @@ namespace Settings
             csD.SetParameterVarChar("@Quote_Title", strQuote_Title);
             csD.SetParameterVarChar("@Quote_Footer", strQuote_Footer);
             csD.SetParameterVarChar("@Quote_Valid_Until_Header", strQuote_Valid_Until_Header);
-            csD.SetParameterBit("@Quote_Show_Valid_Date", Convert.ToBoolean(blQuote_Show_Valid_Date));
-            csD.SetParameterBit("@Print_Valid_Until", Convert.ToBoolean(blPrint_Valid_Until));
+            csD.SetParameterBit("@Quote_Show_Valid_Date", blQuote_Show_Valid_Date);
+            csD.SetParameterBit("@Print_Valid_Until", blPrint_Valid_Until);
             csD.SetParameterVarChar("@Late_Fee_Type", strLate_Fee_Type);
             csD.SetParameterVarChar("@Late_Fee_SKU", strLate_Fee_SKU);
             csD.SetParameterVarChar("@Late_Fee_Name", strLate_Fee_Name);
             csD.SetParameterVarChar("@Late_Fee_Desc", strLate_Fee_Desc);
             csD.SetParameterVarChar("@Late_Fee_Value", strLate_Fee_Value);
-            csD.SetParameterBit("@Late_Fee_Taxable1", Convert.ToBoolean(blLate_Fee_Taxable1));
-            csD.SetParameterBit("@Late_Fee_Taxable2", Convert.ToBoolean(blLate_Fee_Taxable2));
+            csD.SetParameterBit("@Late_Fee_Taxable1", blLate_Fee_Taxable1);
+            csD.SetParameterBit("@Late_Fee_Taxable2", blLate_Fee_Taxable2);
             csD.SetParameterVarChar("@Late_Fee_From", strLate_Fee_From);
             csD.SetParameterVarChar("@Late_Fee_To", strLate_Fee_To);
-            csD.SetParameterBit("@Late_Fee_Apply_Multiple", Convert.ToBoolean(blLate_Fee_Apply_Multiple));
+            csD.SetParameterBit("@Late_Fee_Apply_Multiple", blLate_Fee_Apply_Multiple);
             csD.SetParameterVarChar("@Late_Fee_Memo_Item", strLate_Fee_Memo_Item);
             csD.SetParameterVarChar("@Envelope_Printer", strEnvelope_Printer);
             csD.SetParameterVarChar("@Envelope_Address", strEnvelope_Address);
-            csD.SetParameterBit("@Invoice_Payment_Email", Convert.ToBoolean(blInvoice_Payment_Email));
+            csD.SetParameterBit("@Invoice_Payment_Email", blInvoice_Payment_Email);
             csD.SetParameterVarChar("@Envelope_Return_Address", strEnvelope_Return_Address);
             csD.SetParameterVarChar("@Bin_location_Header", strBin_location_Header);
-            csD.SetParameterBit("@Paid_Statements", Convert.ToBoolean(blPaid_Statements));
+            csD.SetParameterBit("@Paid_Statements", blPaid_Statements);
             csD.SetParameterInt("@Round_Setting", Convert.ToInt32(lngRound_Setting));
-            csD.SetParameterBit("@Confirm_Exit", Convert.ToBoolean(blConfirm_Exit));
+            csD.SetParameterBit("@Confirm_Exit", blConfirm_Exit);
             csD.SetParameterInt("@Next_Invoice_Number", Convert.ToInt32(lngNext_Invoice_Number));
             csD.SetParameterInt("@Next_Customer_Number", Convert.ToInt32(lngNext_Customer_Number));
             // The five tiers are saved bound by bound. The procedure receives whatever ranges are
             // set, even if they overlap or leave gaps.
-            csD.SetParameterDecimal("@ProductMarkUp1Low", Convert.ToDecimal(decProductMarkUp1Low));
-            csD.SetParameterDecimal("@ProductMarkUp1High", Convert.ToDecimal(decProductMarkUp1High));
-            csD.SetParameterDecimal("@ProductMarkUp1Percent", Convert.ToDecimal(decProductMarkUp1Percent));
-            csD.SetParameterDecimal("@ProductMarkUp2Low", Convert.ToDecimal(decProductMarkUp2Low));
-            csD.SetParameterDecimal("@ProductMarkUp2High", Convert.ToDecimal(decProductMarkUp2High));
-            csD.SetParameterDecimal("@ProductMarkUp2Percent", Convert.ToDecimal(decProductMarkUp2Percent));
-            csD.SetParameterDecimal("@ProductMarkUp3Low", Convert.ToDecimal(decProductMarkUp3Low));
-            csD.SetParameterDecimal("@ProductMarkUp3High", Convert.ToDecimal(decProductMarkUp3High));
-            csD.SetParameterDecimal("@ProductMarkUp3Percent", Convert.ToDecimal(decProductMarkUp3Percent));
-            csD.SetParameterDecimal("@ProductMarkUp4Low", Convert.ToDecimal(decProductMarkUp4Low));
-            csD.SetParameterDecimal("@ProductMarkUp4High", Convert.ToDecimal(decProductMarkUp4High));
-            csD.SetParameterDecimal("@ProductMarkUp4Percent", Convert.ToDecimal(decProductMarkUp4Percent));
-            csD.SetParameterDecimal("@ProductMarkUp5Low", Convert.ToDecimal(decProductMarkUp5Low));
-            csD.SetParameterDecimal("@ProductMarkUp5High", Convert.ToDecimal(decProductMarkUp5High));
-            csD.SetParameterDecimal("@ProductMarkUp5Percent", Convert.ToDecimal(decProductMarkUp5Percent));
+            csD.SetParameterDecimal("@ProductMarkUp1Low", decProductMarkUp1Low);
+            csD.SetParameterDecimal("@ProductMarkUp1High", decProductMarkUp1High);
+            csD.SetParameterDecimal("@ProductMarkUp1Percent", decProductMarkUp1Percent);
+            csD.SetParameterDecimal("@ProductMarkUp2Low", decProductMarkUp2Low);
+            csD.SetParameterDecimal("@ProductMarkUp2High", decProductMarkUp2High);
+            csD.SetParameterDecimal("@ProductMarkUp2Percent", decProductMarkUp2Percent);
+            csD.SetParameterDecimal("@ProductMarkUp3Low", decProductMarkUp3Low);
+            csD.SetParameterDecimal("@ProductMarkUp3High", decProductMarkUp3High);
+            csD.SetParameterDecimal("@ProductMarkUp3Percent", decProductMarkUp3Percent);
+            csD.SetParameterDecimal("@ProductMarkUp4Low", decProductMarkUp4Low);
+            csD.SetParameterDecimal("@ProductMarkUp4High", decProductMarkUp4High);
+            csD.SetParameterDecimal("@ProductMarkUp4Percent", decProductMarkUp4Percent);
+            csD.SetParameterDecimal("@ProductMarkUp5Low", decProductMarkUp5Low);
+            csD.SetParameterDecimal("@ProductMarkUp5High", decProductMarkUp5High);
+            csD.SetParameterDecimal("@ProductMarkUp5Percent", decProductMarkUp5Percent);
             csD.SetParameterVarChar("@ProductDiscCalcFrom", strProductDiscCalcFrom);
             csD.SetParameterVarChar("@ProductDiscUpDown", strProductDiscUpDown);
-            csD.SetParameterDecimal("@ProductDiscB", Convert.ToDecimal(decProductDiscB));
-            csD.SetParameterDecimal("@ProductDiscC", Convert.ToDecimal(decProductDiscC));
-            csD.SetParameterDecimal("@ProductDiscD", Convert.ToDecimal(decProductDiscD));
+            csD.SetParameterDecimal("@ProductDiscB", decProductDiscB);
+            csD.SetParameterDecimal("@ProductDiscC", decProductDiscC);
+            csD.SetParameterDecimal("@ProductDiscD", decProductDiscD);
             csD.SetParameterInt("@Next_PO_Number", Convert.ToInt32(lngNext_PO_Number));
             csD.SetParameterVarChar("@PO_Prefix", strPO_Prefix);
             // Runs the update. Failures come back through csD.ErrorReturn, not as an exception

@@ -124,7 +124,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -165,7 +165,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -203,14 +203,14 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandUpdate("sp_ProductVendors_Update");
                 CoData.SetParameterInt("@LineNo", Convert.ToInt32(lngLineNo));
                 CoData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
-                CoData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-                CoData.SetParameterDecimal("@Last_Cost", Convert.ToDecimal(decLast_Cost));
-                CoData.SetParameterDecimal("@Ave_Cost", Convert.ToDecimal(decAve_Cost));
+                CoData.SetParameterDecimal("@Cost", decCost);
+                CoData.SetParameterDecimal("@Last_Cost", decLast_Cost);
+                CoData.SetParameterDecimal("@Ave_Cost", decAve_Cost);
                 CoData.ExecuteUpdateSQL();
                 if (CoData.ErrorReturn != "")
                     ErrorReturn = CoData.ErrorReturn;
@@ -227,14 +227,14 @@ namespace Vendors
             PCData.csData CoData = new PCData.csData();
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandInsert("sp_ProductVendors_Insert");
                 CoData.SetParameterInt("@LineNo", Convert.ToInt32(lngLineNo));
                 CoData.SetParameterInt("@Product_ID", Convert.ToInt32(lngProduct_ID));
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
-                CoData.SetParameterDecimal("@Cost", Convert.ToDecimal(decCost));
-                CoData.SetParameterDecimal("@Last_Cost", Convert.ToDecimal(decLast_Cost));
-                CoData.SetParameterDecimal("@Ave_Cost", Convert.ToDecimal(decAve_Cost));
+                CoData.SetParameterDecimal("@Cost", decCost);
+                CoData.SetParameterDecimal("@Last_Cost", decLast_Cost);
+                CoData.SetParameterDecimal("@Ave_Cost", decAve_Cost);
                 CoData.ExecuteInsertSQL();
                 LineNo = CoData.InsertID;
                 if (CoData.ErrorReturn != "")
@@ -254,7 +254,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -278,7 +278,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -304,7 +304,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.UpdateDataVistaDB();
                 if (CoData.ErrorReturn != "")
@@ -328,7 +328,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.UpdateDataVistaDB();
                 if (CoData.ErrorReturn != "")

@@ -245,7 +245,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")
@@ -321,7 +321,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandUpdate("sp_Vendors_Update");
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
                 CoData.SetParameterVarChar("@Terms", strTerms);
@@ -338,14 +338,14 @@ namespace Vendors
                 CoData.SetParameterVarChar("@email", stremail);
                 CoData.SetParameterVarChar("@website", strwebsite);
                 CoData.SetParameterVarChar("@Contact_Name", strContact_Name);
-                CoData.SetParameterDateTime("@Date_Started", Convert.ToDateTime(dtDate_Started));
+                CoData.SetParameterDateTime("@Date_Started", dtDate_Started);
                 CoData.SetParameterVarChar("@FedTaxNo", strFedTaxNo);
                 CoData.SetParameterVarChar("@StateTaxNo", strStateTaxNo);
-                CoData.SetParameterDateTime("@LastCrg", Convert.ToDateTime(dtLastCrg));
-                CoData.SetParameterDecimal("@AmtLastCrg", Convert.ToDecimal(decAmtLastCrg));
-                CoData.SetParameterDateTime("@LastPayment", Convert.ToDateTime(dtLastPayment));
-                CoData.SetParameterDecimal("@AmtLastPayment", Convert.ToDecimal(decAmtLastPayment));
-                CoData.SetParameterDecimal("@CreditLimit", Convert.ToDecimal(decCreditLimit));
+                CoData.SetParameterDateTime("@LastCrg", dtLastCrg);
+                CoData.SetParameterDecimal("@AmtLastCrg", decAmtLastCrg);
+                CoData.SetParameterDateTime("@LastPayment", dtLastPayment);
+                CoData.SetParameterDecimal("@AmtLastPayment", decAmtLastPayment);
+                CoData.SetParameterDecimal("@CreditLimit", decCreditLimit);
                 CoData.SetParameterVarChar("@Comments", strComments);
                 CoData.SetParameterVarChar("@UserID", strUserID);
                 CoData.ExecuteUpdateSQL();
@@ -364,7 +364,7 @@ namespace Vendors
             PCData.csData CoData = new PCData.csData();
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandInsert("sp_Vendors_Insert");
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
                 CoData.SetParameterVarChar("@Terms", strTerms);
@@ -381,14 +381,14 @@ namespace Vendors
                 CoData.SetParameterVarChar("@email", stremail);
                 CoData.SetParameterVarChar("@website", strwebsite);
                 CoData.SetParameterVarChar("@Contact_Name", strContact_Name);
-                CoData.SetParameterDateTime("@Date_Started", Convert.ToDateTime(dtDate_Started));
+                CoData.SetParameterDateTime("@Date_Started", dtDate_Started);
                 CoData.SetParameterVarChar("@FedTaxNo", strFedTaxNo);
                 CoData.SetParameterVarChar("@StateTaxNo", strStateTaxNo);
-                CoData.SetParameterDateTime("@LastCrg", Convert.ToDateTime(dtLastCrg));
-                CoData.SetParameterDecimal("@AmtLastCrg", Convert.ToDecimal(decAmtLastCrg));
-                CoData.SetParameterDateTime("@LastPayment", Convert.ToDateTime(dtLastPayment));
-                CoData.SetParameterDecimal("@AmtLastPayment", Convert.ToDecimal(decAmtLastPayment));
-                CoData.SetParameterDecimal("@CreditLimit", Convert.ToDecimal(decCreditLimit));
+                CoData.SetParameterDateTime("@LastCrg", dtLastCrg);
+                CoData.SetParameterDecimal("@AmtLastCrg", decAmtLastCrg);
+                CoData.SetParameterDateTime("@LastPayment", dtLastPayment);
+                CoData.SetParameterDecimal("@AmtLastPayment", decAmtLastPayment);
+                CoData.SetParameterDecimal("@CreditLimit", decCreditLimit);
                 CoData.SetParameterVarChar("@Comments", strComments);
                 CoData.SetParameterVarChar("@UserID", strUserID);
                 CoData.ExecuteInsertSQL();
@@ -407,7 +407,7 @@ namespace Vendors
             PCData.csData CoData = new PCData.csData();
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SetCommandUpdate("sp_Vendors_Delete");
                 CoData.SetParameterInt("@Vendor_ID", Convert.ToInt32(lngVendor_ID));
                 CoData.ExecuteUpdateSQL();
@@ -428,7 +428,7 @@ namespace Vendors
 
             try
             {
-                CoData.ConnVistaDB = cg.Conn.ToString();
+                CoData.ConnVistaDB = cg.Conn;
                 CoData.SQL = sSPName;
                 CoData.FillDataTableVistaDB();
                 if (CoData.ErrorReturn == "")

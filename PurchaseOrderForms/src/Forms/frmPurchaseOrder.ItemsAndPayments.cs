@@ -56,10 +56,10 @@ namespace PurchaseOrderForms.Forms
 
         private void cmdVendorDetails_ItemClick(object sender, ItemClickEventArgs e)
         {
-            frmVendorDetails cheese = new frmVendorDetails();
-            cheese.PaymentTerms = this.dtPaymentTerms;
-            cheese.Vendor_ID = Convert.ToInt64(this.cboVendor.Value);
-            cheese.Show();
+            frmVendorDetails vendorDetails = new frmVendorDetails();
+            vendorDetails.PaymentTerms = this.dtPaymentTerms;
+            vendorDetails.Vendor_ID = Convert.ToInt64(this.cboVendor.Value);
+            vendorDetails.Show();
         }
 
         protected override void Dispose(bool disposing)

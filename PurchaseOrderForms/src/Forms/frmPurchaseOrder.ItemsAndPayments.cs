@@ -76,11 +76,11 @@ namespace PurchaseOrderForms.Forms
             // Settings are read on every call, so a change to the shipping-tax options is picked
             // up at the next recalculation.
             this.cSettings = new csSettings();
-            decimal num = new decimal(0);
-            decimal num2 = new decimal(0);
-            decimal num3 = new decimal(0);
+            decimal subTotal = new decimal(0);
+            decimal tax1 = new decimal(0);
+            decimal tax2 = new decimal(0);
             decimal shipCosts = this.txtShipCosts.Value;
-            decimal num5 = new decimal(0);
+            decimal paymentsTotal = new decimal(0);
             this.cSettings.SelectSettings();
             for (int i = 0; i < this.ugOrderItems.Rows.Count; i++)
             {
@@ -90,7 +90,7 @@ namespace PurchaseOrderForms.Forms
                 {
                     this.ugOrderItems.Rows[i].Cells[8].Value = 0;
                 }
-                num += Convert.ToDecimal(this.ugOrderItems.Rows[i].Cells[8].Value);
+                subTotal += Convert.ToDecimal(this.ugOrderItems.Rows[i].Cells[8].Value);
             }
             for (int j = 0; j < this.ugPayments.Rows.Count; j++)
             {
@@ -98,36 +98,36 @@ namespace PurchaseOrderForms.Forms
                 {
                     this.ugPayments.Rows[j].Cells[4].Value = 0;
                 }
-                num5 += Convert.ToDecimal(this.ugPayments.Rows[j].Cells[4].Value);
+                paymentsTotal += Convert.ToDecimal(this.ugPayments.Rows[j].Cells[4].Value);
             }
             // Each tax can include shipping or not, set separately. With a subtotal of 100,
             // shipping of 10 and tax 1 at 5, tax 1 is 5.50 when shipping is taxed and 5.00 when it
             // is not.
             if (this.cSettings.Tax_shipping)
             {
-                num2 = (num + shipCosts) * (Convert.ToDecimal(this.txtTax1.Value) / 100M);
+                tax1 = (subTotal + shipCosts) * (Convert.ToDecimal(this.txtTax1.Value) / 100M);
             }
             else
             {
-                num2 = num * (Convert.ToDecimal(this.txtTax1.Value) / 100M);
+                tax1 = subTotal * (Convert.ToDecimal(this.txtTax1.Value) / 100M);
             }
             if (this.cSettings.Tax_Shipping_Tax2)
             {
-                num3 = (num + shipCosts) * (Convert.ToDecimal(this.txtTax2.Value) / 100M);
+                tax2 = (subTotal + shipCosts) * (Convert.ToDecimal(this.txtTax2.Value) / 100M);
             }
             else
             {
-                num3 = num * (Convert.ToDecimal(this.txtTax2.Value) / 100M);
+                tax2 = subTotal * (Convert.ToDecimal(this.txtTax2.Value) / 100M);
             }
-            this.lblSubTotal.Value = num;
-            this.lblTax.Value = num2;
-            this.lblTax2.Value = num3;
+            this.lblSubTotal.Value = subTotal;
+            this.lblTax.Value = tax1;
+            this.lblTax2.Value = tax2;
             this.lblShipping.Value = shipCosts;
-            this.lblPayments.Value = num5;
+            this.lblPayments.Value = paymentsTotal;
             // Total is subtotal + tax 1 + tax 2 + shipping. Balance is the total minus the sum of
             // payments in column 4 of the payment grid.
-            this.lblTotal.Value = ((num + num2) + num3) + shipCosts;
-            this.lblBalance.Value = (((num + num2) + num3) + shipCosts) - num5;
+            this.lblTotal.Value = ((subTotal + tax1) + tax2) + shipCosts;
+            this.lblBalance.Value = (((subTotal + tax1) + tax2) + shipCosts) - paymentsTotal;
             // A total of 0 gives Pending whatever the payments are. Only a balance of exactly 0
             // gives Paid. Any other balance, including a negative one from overpaying, gives In
             // Process.

@@ -240,7 +240,7 @@ namespace PurchaseOrderForms.Forms
 
         private void ugOrderItems_AfterCellUpdate(object sender, CellEventArgs e)
         {
-            string text;
+            string productNumber;
             // updatingItems blocks re-entry: writing a cell value raises AfterCellUpdate again.
             // Every block of cell writes below sets it to true first and back to false afterwards,
             // so those writes do not start another insert or update.
@@ -249,9 +249,9 @@ namespace PurchaseOrderForms.Forms
                 // Cell 3 holds the product id as its value and the product number as its text. An
                 // empty value is read as 0.
                 string productValue = e.Cell.Row.Cells[3].Value.ToString();
-                int num = (productValue == "") ? 0 : Convert.ToInt32(productValue);
-                text = e.Cell.Row.Cells[3].Text;
-                this.ucItemsListNew.Value = num;
+                int productId = (productValue == "") ? 0 : Convert.ToInt32(productValue);
+                productNumber = e.Cell.Row.Cells[3].Text;
+                this.ucItemsListNew.Value = productId;
                 // ucItemsListNew has no selected row when the id is not in its list. A row like
                 // that is removed before anything is stored.
                 if ((e.Cell.Column.Header.Caption == "Product Number") && (this.ucItemsListNew.SelectedRow == null))
@@ -266,12 +266,12 @@ namespace PurchaseOrderForms.Forms
                 if ((e.Cell.Column.Header.Caption == "Product Number") && (e.Cell.Row.Cells[0].Value.ToString() == ""))
                 {
                     Products.csProducts products = new Products.csProducts();
-                    products.Product_ID = (long)num;
+                    products.Product_ID = (long)productId;
                     products.SelectProducts();
                     this.updatingItems = true;
                     e.Cell.Row.Cells[0].Value = 0;
                     e.Cell.Row.Cells[1].Value = this.PO_ID;
-                    e.Cell.Row.Cells[2].Value = num;
+                    e.Cell.Row.Cells[2].Value = productId;
                     e.Cell.Row.Cells[5].Value = 1;
                     e.Cell.Row.Cells[6].Value = 0;
                     e.Cell.Row.Cells[7].Value = products.Cost;
@@ -281,12 +281,12 @@ namespace PurchaseOrderForms.Forms
                     products = null;
                     this.cPOOrdered = new csPOOrdered();
                     this.cPOOrdered.PO_ID = this.PO_ID;
-                    this.cPOOrdered.Product_ID = (long)num;
+                    this.cPOOrdered.Product_ID = (long)productId;
                     this.cPOOrdered.Quantity = new decimal(1);
                     this.cPOOrdered.Unit_Price = Convert.ToDecimal(e.Cell.Row.Cells[7].Value);
                     this.cPOOrdered.Discount = 0M;
                     this.cPOOrdered.DiscPercent = true;
-                    this.cPOOrdered.Product_Number = text;
+                    this.cPOOrdered.Product_Number = productNumber;
                     this.cPOOrdered.SubTotal = Convert.ToDecimal(e.Cell.Row.Cells[7].Value);
                     this.cPOOrdered.Vendor_Code = Convert.ToString(e.Cell.Row.Cells[4].Value);
                     this.cPOOrdered.InsertPOItemsOrdered();
@@ -295,23 +295,23 @@ namespace PurchaseOrderForms.Forms
                     // whose id is "0" are skipped by the update branch below.
                     e.Cell.Row.Cells[0].Value = this.cPOOrdered.PO_Order_Item_ID;
                     this.updatingItems = false;
-                    csVendorProducts products2 = new csVendorProducts();
-                    products2.Vendor_ID = this.cPO.Vendor_ID;
-                    products2.Product_ID = this.cPOOrdered.Product_ID;
-                    products2.SelectProductVendorsAndProduct();
+                    csVendorProducts vendorProducts = new csVendorProducts();
+                    vendorProducts.Vendor_ID = this.cPO.Vendor_ID;
+                    vendorProducts.Product_ID = this.cPOOrdered.Product_ID;
+                    vendorProducts.SelectProductVendorsAndProduct();
                     // LineNo 0 means no vendor-product link was found for this vendor and product.
                     // A new link takes the line's unit price as its cost, and an existing one is
                     // updated.
-                    if (products2.LineNo == 0L)
+                    if (vendorProducts.LineNo == 0L)
                     {
-                        products2.Cost = this.cPOOrdered.Unit_Price;
-                        products2.InsertProductVendors();
-                        products2 = null;
+                        vendorProducts.Cost = this.cPOOrdered.Unit_Price;
+                        vendorProducts.InsertProductVendors();
+                        vendorProducts = null;
                     }
                     else
                     {
-                        products2.UpdateProductVendors();
-                        products2 = null;
+                        vendorProducts.UpdateProductVendors();
+                        vendorProducts = null;
                     }
                 }
                 else if (e.Cell.Row.Cells[0].Value.ToString() != "0")
@@ -341,58 +341,58 @@ namespace PurchaseOrderForms.Forms
                             e.Cell.Row.Cells[8].Value = 0;
                         }
                         this.updatingItems = false;
-                        decimal num3 = Convert.ToDecimal(e.Cell.Row.Cells[5].Value);
-                        decimal num4 = Convert.ToDecimal(e.Cell.Row.Cells[6].Value);
-                        decimal num5 = Convert.ToDecimal(e.Cell.Row.Cells[7].Value);
-                        decimal num6 = new decimal(0);
-                        decimal num7 = new decimal(0);
+                        decimal quantity = Convert.ToDecimal(e.Cell.Row.Cells[5].Value);
+                        decimal discount = Convert.ToDecimal(e.Cell.Row.Cells[6].Value);
+                        decimal unitPrice = Convert.ToDecimal(e.Cell.Row.Cells[7].Value);
+                        decimal discountAmount = new decimal(0);
+                        decimal subTotal = new decimal(0);
                         // Cell 9 picks how cell 6 is read. When true it is a percent of the line:
                         // quantity 3, price 10 and discount 5 give 30 * 0.05 = 1.5, so the
                         // subtotal is 28.5. When false it is an amount per unit: 3 * 5 = 15 off,
                         // so the subtotal is 15.
                         if (Convert.ToBoolean(e.Cell.Row.Cells[9].Value))
                         {
-                            num6 = (num3 * num5) * (num4 / 100M);
+                            discountAmount = (quantity * unitPrice) * (discount / 100M);
                         }
                         else
                         {
-                            num6 = num3 * num4;
+                            discountAmount = quantity * discount;
                         }
-                        num7 = (num3 * num5) - num6;
+                        subTotal = (quantity * unitPrice) - discountAmount;
                         this.cPOOrdered = new csPOOrdered();
                         this.cPOOrdered.PO_Order_Item_ID = Convert.ToInt32(e.Cell.Row.Cells[0].Value);
                         this.cPOOrdered.PO_ID = this.PO_ID;
-                        this.cPOOrdered.Product_ID = (long)num;
+                        this.cPOOrdered.Product_ID = (long)productId;
                         this.cPOOrdered.Quantity = Convert.ToDecimal(e.Cell.Row.Cells[5].Value);
                         this.cPOOrdered.Unit_Price = Convert.ToDecimal(e.Cell.Row.Cells[7].Value);
                         this.cPOOrdered.Discount = Convert.ToDecimal(e.Cell.Row.Cells[6].Value);
                         this.cPOOrdered.DiscPercent = Convert.ToBoolean(e.Cell.Row.Cells[9].Value);
-                        this.cPOOrdered.Product_Number = text;
-                        this.cPOOrdered.SubTotal = num7;
+                        this.cPOOrdered.Product_Number = productNumber;
+                        this.cPOOrdered.SubTotal = subTotal;
                         this.updatingItems = true;
                         // The subtotal cell is written only when it differs from the computed
                         // value.
-                        if (Convert.ToDecimal(e.Cell.Row.Cells[8].Value) != num7)
+                        if (Convert.ToDecimal(e.Cell.Row.Cells[8].Value) != subTotal)
                         {
-                            e.Cell.Row.Cells[8].Value = num7;
+                            e.Cell.Row.Cells[8].Value = subTotal;
                         }
                         this.updatingItems = false;
                         this.cPOOrdered.Vendor_Code = Convert.ToString(e.Cell.Row.Cells[4].Value);
                         this.cPOOrdered.UpdatePOItemsOrdered();
-                        csVendorProducts products3 = new csVendorProducts();
-                        products3.Vendor_ID = this.cPO.Vendor_ID;
-                        products3.Product_ID = this.cPOOrdered.Product_ID;
-                        products3.SelectProductVendorsAndProduct();
-                        if (products3.LineNo == 0L)
+                        csVendorProducts vendorProducts = new csVendorProducts();
+                        vendorProducts.Vendor_ID = this.cPO.Vendor_ID;
+                        vendorProducts.Product_ID = this.cPOOrdered.Product_ID;
+                        vendorProducts.SelectProductVendorsAndProduct();
+                        if (vendorProducts.LineNo == 0L)
                         {
-                            products3.Cost = this.cPOOrdered.Unit_Price;
-                            products3.InsertProductVendors();
-                            products3 = null;
+                            vendorProducts.Cost = this.cPOOrdered.Unit_Price;
+                            vendorProducts.InsertProductVendors();
+                            vendorProducts = null;
                         }
                         else
                         {
-                            products3.UpdateProductVendors();
-                            products3 = null;
+                            vendorProducts.UpdateProductVendors();
+                            vendorProducts = null;
                         }
                     }
                 }

@@ -561,13 +561,13 @@ namespace PurchaseOrderForms.Forms
             // For every loaded row, the value in cell 2 is written into cell 3.
             for (int nRow = 0; nRow < this.ugOrderItems.Rows.Count; nRow++)
             {
-                int nQty = Convert.ToInt32(this.ugOrderItems.Rows[nRow].Cells[2].Value);
+                int nProductID = Convert.ToInt32(this.ugOrderItems.Rows[nRow].Cells[2].Value);
 
                 string strItemNumber = (this.ugOrderItems.Rows[nRow].Cells[3].Value).ToString();
                 // updatingItems is raised around the programmatic cell write so that code watching
                 // grid edits can tell it apart from user input.
                 updatingItems = true;
-                this.ugOrderItems.Rows[nRow].Cells[3].Value = nQty;
+                this.ugOrderItems.Rows[nRow].Cells[3].Value = nProductID;
                 updatingItems = false;
 
             }

@@ -291,7 +291,7 @@ namespace PurchaseOrderForms.Controls
             // The name is PO_List, then month-day-year with no leading zeros, then the file time,
             // so two exports on one day still get distinct names. The EvraTix folder is not
             // created here.
-            strFile = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData).ToString() + "\\EvraTix\\PO_List" + System.Convert.ToString(dtDate.Month) + "-" + System.Convert.ToString(dtDate.Day) + "-" + System.Convert.ToString(dtDate.Year) + "_" + System.Convert.ToString(lngTime) + ".xls";
+            strFile = Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + "\\EvraTix\\PO_List" + System.Convert.ToString(dtDate.Month) + "-" + System.Convert.ToString(dtDate.Day) + "-" + System.Convert.ToString(dtDate.Year) + "_" + System.Convert.ToString(lngTime) + ".xls";
             ultraGridExcelExporter1.Export(this.ugPurchaseOrderResults, strFile);
 
             //Open In Default Excel

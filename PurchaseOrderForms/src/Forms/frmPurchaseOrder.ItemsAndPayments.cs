@@ -43,7 +43,7 @@ namespace PurchaseOrderForms.Forms
                     // the vendor code and 5 the quantity. The quantity is kept as a decimal.
                     this.cPOReceived.Product_ID = Convert.ToInt32(row.Cells[2].Value);
                     this.cPOReceived.Quantity = Convert.ToDecimal(row.Cells[5].Value);
-                    this.cPOReceived.Product_Number = Convert.ToString(row.Cells[3].Text);
+                    this.cPOReceived.Product_Number = row.Cells[3].Text;
                     this.cPOReceived.Vendor_Code = Convert.ToString(row.Cells[4].Value);
                     this.cPOReceived.Item_Received = true;
                     this.cPOReceived.InsertPOItemsReceived();
@@ -514,7 +514,7 @@ namespace PurchaseOrderForms.Forms
                     this.cPOReceived.PO_ID = this.PO_ID;
                     this.cPOReceived.Product_ID = Convert.ToInt32(e.Cell.Row.Cells[2].Value);
                     this.cPOReceived.Quantity = Convert.ToDecimal(e.Cell.Row.Cells[5].Value);
-                    this.cPOReceived.Product_Number = Convert.ToString(e.Cell.Row.Cells[3].Text);
+                    this.cPOReceived.Product_Number = e.Cell.Row.Cells[3].Text;
                     this.cPOReceived.Vendor_Code = Convert.ToString(e.Cell.Row.Cells[4].Value);
                     this.cPOReceived.Item_Received = Convert.ToBoolean(e.Cell.Row.Cells[7].Value);
                     this.cPOReceived.UpdatePOItemsReceived();
@@ -548,7 +548,7 @@ namespace PurchaseOrderForms.Forms
                     this.cPOReceived.PO_ID = this.PO_ID;
                     this.cPOReceived.Product_ID = Convert.ToInt32(row.Cells[2].Value);
                     this.cPOReceived.Quantity = 0M;
-                    this.cPOReceived.Product_Number = Convert.ToString(row.Cells[3].Text);
+                    this.cPOReceived.Product_Number = row.Cells[3].Text;
                     this.cPOReceived.Vendor_Code = Convert.ToString(row.Cells[4].Value);
                     this.cPOReceived.Item_Received = Convert.ToBoolean(row.Cells[7].Value);
                     this.cPOReceived.UpdatePOItemsReceived();

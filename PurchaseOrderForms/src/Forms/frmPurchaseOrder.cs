@@ -324,7 +324,7 @@ namespace PurchaseOrderForms.Forms
                 {
                     if (!String.IsNullOrEmpty(cPOCheck.ErrorReturn))
                     {
-                        MessageBox.Show(cPOCheck.ErrorReturn.ToString());
+                        MessageBox.Show(cPOCheck.ErrorReturn);
                     }
                     MessageBox.Show("The PO number you have entered is already in use.");
 

@@ -10,7 +10,7 @@ Partial Public Class frmMain
         Dim cData As New csData
         Dim cGlobals As New GarnoNex.csGlobal
 
-        cData.ConnVistaDB = cGlobals.Conn.ToString
+        cData.ConnVistaDB = cGlobals.Conn
         cData.SQL = sSQL
         cData.UpdateDataVistaDB()
         If cData.ErrorReturn <> "" Then

@@ -35,12 +35,12 @@ Public Class frmUpdateDatabase
 
         ' All template rows are read into memory before the table is emptied; the delete below
         ' relies on this copy to restore them.
-        cDataTempClean.ConnVistaDB = cGlobals.ConnLocal.ToString
+        cDataTempClean.ConnVistaDB = cGlobals.ConnLocal
         cDataTempClean.SQL = "Select * from tblTemplates"
         cDataTempClean.FillDataTableVistaDBClean()
         dtTemplates = cDataTempClean.DataOut
 
-        cDataTempNew.ConnVistaDB = cGlobals.Conn.ToString
+        cDataTempNew.ConnVistaDB = cGlobals.Conn
         cDataTempNew.SQL = "Delete from tblTemplates"
         cDataTempNew.UpdateDataVistaDB()
 
@@ -68,7 +68,7 @@ Public Class frmUpdateDatabase
 
             ' Each insert uses a new csData instance.
             cDataTempNew = New csData
-            cDataTempNew.ConnVistaDB = cGlobals.Conn.ToString
+            cDataTempNew.ConnVistaDB = cGlobals.Conn
             cDataTempNew.SQL = sSQL
             cDataTempNew.UpdateDataVistaDB()
         Next
@@ -77,7 +77,7 @@ Public Class frmUpdateDatabase
         Refresh()
 
         cDataTempClean = New csData
-        cDataTempClean.ConnVistaDB = cGlobals.ConnLocal.ToString
+        cDataTempClean.ConnVistaDB = cGlobals.ConnLocal
         cDataTempClean.SQL = "Select * from tblSearchSettings"
         cDataTempClean.FillDataTableVistaDBClean()
         ' dtTemplates is reused here to hold the search-setting rows.
@@ -85,7 +85,7 @@ Public Class frmUpdateDatabase
 
 
         cDataTempNew = New csData
-        cDataTempNew.ConnVistaDB = cGlobals.Conn.ToString
+        cDataTempNew.ConnVistaDB = cGlobals.Conn
         cDataTempNew.SQL = "Delete from tblSearchSettings"
         cDataTempNew.UpdateDataVistaDB()
 
@@ -107,7 +107,7 @@ Public Class frmUpdateDatabase
             sSQL &= ");"
 
             cDataTempNew = New csData
-            cDataTempNew.ConnVistaDB = cGlobals.Conn.ToString
+            cDataTempNew.ConnVistaDB = cGlobals.Conn
             cDataTempNew.SQL = sSQL
             cDataTempNew.UpdateDataVistaDB()
         Next
@@ -127,7 +127,7 @@ Public Class frmUpdateDatabase
         Dim dt As DataTable = Nothing
         Try
             Dim dt_out As New DataTable("Out")
-            dt_out.ReadXml(AppDomain.CurrentDomain.BaseDirectory.ToString & "\Data\PCInvXE.xml")
+            dt_out.ReadXml(AppDomain.CurrentDomain.BaseDirectory & "\Data\PCInvXE.xml")
             dt = dt_out
 
         Catch
@@ -145,12 +145,12 @@ Public Class frmUpdateDatabase
             Directory.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix")
             ' The working database is copied only when its folder is first created, so an existing
             ' database with user data is never overwritten here.
-            File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXE.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXE.vdb3")
+            File.Copy(AppDomain.CurrentDomain.BaseDirectory & "Data\PCInvXE.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXE.vdb3")
         End If
         ' The print and report parts write their data files into EvraTix\Data.
         Directory.CreateDirectory(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\Data")
         ' The clean copy is overwritten on every run, since the overwrite flag is True.
-        File.Copy(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXEClean.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXEClean.vdb4", True)
+        File.Copy(AppDomain.CurrentDomain.BaseDirectory & "Data\PCInvXEClean.vdb3", System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXEClean.vdb4", True)
     End Sub
 
     Private Function VerifyVersion() As Boolean
@@ -165,7 +165,7 @@ Public Class frmUpdateDatabase
         Label2.Text = "Checking Versions"
         Refresh()
 
-        cTempData.ConnVistaDB = cGlobals.Conn.ToString
+        cTempData.ConnVistaDB = cGlobals.Conn
         cTempData.SQL = "Select Top 1 * From tblSystem"
         cTempData.FillDataTableVistaDB()
 
@@ -173,7 +173,7 @@ Public Class frmUpdateDatabase
         ' and seeded with version 2.90 in both columns.
         If cTempData.ErrorReturn <> "" Then
             cTempData = New csData
-            cTempData.ConnVistaDB = cGlobals.Conn.ToString
+            cTempData.ConnVistaDB = cGlobals.Conn
             sSQL = sSQL & "CREATE TABLE [tblSystem]" & vbCrLf
             sSQL = sSQL & "(" & vbCrLf
             sSQL = sSQL & "[DatabaseVersion] DECIMAL," & vbCrLf
@@ -200,7 +200,7 @@ Public Class frmUpdateDatabase
     Private Sub FillProcs()
         Dim cGlobals As New csGlobal
 
-        cDataProcs.ConnVistaDB = cGlobals.ConnLocal.ToString
+        cDataProcs.ConnVistaDB = cGlobals.ConnLocal
         ' Only rows with TypeID 14 are read; their names feed DropProcs.
         cDataProcs.SQL = "Select Name from [database schema] Where TypeID = 14"
         cDataProcs.FillDataTableVistaDBClean()
@@ -219,7 +219,7 @@ Public Class frmUpdateDatabase
         For i = 0 To dtProcs.Rows.Count - 1
             dr = dtProcs.Rows(i)
             cData = New csData
-            cData.ConnVistaDB = cGlobals.Conn.ToString
+            cData.ConnVistaDB = cGlobals.Conn
             cData.SQL = "DROP PROCEDURE " & dr.Item(0).ToString
             cData.UpdateDataVistaDB()
             cData = Nothing
@@ -231,9 +231,9 @@ Public Class frmUpdateDatabase
         Dim sData As String = ""
         Dim cData As csData
         Dim cGlobals As New csGlobal
-        sData = GetFileContents(AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\" & sFile)
+        sData = GetFileContents(AppDomain.CurrentDomain.BaseDirectory & "Data\" & sFile)
         cData = New csData
-        cData.ConnVistaDB = cGlobals.Conn.ToString
+        cData.ConnVistaDB = cGlobals.Conn
         cData.SQL = sData
         cData.UpdateDataVistaDB()
         cData = Nothing
@@ -264,7 +264,7 @@ Public Class frmUpdateDatabase
         ' every query below opens.
         Dim cGlobals As New csGlobal
         Dim cData As New csData
-        cData.ConnVistaDB = cGlobals.Conn.ToString
+        cData.ConnVistaDB = cGlobals.Conn
         cData.VerifyFileName3to4()
         VerifyVersion()
     End Sub

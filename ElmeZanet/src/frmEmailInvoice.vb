@@ -117,7 +117,7 @@ Public Class frmEmailInvoice
 
         ' check for error
         If Not (email.sError = "") Then
-            MessageBox.Show("Error sending email:" & vbNewLine & vbNewLine & email.sError.ToString)
+            MessageBox.Show("Error sending email:" & vbNewLine & vbNewLine & email.sError)
             Return False
 
         Else 'if email has been sent

@@ -39,7 +39,7 @@ Public Class frmEmailQuote
         ' Tokens match case-sensitively and are replaced in this order, so a customer name that
         ' contains "{Date_Due}" gets replaced too. E.g. "Dear {Customer_Name}" with "Acme" gives
         ' "Dear Acme".
-        sBodyOut = sBody.Replace("{Customer_Name}", sCustomerName.ToString).ToString.Replace("{Date_Due}", sDateDue.ToString).ToString.Replace("{Balance_Due}", sBalance.ToString).ToString.Replace("{Quote_Number}", sInvNumber.ToString).ToString
+        sBodyOut = sBody.Replace("{Customer_Name}", sCustomerName.ToString).Replace("{Date_Due}", sDateDue.ToString).Replace("{Balance_Due}", sBalance.ToString).Replace("{Quote_Number}", sInvNumber.ToString)
         txtEmailQuoteTo.Text = sEMailTo
         txtEmailQuoteAttachment.Text = sAttachment
         Me.Text = "Email Quote to " & sEMailTo
@@ -75,7 +75,7 @@ Public Class frmEmailQuote
         csEmail.SendEmail()
         ' Failure is reported through sError, not by an exception.
         If csEmail.sError <> "" Then
-            MessageBox.Show("Error sending email:" & vbCrLf & vbCrLf & csEmail.sError.ToString)
+            MessageBox.Show("Error sending email:" & vbCrLf & vbCrLf & csEmail.sError)
         Else
             MessageBox.Show("Email sent.")
         End If

@@ -176,10 +176,9 @@ namespace Templates
             else this.ErrorReturn = oD.ErrorReturn;
 
             // Runs only when the lookup found a row, so it acts on the values read from that
-            // row. Replace changes every ".xml" in the name,
-            // not only a trailing one: "a.xml.bak" becomes "a.repx.bak". The rename is written
-            // back through UpdateTemplates straight away, so a lookup can change the stored
-            // record.
+            // row. Replace changes every ".xml" in the name, not only a trailing one: "a.xml.bak"
+            // becomes "a.repx.bak". The rename is written back through UpdateTemplates straight
+            // away, so a lookup can change the stored record.
             if (dr != null && strTemplate_File_Type.ToString() == "REPX" && strTemplate_File_Name.Contains(".xml") == true)
             {
                 strTemplate_File_Name = strTemplate_File_Name.Replace(".xml", ".repx");

@@ -248,7 +248,7 @@ Partial Public Class frmMain
        "           , Invoice_Payment_Email" & vbCrLf & _
        "           , Envelope_Return_Address" & vbCrLf & _
        "           , Bin_location_Header" & vbCrLf & _
-       "       From tblQuotes, tblSettings" & vbCrLf & _
+       "       From tblSettings, tblQuotes" & vbCrLf & _
        "       Left Outer Join tblQuoteItems On tblQuotes.Quote_ID  = tblQuoteItems.Quote_ID " & vbCrLf & _
        "       Where tblQuotes.Quote_ID = @Quote_ID" & vbCrLf & _
        "   END;")
@@ -264,53 +264,53 @@ Partial Public Class frmMain
                     "       @Customer_ID Float" & _
                     "       , 	@Inhvoice_ID Int" & _
                     "       , 	@Date_Created DateTime" & _
-                    "       , 	@Quote_Number NVarChar" & _
+                    "       , 	@Quote_Number NVarChar(MAX)" & _
                     "       , 	@Date_Updated DateTime" & _
-                    "       , 	@Customer_Number NVarChar" & _
-                    "       , 	@Status NVarChar" & _
-                    "       , 	@Customer_Email NVarChar" & _
-                    "       , 	@Customer_Name NVarChar" & _
-                    "       , 	@Customer_Phone NVarChar" & _
-                    "       , 	@Bill_Street1 NVarChar" & _
-                    "       , 	@Bill_City NVarChar" & _
-                    "       , 	@Bill_Street2 NVarChar" & _
-                    "       , 	@Bill_State NVarChar" & _
-                    "       , 	@Bill_State_Other NVarChar" & _
-                    "       , 	@Bill_Country NVarChar" & _
-                    "       , 	@Bill_Zip NVarChar" & _
-                    "       , 	@Ship_Name NVarChar" & _
-                    "       , 	@Ship_Street1 NVarChar" & _
-                    "       , 	@Ship_City NVarChar" & _
-                    "       , 	@Ship_Street2 NVarChar" & _
-                    "       , 	@Ship_State NVarChar" & _
-                    "       , 	@Ship_State_Other NVarChar" & _
-                    "       , 	@Ship_Country NVarChar" & _
-                    "       , 	@Ship_Zip NVarChar" & _
-                    "       , 	@Quote_Notes NVarChar" & _
-                    "       , 	@SubTotal Decimal" & _
-                    "       , 	@Shipping Decimal" & _
-                    "       , 	@Tax Decimal" & _
-                    "       , 	@Tax2 Decimal" & _
-                    "       , 	@BalanceDue Decimal" & _
-                    "       , 	@Total Decimal" & _
-                    "       , 	@PO NVarChar" & _
+                    "       , 	@Customer_Number NVarChar(MAX)" & _
+                    "       , 	@Status NVarChar(MAX)" & _
+                    "       , 	@Customer_Email NVarChar(MAX)" & _
+                    "       , 	@Customer_Name NVarChar(MAX)" & _
+                    "       , 	@Customer_Phone NVarChar(MAX)" & _
+                    "       , 	@Bill_Street1 NVarChar(MAX)" & _
+                    "       , 	@Bill_City NVarChar(MAX)" & _
+                    "       , 	@Bill_Street2 NVarChar(MAX)" & _
+                    "       , 	@Bill_State NVarChar(MAX)" & _
+                    "       , 	@Bill_State_Other NVarChar(MAX)" & _
+                    "       , 	@Bill_Country NVarChar(MAX)" & _
+                    "       , 	@Bill_Zip NVarChar(MAX)" & _
+                    "       , 	@Ship_Name NVarChar(MAX)" & _
+                    "       , 	@Ship_Street1 NVarChar(MAX)" & _
+                    "       , 	@Ship_City NVarChar(MAX)" & _
+                    "       , 	@Ship_Street2 NVarChar(MAX)" & _
+                    "       , 	@Ship_State NVarChar(MAX)" & _
+                    "       , 	@Ship_State_Other NVarChar(MAX)" & _
+                    "       , 	@Ship_Country NVarChar(MAX)" & _
+                    "       , 	@Ship_Zip NVarChar(MAX)" & _
+                    "       , 	@Quote_Notes NVarChar(MAX)" & _
+                    "       , 	@SubTotal Money" & _
+                    "       , 	@Shipping Money" & _
+                    "       , 	@Tax Money" & _
+                    "       , 	@Tax2 Money" & _
+                    "       , 	@BalanceDue Money" & _
+                    "       , 	@Total Money" & _
+                    "       , 	@PO NVarChar(MAX)" & _
                     "       , 	@Ship_Option Float" & _
                     "       , 	@EmployeeID Int" & _
-                    "       , 	@Terms NVarChar" & _
+                    "       , 	@Terms NVarChar(MAX)" & _
                     "       , 	@Quote_Date DateTime" & _
                     "       , 	@Pay_By DateTime" & _
                     "       , 	@Emailed_On DateTime" & _
-                    "       , 	@Ship_Other NVarChar" & _
+                    "       , 	@Ship_Other NVarChar(MAX)" & _
                     "       , 	@Printed_On DateTime" & _
                     "       , 	@Ship_Address_Same Bit" & _
                     "       , 	@Tax_Rate Float" & _
                     "       , 	@Tax_Rate2 Float" & _
-                    "       , 	@Template NVarChar" & _
+                    "       , 	@Template NVarChar(MAX)" & _
                     "       , 	@Print_Due_Date Bit" & _
-                    "       , 	@BillTo_Text NVarChar" & _
+                    "       , 	@BillTo_Text NVarChar(MAX)" & _
                     "       , 	@No_Batch_Print Bit" & _
-                    "       , 	@ShipTo_Text NVarChar" & _
-                    "       , 	@Bill_Name NVarChar" & _
+                    "       , 	@ShipTo_Text NVarChar(MAX)" & _
+                    "       , 	@Bill_Name NVarChar(MAX)" & _
                     "       , 	@Recur_Autopay Bit" & _
                     "       , 	@Valid_Until DateTime" & _
                     "   AS" & _
@@ -566,53 +566,53 @@ Partial Public Class frmMain
                     "   , 	@Customer_ID Float" & _
                     "   , 	@Inhvoice_ID Int" & _
                     "   , 	@Date_Created DateTime" & _
-                    "   , 	@Quote_Number NVarChar" & _
+                    "   , 	@Quote_Number NVarChar(MAX)" & _
                     "   , 	@Date_Updated DateTime" & _
-                    "   , 	@Customer_Number NVarChar" & _
-                    "   , 	@Status NVarChar" & _
-                    "   , 	@Customer_Email NVarChar" & _
-                    "   , 	@Customer_Name NVarChar" & _
-                    "   , 	@Customer_Phone NVarChar" & _
-                    "   , 	@Bill_Street1 NVarChar" & _
-                    "   , 	@Bill_City NVarChar" & _
-                    "   , 	@Bill_Street2 NVarChar" & _
-                    "   , 	@Bill_State NVarChar" & _
-                    "   , 	@Bill_State_Other NVarChar" & _
-                    "   , 	@Bill_Country NVarChar" & _
-                    "   , 	@Bill_Zip NVarChar" & _
-                    "   , 	@Ship_Name NVarChar" & _
-                    "   , 	@Ship_Street1 NVarChar" & _
-                    "   , 	@Ship_City NVarChar" & _
-                    "   , 	@Ship_Street2 NVarChar" & _
-                    "   , 	@Ship_State NVarChar" & _
-                    "   , 	@Ship_State_Other NVarChar" & _
-                    "   , 	@Ship_Country NVarChar" & _
-                    "   , 	@Ship_Zip NVarChar" & _
-                    "   , 	@Quote_Notes NVarChar" & _
-                    "   , 	@SubTotal Decimal" & _
-                    "   , 	@Shipping Decimal" & _
-                    "   , 	@Tax Decimal" & _
-                    "   , 	@Tax2 Decimal" & _
-                    "   , 	@BalanceDue Decimal" & _
-                    "   , 	@Total Decimal" & _
-                    "   , 	@PO NVarChar" & _
+                    "   , 	@Customer_Number NVarChar(MAX)" & _
+                    "   , 	@Status NVarChar(MAX)" & _
+                    "   , 	@Customer_Email NVarChar(MAX)" & _
+                    "   , 	@Customer_Name NVarChar(MAX)" & _
+                    "   , 	@Customer_Phone NVarChar(MAX)" & _
+                    "   , 	@Bill_Street1 NVarChar(MAX)" & _
+                    "   , 	@Bill_City NVarChar(MAX)" & _
+                    "   , 	@Bill_Street2 NVarChar(MAX)" & _
+                    "   , 	@Bill_State NVarChar(MAX)" & _
+                    "   , 	@Bill_State_Other NVarChar(MAX)" & _
+                    "   , 	@Bill_Country NVarChar(MAX)" & _
+                    "   , 	@Bill_Zip NVarChar(MAX)" & _
+                    "   , 	@Ship_Name NVarChar(MAX)" & _
+                    "   , 	@Ship_Street1 NVarChar(MAX)" & _
+                    "   , 	@Ship_City NVarChar(MAX)" & _
+                    "   , 	@Ship_Street2 NVarChar(MAX)" & _
+                    "   , 	@Ship_State NVarChar(MAX)" & _
+                    "   , 	@Ship_State_Other NVarChar(MAX)" & _
+                    "   , 	@Ship_Country NVarChar(MAX)" & _
+                    "   , 	@Ship_Zip NVarChar(MAX)" & _
+                    "   , 	@Quote_Notes NVarChar(MAX)" & _
+                    "   , 	@SubTotal Money" & _
+                    "   , 	@Shipping Money" & _
+                    "   , 	@Tax Money" & _
+                    "   , 	@Tax2 Money" & _
+                    "   , 	@BalanceDue Money" & _
+                    "   , 	@Total Money" & _
+                    "   , 	@PO NVarChar(MAX)" & _
                     "   , 	@Ship_Option Float" & _
                     "   , 	@EmployeeID Int" & _
-                    "   , 	@Terms NVarChar" & _
+                    "   , 	@Terms NVarChar(MAX)" & _
                     "   , 	@Quote_Date DateTime" & _
                     "   , 	@Pay_By DateTime" & _
                     "   , 	@Emailed_On DateTime" & _
-                    "   , 	@Ship_Other NVarChar" & _
+                    "   , 	@Ship_Other NVarChar(MAX)" & _
                     "   , 	@Printed_On DateTime" & _
                     "   , 	@Ship_Address_Same Bit" & _
                     "   , 	@Tax_Rate Float" & _
                     "   , 	@Tax_Rate2 Float" & _
-                    "   , 	@Template NVarChar" & _
+                    "   , 	@Template NVarChar(MAX)" & _
                     "   , 	@Print_Due_Date Bit" & _
-                    "   , 	@BillTo_Text NVarChar" & _
+                    "   , 	@BillTo_Text NVarChar(MAX)" & _
                     "   , 	@No_Batch_Print Bit" & _
-                    "   , 	@ShipTo_Text NVarChar" & _
-                    "   , 	@Bill_Name NVarChar" & _
+                    "   , 	@ShipTo_Text NVarChar(MAX)" & _
+                    "   , 	@Bill_Name NVarChar(MAX)" & _
                     "   , 	@Recur_Autopay Bit" & _
                     "   , 	@Valid_Until DateTime" & _
                     "   AS" & _
@@ -686,30 +686,30 @@ Partial Public Class frmMain
         ' into Ship_Zip on tblQuotes.
         runSQLUpdate("ALTER PROCEDURE [sp_Customers_Update_All_Active]" & _
                         "       @Customer_ID int" & _
-                        "       , 	@Customer_Email NVarChar" & _
-                        "       , 	@Customer_Name NVarChar" & _
-                        "       , 	@Customer_Phone NVarChar" & _
-                        "       , 	@Bill_Street1 NVarChar" & _
-                        "       , 	@Bill_City NVarChar" & _
-                        "       , 	@Bill_Street2 NVarChar" & _
-                        "       , 	@Bill_State NVarChar" & _
-                        "       , 	@Bill_State_Other NVarChar" & _
-                        "       , 	@Bill_Country NVarChar" & _
-                        "       , 	@Bill_Zip NVarChar" & _
-                        "       , 	@Ship_Name NVarChar" & _
-                        "       , 	@Ship_Street1 NVarChar" & _
-                        "       , 	@Ship_City NVarChar" & _
-                        "       , 	@Ship_Street2 NVarChar" & _
-                        "       , 	@Ship_State NVarChar" & _
-                        "       , 	@Ship_State_Other NVarChar" & _
-                        "       , 	@Ship_Country NVarChar" & _
-                        "       , 	@Ship_Zi NVarChar" & _
-                        "       , 	@Terms NVarChar" & _
+                        "       , 	@Customer_Email NVarChar(MAX)" & _
+                        "       , 	@Customer_Name NVarChar(MAX)" & _
+                        "       , 	@Customer_Phone NVarChar(MAX)" & _
+                        "       , 	@Bill_Street1 NVarChar(MAX)" & _
+                        "       , 	@Bill_City NVarChar(MAX)" & _
+                        "       , 	@Bill_Street2 NVarChar(MAX)" & _
+                        "       , 	@Bill_State NVarChar(MAX)" & _
+                        "       , 	@Bill_State_Other NVarChar(MAX)" & _
+                        "       , 	@Bill_Country NVarChar(MAX)" & _
+                        "       , 	@Bill_Zip NVarChar(MAX)" & _
+                        "       , 	@Ship_Name NVarChar(MAX)" & _
+                        "       , 	@Ship_Street1 NVarChar(MAX)" & _
+                        "       , 	@Ship_City NVarChar(MAX)" & _
+                        "       , 	@Ship_Street2 NVarChar(MAX)" & _
+                        "       , 	@Ship_State NVarChar(MAX)" & _
+                        "       , 	@Ship_State_Other NVarChar(MAX)" & _
+                        "       , 	@Ship_Country NVarChar(MAX)" & _
+                        "       , 	@Ship_Zi NVarChar(MAX)" & _
+                        "       , 	@Terms NVarChar(MAX)" & _
                         "       , 	@Ship_Address_Same Bit" & _
                         "       , 	@Tax_Rate Float" & _
                         "       , 	@Tax_Rate2 Float" & _
-                        "       , 	@Tax_Number_Customer NVarChar" & _
-                        "       , 	@Bill_Name NVarChar" & _
+                        "       , 	@Tax_Number_Customer NVarChar(MAX)" & _
+                        "       , 	@Bill_Name NVarChar(MAX)" & _
                         "   AS" & _
                         "   BEGIN" & _
                         "       Update tblInvoices" & _
@@ -915,7 +915,7 @@ Partial Public Class frmMain
 "	, Company_Website" & vbCrLf & _
 "	, tblSettings.Contact_Name" & vbCrLf & _
 "	, Invoice_Banner" & vbCrLf & _
-"From tblPO, tblSettings " & vbCrLf & _
+"From tblSettings, tblPO " & vbCrLf & _
 "Left Outer Join tblVendors On tblPO.Vendor_ID = tblVendors.Vendor_ID" & vbCrLf & _
 "Left Outer Join tblPOItemsOrdered" & vbCrLf & _
 "On tblPO.PO_ID = tblPOItemsOrdered.PO_ID" & vbCrLf & _

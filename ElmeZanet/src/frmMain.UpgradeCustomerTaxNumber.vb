@@ -17,7 +17,7 @@ Partial Public Class frmMain
         ' sp_Customers_Insert. Any caller that builds parameters by position has to follow this
         ' order, or values land in the wrong columns.
         runSQLUpdate("ALTER PROCEDURE [sp_Customers_Update]
-@Customer_ID Int,@Created DateTime,@Updated DateTime,@Customer_Number NVarChar,@Customer_Name NVarChar,@Bill_Street1 NVarChar,@Bill_Street2 NVarChar,@Bill_City NVarChar,@Bill_State NVarChar,@Bill_State_Other NVarChar,@Bill_Zip NVarChar,@Bill_Country NVarChar,@Customer_Status NVarChar,@Ship_Address_Same Bit,@Ship_Name NVarChar,@Ship_Street1 NVarChar,@Ship_Street2 NVarChar,@Ship_City NVarChar,@Ship_State NVarChar,@Ship_State_Other NVarChar,@Ship_Zip NVarChar,@Ship_Country NVarChar,@CC_Name NVarChar,@CC_Number NVarChar,@CC_Exp_Month NVarChar,@CC_Exp_Year NVarChar,@CC_CVV2 NVarChar,@Contact_Name NVarChar,@Contact_Title NVarChar,@Contact_Email NVarChar,@Contact_Phone1 NVarChar,@Contact_Phone2 NVarChar,@Contact_Fax NVarChar,@Customer_Notes NVarChar,@Balance_Forward Bit,@Finance_Rate Float,@Penalize Bit,@Misc1 NVarChar,@Misc2 NVarChar,@Misc3 NVarChar,@Category_ID Int,@Credit Bit,@Mail_List Bit,@Penalty_Type NVarChar,@Paper_Invoice Bit,@Email_Invoice Bit,@Invoice_Template NVarChar,@Auto_Charge_Card Bit,@Tax_Rate Float,@Tax_Rate2 Float,@Tax_Number_Customer NVarChar,@Format_Credit NVarChar,@Past_Due_30 Decimal,@Past_Due_60 Decimal,@Past_Due_90 Decimal,@Past_Due_120 Decimal,@Tax_Exempt Bit,@Bill_Name NVarChar,@Default_Terms NVarChar,@Default_Payment_Type NVarChar,@Cust_Balance Decimal,@Quote_Template NVarChar,@ACH_Account_Number NVarChar,@ACH_Routing_Number NVarChar,@Default_Pricing NVarChar
+@Customer_ID Int,@Created DateTime,@Updated DateTime,@Customer_Number NVarChar(MAX),@Customer_Name NVarChar(MAX),@Bill_Street1 NVarChar(MAX),@Bill_Street2 NVarChar(MAX),@Bill_City NVarChar(MAX),@Bill_State NVarChar(MAX),@Bill_State_Other NVarChar(MAX),@Bill_Zip NVarChar(MAX),@Bill_Country NVarChar(MAX),@Customer_Status NVarChar(MAX),@Ship_Address_Same Bit,@Ship_Name NVarChar(MAX),@Ship_Street1 NVarChar(MAX),@Ship_Street2 NVarChar(MAX),@Ship_City NVarChar(MAX),@Ship_State NVarChar(MAX),@Ship_State_Other NVarChar(MAX),@Ship_Zip NVarChar(MAX),@Ship_Country NVarChar(MAX),@CC_Name NVarChar(MAX),@CC_Number NVarChar(MAX),@CC_Exp_Month NVarChar(MAX),@CC_Exp_Year NVarChar(MAX),@CC_CVV2 NVarChar(MAX),@Contact_Name NVarChar(MAX),@Contact_Title NVarChar(MAX),@Contact_Email NVarChar(MAX),@Contact_Phone1 NVarChar(MAX),@Contact_Phone2 NVarChar(MAX),@Contact_Fax NVarChar(MAX),@Customer_Notes NVarChar(MAX),@Balance_Forward Bit,@Finance_Rate Float,@Penalize Bit,@Misc1 NVarChar(MAX),@Misc2 NVarChar(MAX),@Misc3 NVarChar(MAX),@Category_ID Int,@Credit Bit,@Mail_List Bit,@Penalty_Type NVarChar(MAX),@Paper_Invoice Bit,@Email_Invoice Bit,@Invoice_Template NVarChar(MAX),@Auto_Charge_Card Bit,@Tax_Rate Float,@Tax_Rate2 Float,@Tax_Number_Customer NVarChar(MAX),@Format_Credit NVarChar(MAX),@Past_Due_30 Money,@Past_Due_60 Money,@Past_Due_90 Money,@Past_Due_120 Money,@Tax_Exempt Bit,@Bill_Name NVarChar(MAX),@Default_Terms NVarChar(MAX),@Default_Payment_Type NVarChar(MAX),@Cust_Balance Money,@Quote_Template NVarChar(MAX),@ACH_Account_Number NVarChar(MAX),@ACH_Routing_Number NVarChar(MAX),@Default_Pricing NVarChar(MAX)
 AS
 BEGIN
 Update tblCustomers
@@ -97,29 +97,29 @@ END;")
         ' open documents updates zero rows and raises no error.
         runSQLUpdate("ALTER PROCEDURE [sp_Customers_Update_All_Active]
 @Customer_ID int
-, 	@Customer_Email NVarChar
-, 	@Customer_Name NVarChar
-, 	@Bill_Street1 NVarChar
-, 	@Bill_City NVarChar
-, 	@Bill_Street2 NVarChar
-, 	@Bill_State NVarChar
-, 	@Bill_State_Other NVarChar
-, 	@Bill_Country NVarChar
-, 	@Bill_Zip NVarChar
-, 	@Ship_Name NVarChar
-, 	@Ship_Street1 NVarChar
-, 	@Ship_City NVarChar
-, 	@Ship_Street2 NVarChar
-, 	@Ship_State NVarChar
-, 	@Ship_State_Other NVarChar
-, 	@Ship_Country NVarChar
-, 	@Ship_Zi NVarChar
-, 	@Terms NVarChar
+, 	@Customer_Email NVarChar(MAX)
+, 	@Customer_Name NVarChar(MAX)
+, 	@Bill_Street1 NVarChar(MAX)
+, 	@Bill_City NVarChar(MAX)
+, 	@Bill_Street2 NVarChar(MAX)
+, 	@Bill_State NVarChar(MAX)
+, 	@Bill_State_Other NVarChar(MAX)
+, 	@Bill_Country NVarChar(MAX)
+, 	@Bill_Zip NVarChar(MAX)
+, 	@Ship_Name NVarChar(MAX)
+, 	@Ship_Street1 NVarChar(MAX)
+, 	@Ship_City NVarChar(MAX)
+, 	@Ship_Street2 NVarChar(MAX)
+, 	@Ship_State NVarChar(MAX)
+, 	@Ship_State_Other NVarChar(MAX)
+, 	@Ship_Country NVarChar(MAX)
+, 	@Ship_Zi NVarChar(MAX)
+, 	@Terms NVarChar(MAX)
 , 	@Ship_Address_Same Bit
 , 	@Tax_Rate Float
 , 	@Tax_Rate2 Float
-,  @Tax_Number_Customer NVarChar
-, 	@Bill_Name NVarChar
+,  @Tax_Number_Customer NVarChar(MAX)
+, 	@Bill_Name NVarChar(MAX)
 AS
 BEGIN
 Update tblInvoices
@@ -206,7 +206,7 @@ END;")
         ' The column list and the VALUES list must stay in the same order, one to one, because
         ' INSERT matches them by position. Tax_Number_Customer follows Tax_Rate2 in both lists.
         runSQLUpdate("ALTER PROCEDURE [sp_Customers_Insert]
-@Customer_ID Int,@Created DateTime,@Updated DateTime,@Customer_Number NVarChar,@Customer_Name NVarChar,@Bill_Street1 NVarChar,@Bill_Street2 NVarChar,@Bill_City NVarChar,@Bill_State NVarChar,@Bill_State_Other NVarChar,@Bill_Zip NVarChar,@Bill_Country NVarChar,@Customer_Status NVarChar,@Ship_Address_Same Bit,@Ship_Name NVarChar,@Ship_Street1 NVarChar,@Ship_Street2 NVarChar,@Ship_City NVarChar,@Ship_State NVarChar,@Ship_State_Other NVarChar,@Ship_Zip NVarChar,@Ship_Country NVarChar,@CC_Name NVarChar,@CC_Number NVarChar,@CC_Exp_Month NVarChar,@CC_Exp_Year NVarChar,@CC_CVV2 NVarChar,@Contact_Name NVarChar,@Contact_Title NVarChar,@Contact_Email NVarChar,@Contact_Phone1 NVarChar,@Contact_Phone2 NVarChar,@Contact_Fax NVarChar,@Customer_Notes NVarChar,@Balance_Forward Bit,@Finance_Rate Float,@Penalize Bit,@Misc1 NVarChar,@Misc2 NVarChar,@Misc3 NVarChar,@Category_ID Int,@Credit Bit,@Mail_List Bit,@Penalty_Type NVarChar,@Paper_Invoice Bit,@Email_Invoice Bit,@Invoice_Template NVarChar,@Auto_Charge_Card Bit,@Tax_Rate Float,@Tax_Rate2 Float,@Tax_Number_Customer NVarChar,@Format_Credit NVarChar,@Past_Due_30 Decimal,@Past_Due_60 Decimal,@Past_Due_90 Decimal,@Past_Due_120 Decimal,@Tax_Exempt Bit,@Bill_Name NVarChar,@Default_Terms NVarChar,@Default_Payment_Type NVarChar,@Cust_Balance Decimal,@Quote_Template NVarChar,@ACH_Account_Number NVarChar,@ACH_Routing_Number NVarChar,@Default_Pricing NVARCHAR
+@Customer_ID Int,@Created DateTime,@Updated DateTime,@Customer_Number NVarChar(MAX),@Customer_Name NVarChar(MAX),@Bill_Street1 NVarChar(MAX),@Bill_Street2 NVarChar(MAX),@Bill_City NVarChar(MAX),@Bill_State NVarChar(MAX),@Bill_State_Other NVarChar(MAX),@Bill_Zip NVarChar(MAX),@Bill_Country NVarChar(MAX),@Customer_Status NVarChar(MAX),@Ship_Address_Same Bit,@Ship_Name NVarChar(MAX),@Ship_Street1 NVarChar(MAX),@Ship_Street2 NVarChar(MAX),@Ship_City NVarChar(MAX),@Ship_State NVarChar(MAX),@Ship_State_Other NVarChar(MAX),@Ship_Zip NVarChar(MAX),@Ship_Country NVarChar(MAX),@CC_Name NVarChar(MAX),@CC_Number NVarChar(MAX),@CC_Exp_Month NVarChar(MAX),@CC_Exp_Year NVarChar(MAX),@CC_CVV2 NVarChar(MAX),@Contact_Name NVarChar(MAX),@Contact_Title NVarChar(MAX),@Contact_Email NVarChar(MAX),@Contact_Phone1 NVarChar(MAX),@Contact_Phone2 NVarChar(MAX),@Contact_Fax NVarChar(MAX),@Customer_Notes NVarChar(MAX),@Balance_Forward Bit,@Finance_Rate Float,@Penalize Bit,@Misc1 NVarChar(MAX),@Misc2 NVarChar(MAX),@Misc3 NVarChar(MAX),@Category_ID Int,@Credit Bit,@Mail_List Bit,@Penalty_Type NVarChar(MAX),@Paper_Invoice Bit,@Email_Invoice Bit,@Invoice_Template NVarChar(MAX),@Auto_Charge_Card Bit,@Tax_Rate Float,@Tax_Rate2 Float,@Tax_Number_Customer NVarChar(MAX),@Format_Credit NVarChar(MAX),@Past_Due_30 Money,@Past_Due_60 Money,@Past_Due_90 Money,@Past_Due_120 Money,@Tax_Exempt Bit,@Bill_Name NVarChar(MAX),@Default_Terms NVarChar(MAX),@Default_Payment_Type NVarChar(MAX),@Cust_Balance Money,@Quote_Template NVarChar(MAX),@ACH_Account_Number NVarChar(MAX),@ACH_Routing_Number NVarChar(MAX),@Default_Pricing NVARCHAR(MAX)
 AS
 BEGIN
 Insert Into tblCustomers

@@ -278,7 +278,7 @@ Partial Public Class frmMain
 "	, tblCustomers.Cust_Balance" & ControlChars.NewLine & _
 "--Employee Detals" & ControlChars.NewLine & _
 "   , tblEmployees.Firstname + ' ' + tblEmployees.Lastname as [Salesperson_Name]" & ControlChars.NewLine & _
-"From tblInvoices, tblSettings" & ControlChars.NewLine & _
+"From tblInvoices Cross Join tblSettings" & ControlChars.NewLine & _
 "Left Outer Join tblInvoiceItems On tblInvoices.Invoice_ID  = tblInvoiceItems.Invoice_ID" & ControlChars.NewLine & _
 "Left Outer Join tblCustomers On tblInvoices.Customer_ID  = tblCustomers.Customer_ID" & ControlChars.NewLine & _
 "Left Outer Join tblEmployees On tblInvoices.EmployeeID  = tblEmployees.EmployeeId" & ControlChars.NewLine & _
@@ -293,60 +293,60 @@ Partial Public Class frmMain
 "@Invoice_ID Int" & ControlChars.NewLine & _
 ", 	@Customer_ID Float" & ControlChars.NewLine & _
 ", 	@Date_Created DateTime" & ControlChars.NewLine & _
-", 	@Invoice_Number NVarChar" & ControlChars.NewLine & _
+", 	@Invoice_Number NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Date_Updated DateTime" & ControlChars.NewLine & _
-", 	@Customer_Number NVarChar" & ControlChars.NewLine & _
-", 	@Status NVarChar" & ControlChars.NewLine & _
-", 	@Customer_Email NVarChar" & ControlChars.NewLine & _
-", 	@Customer_Name NVarChar" & ControlChars.NewLine & _
-", 	@Customer_Phone NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Street1 NVarChar" & ControlChars.NewLine & _
-", 	@Bill_City NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Street2 NVarChar" & ControlChars.NewLine & _
-", 	@Bill_State NVarChar" & ControlChars.NewLine & _
-", 	@Bill_State_Other NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Country NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Zip NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Name NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Street1 NVarChar" & ControlChars.NewLine & _
-", 	@Ship_City NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Street2 NVarChar" & ControlChars.NewLine & _
-", 	@Ship_State NVarChar" & ControlChars.NewLine & _
-", 	@Ship_State_Other NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Country NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Zi NVarChar" & ControlChars.NewLine & _
-", 	@Invoice_Notes NVarChar" & ControlChars.NewLine & _
-", 	@SubTotal Decimal" & ControlChars.NewLine & _
-", 	@Shipping Decimal" & ControlChars.NewLine & _
-", 	@Tax Decimal" & ControlChars.NewLine & _
-", 	@Tax2 Decimal" & ControlChars.NewLine & _
-", 	@BalanceDue Decimal" & ControlChars.NewLine & _
-", 	@Total Decimal" & ControlChars.NewLine & _
+", 	@Customer_Number NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Status NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Customer_Email NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Customer_Name NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Customer_Phone NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Street1 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_City NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Street2 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_State NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_State_Other NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Country NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Zip NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Name NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Street1 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_City NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Street2 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_State NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_State_Other NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Country NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Zi NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Invoice_Notes NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@SubTotal Money" & ControlChars.NewLine & _
+", 	@Shipping Money" & ControlChars.NewLine & _
+", 	@Tax Money" & ControlChars.NewLine & _
+", 	@Tax2 Money" & ControlChars.NewLine & _
+", 	@BalanceDue Money" & ControlChars.NewLine & _
+", 	@Total Money" & ControlChars.NewLine & _
 ", 	@Recur_Master Float" & ControlChars.NewLine & _
 ", 	@Next_Invoice DateTime" & ControlChars.NewLine & _
-", 	@Recur_Type NVarChar" & ControlChars.NewLine & _
+", 	@Recur_Type NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Past_Due Bit" & ControlChars.NewLine & _
 ", 	@Recur_Error Bit" & ControlChars.NewLine & _
-", 	@PO NVarChar" & ControlChars.NewLine & _
+", 	@PO NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Ship_Option Float" & ControlChars.NewLine & _
 ", 	@EmployeeID Int" & ControlChars.NewLine & _
-", 	@Terms NVarChar" & ControlChars.NewLine & _
+", 	@Terms NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Invoice_Date DateTime" & ControlChars.NewLine & _
 ", 	@Pay_By DateTime" & ControlChars.NewLine & _
 ", 	@Emailed_On DateTime" & ControlChars.NewLine & _
-", 	@Ship_Other NVarChar" & ControlChars.NewLine & _
+", 	@Ship_Other NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Printed_On DateTime" & ControlChars.NewLine & _
 ", 	@Ship_Address_Same Bit" & ControlChars.NewLine & _
 ", 	@Tax_Rate Float" & ControlChars.NewLine & _
 ", 	@Tax_Rate2 Float" & ControlChars.NewLine & _
 ", 	@Last_Invoice DateTime" & ControlChars.NewLine & _
-", 	@Template NVarChar" & ControlChars.NewLine & _
+", 	@Template NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Print_Due_Date Bit" & ControlChars.NewLine & _
 ", 	@Recur_Days Float" & ControlChars.NewLine & _
-", 	@BillTo_Text NVarChar" & ControlChars.NewLine & _
+", 	@BillTo_Text NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@No_Batch_Print Bit" & ControlChars.NewLine & _
-", 	@ShipTo_Text NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Name NVarChar" & ControlChars.NewLine & _
+", 	@ShipTo_Text NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Name NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Recur_Autopay Bit" & ControlChars.NewLine & _
 "AS" & ControlChars.NewLine & _
 "BEGIN" & ControlChars.NewLine & _
@@ -505,60 +505,60 @@ ControlChars.NewLine & _
 "@Invoice_ID Int" & ControlChars.NewLine & _
 ", 	@Customer_ID Float" & ControlChars.NewLine & _
 ", 	@Date_Created DateTime" & ControlChars.NewLine & _
-", 	@Invoice_Number NVarChar" & ControlChars.NewLine & _
+", 	@Invoice_Number NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Date_Updated DateTime" & ControlChars.NewLine & _
-", 	@Customer_Number NVarChar" & ControlChars.NewLine & _
-", 	@Status NVarChar" & ControlChars.NewLine & _
-", 	@Customer_Email NVarChar" & ControlChars.NewLine & _
-", 	@Customer_Name NVarChar" & ControlChars.NewLine & _
-", 	@Customer_Phone NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Street1 NVarChar" & ControlChars.NewLine & _
-", 	@Bill_City NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Street2 NVarChar" & ControlChars.NewLine & _
-", 	@Bill_State NVarChar" & ControlChars.NewLine & _
-", 	@Bill_State_Other NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Country NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Zip NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Name NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Street1 NVarChar" & ControlChars.NewLine & _
-", 	@Ship_City NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Street2 NVarChar" & ControlChars.NewLine & _
-", 	@Ship_State NVarChar" & ControlChars.NewLine & _
-", 	@Ship_State_Other NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Country NVarChar" & ControlChars.NewLine & _
-", 	@Ship_Zi NVarChar" & ControlChars.NewLine & _
-", 	@Invoice_Notes NVarChar" & ControlChars.NewLine & _
-", 	@SubTotal Decimal" & ControlChars.NewLine & _
-", 	@Shipping Decimal" & ControlChars.NewLine & _
-", 	@Tax Decimal" & ControlChars.NewLine & _
-", 	@Tax2 Decimal" & ControlChars.NewLine & _
-", 	@BalanceDue Decimal" & ControlChars.NewLine & _
-", 	@Total Decimal" & ControlChars.NewLine & _
+", 	@Customer_Number NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Status NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Customer_Email NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Customer_Name NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Customer_Phone NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Street1 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_City NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Street2 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_State NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_State_Other NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Country NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Zip NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Name NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Street1 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_City NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Street2 NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_State NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_State_Other NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Country NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Ship_Zi NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Invoice_Notes NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@SubTotal Money" & ControlChars.NewLine & _
+", 	@Shipping Money" & ControlChars.NewLine & _
+", 	@Tax Money" & ControlChars.NewLine & _
+", 	@Tax2 Money" & ControlChars.NewLine & _
+", 	@BalanceDue Money" & ControlChars.NewLine & _
+", 	@Total Money" & ControlChars.NewLine & _
 ", 	@Recur_Master Float" & ControlChars.NewLine & _
 ", 	@Next_Invoice DateTime" & ControlChars.NewLine & _
-", 	@Recur_Type NVarChar" & ControlChars.NewLine & _
+", 	@Recur_Type NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Past_Due Bit" & ControlChars.NewLine & _
 ", 	@Recur_Error Bit" & ControlChars.NewLine & _
-", 	@PO NVarChar" & ControlChars.NewLine & _
+", 	@PO NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Ship_Option Float" & ControlChars.NewLine & _
 ", 	@EmployeeID Int" & ControlChars.NewLine & _
-", 	@Terms NVarChar" & ControlChars.NewLine & _
+", 	@Terms NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Invoice_Date DateTime" & ControlChars.NewLine & _
 ", 	@Pay_By DateTime" & ControlChars.NewLine & _
 ", 	@Emailed_On DateTime" & ControlChars.NewLine & _
-", 	@Ship_Other NVarChar" & ControlChars.NewLine & _
+", 	@Ship_Other NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Printed_On DateTime" & ControlChars.NewLine & _
 ", 	@Ship_Address_Same Bit" & ControlChars.NewLine & _
 ", 	@Tax_Rate Float" & ControlChars.NewLine & _
 ", 	@Tax_Rate2 Float" & ControlChars.NewLine & _
 ", 	@Last_Invoice DateTime" & ControlChars.NewLine & _
-", 	@Template NVarChar" & ControlChars.NewLine & _
+", 	@Template NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Print_Due_Date Bit" & ControlChars.NewLine & _
 ", 	@Recur_Days Float" & ControlChars.NewLine & _
-", 	@BillTo_Text NVarChar" & ControlChars.NewLine & _
+", 	@BillTo_Text NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@No_Batch_Print Bit" & ControlChars.NewLine & _
-", 	@ShipTo_Text NVarChar" & ControlChars.NewLine & _
-", 	@Bill_Name NVarChar" & ControlChars.NewLine & _
+", 	@ShipTo_Text NVarChar(MAX)" & ControlChars.NewLine & _
+", 	@Bill_Name NVarChar(MAX)" & ControlChars.NewLine & _
 ", 	@Recur_Autopay Bit" & ControlChars.NewLine & _
 "AS" & ControlChars.NewLine & _
 "BEGIN" & ControlChars.NewLine & _
@@ -718,7 +718,7 @@ ControlChars.NewLine & _
         ' back through @@identity as the return value.
         Dim statement As String = ("CREATE PROCEDURE [sp_CustomField_Insert] " & ControlChars.NewLine & _
         "     @CustomFieldTypeId [Int]              " & ControlChars.NewLine & _
-        "     , @FieldDisplayName [NVarChar]        " & ControlChars.NewLine & _
+        "     , @FieldDisplayName [NVarChar](255)   " & ControlChars.NewLine & _
         "     , @IsSelected [Bit]                   " & ControlChars.NewLine & _
         "AS                                         " & ControlChars.NewLine & _
         "BEGIN                                      " & ControlChars.NewLine & _
@@ -753,7 +753,7 @@ ControlChars.NewLine & _
         ' error.
         Dim statement As String = ("CREATE PROCEDURE [sp_CustomField_Update] " & ControlChars.NewLine & _
         "     @CustomFieldId [Int]                  " & ControlChars.NewLine & _
-        "     , @FieldDisplayName [NVarChar]        " & ControlChars.NewLine & _
+        "     , @FieldDisplayName [NVarChar](255)   " & ControlChars.NewLine & _
         "     , @IsSelected [Bit]                   " & ControlChars.NewLine & _
         "AS                                         " & ControlChars.NewLine & _
         "BEGIN                                      " & ControlChars.NewLine & _

@@ -231,7 +231,14 @@ Public Class frmUpdateDatabase
         Dim sData As String = ""
         Dim cData As csData
         Dim cGlobals As New csGlobal
-        sData = GetFileContents(AppDomain.CurrentDomain.BaseDirectory & "Data\" & sFile)
+        Dim sError As String = ""
+        sData = GetFileContents(AppDomain.CurrentDomain.BaseDirectory & "Data\" & sFile, sError)
+        ' A script that cannot be read stops the update with its error, so the error text is never
+        ' run as SQL and the update is not reported as complete.
+        If sError <> "" Then
+            MessageBox.Show(sError)
+            End
+        End If
         cData = New csData
         cData.ConnVistaDB = cGlobals.Conn
         cData.SQL = sData

@@ -15,6 +15,18 @@ Public Class UpdateDatabaseTests
         Return dt.Rows.Cast(Of DataRow)().Select(Function(r) r(sName).ToString()).OrderBy(Function(s) s).ToArray()
     End Function
 
+    Private Shared Sub RunSetup()
+        ' The setup program makes EvraTix\Data; one the tests made goes first.
+        If Directory.Exists(Path.Combine(EvraTix, "Data")) AndAlso Not Before.Contains(Path.Combine(EvraTix, "Data")) Then Directory.Delete(Path.Combine(EvraTix, "Data"), True)
+        Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "InvExpDatabaseUpgrade.exe") & """") With {.UseShellExecute = False})
+        ' Its closing message waits for its OK; Return answers it once it shows.
+        For i As Integer = 1 To 120
+            If p.WaitForExit(1000) Then Exit For
+            Process.Start(New ProcessStartInfo("xdotool", "key Return") With {.UseShellExecute = False}).WaitForExit()
+        Next
+        Assert.True(p.HasExited)
+    End Sub
+
     ''' <summary>
     ''' Runs the setup program on a database at a location of its own: it must put back every
     ''' procedure, template and search setting of the clean copy, then end when its message is
@@ -31,20 +43,31 @@ Public Class UpdateDatabaseTests
         cData.UpdateDataVistaDB()
         Assert.Equal("", cData.ErrorReturn)
 
-        ' The setup program makes EvraTix\Data; one the tests made goes first.
-        If Directory.Exists(Path.Combine(EvraTix, "Data")) AndAlso Not Before.Contains(Path.Combine(EvraTix, "Data")) Then Directory.Delete(Path.Combine(EvraTix, "Data"), True)
-        Dim p As Process = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "InvExpDatabaseUpgrade.exe") & """") With {.UseShellExecute = False})
-        ' "Update Complete" waits for its OK; Return answers it once it shows.
-        For i As Integer = 1 To 120
-            If p.WaitForExit(1000) Then Exit For
-            Process.Start(New ProcessStartInfo("xdotool", "key Return") With {.UseShellExecute = False}).WaitForExit()
-        Next
-        Assert.True(p.HasExited)
+        RunSetup()
         Assert.True(Directory.Exists(Path.Combine(EvraTix, "Data")))
 
         Assert.Equal(Column(Query(sClean, "Select Name from [database schema] Where TypeID = 14"), "Name"), Column(Query(sConn, "Select Name from [database schema] Where TypeID = 14"), "Name"))
         Assert.Equal(Column(Query(sClean, "Select * from tblTemplates"), "Template_Name"), Column(Query(sConn, "Select * from tblTemplates"), "Template_Name"))
         Assert.Equal(Column(Query(sClean, "Select * from tblSearchSettings"), "DisplayAs"), Column(Query(sConn, "Select * from tblSearchSettings"), "DisplayAs"))
+    End Sub
+
+    ''' <summary>
+    ''' Without its procedure script the setup program stops at that step with the error: the
+    ''' templates that come after it are not put back and no "Update Complete" is shown.
+    ''' </summary>
+    <Fact>
+    Public Sub SetupStopsWhenItsProcedureScriptIsMissing()
+        Dim sConn As String = "Data Source = " & Fresh()
+        Dim cData As New csData With {.ConnVistaDB = sConn, .SQL = "Delete From tblTemplates"}
+        cData.UpdateDataVistaDB()
+        Dim sScript As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "Create_Procs.vsql3")
+        IO.File.Move(sScript, sScript & ".away")
+        Try
+            RunSetup()
+        Finally
+            IO.File.Move(sScript & ".away", sScript)
+        End Try
+        Assert.Equal(0, Query(sConn, "Select * from tblTemplates").Rows.Count)
     End Sub
 
     <Fact>

@@ -107,8 +107,9 @@ namespace PayPal
             catch (Exception exp)
             {
                 Console.WriteLine(exp.Message);
+                // The caller gets the failure, not an empty or partly loaded table.
+                throw;
             }
-            // Filtering also runs when reading failed, on whatever rows were loaded.
             UpdateDataTable();
             return dtPayPal;
         }

@@ -9,7 +9,7 @@ namespace LibraryTests
     public class PayPalTests
     {
         [Fact]
-        public void DownloadKeepsOnlyReceivedPaymentsAndAFileWithoutHeaderGivesAnEmptyTable()
+        public void DownloadKeepsOnlyReceivedPaymentsAndAFileWithoutHeaderIsRefused()
         {
             string folder = TestDb.NewFolder(), file = Path.Combine(folder, "Download.txt"), empty = Path.Combine(folder, "Empty.txt");
             File.WriteAllLines(file, new[]
@@ -28,8 +28,7 @@ namespace LibraryTests
                 paid.Columns.Cast<DataColumn>().Select(c => c.ColumnName));
             Assert.Equal(new[] { "Ann Lee 25.00", "Bob Ray 12.00", "Cy Dee 8.00" }, ReportsTests.Rows(paid, "Name", "Gross"));
 
-            DataTable none = new csPayPalImport { FileLocation = empty }.PayPal;
-            Assert.Equal(0, none.Columns.Count + none.Rows.Count);
+            Assert.Equal("The data provided is not in a valid format.", Assert.Throws<System.ApplicationException>(() => new csPayPalImport { FileLocation = empty }).Message);
         }
     }
 }
